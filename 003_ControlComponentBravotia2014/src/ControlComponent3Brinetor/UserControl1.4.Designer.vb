@@ -1,0 +1,75 @@
+Namespace ControlComponent3Brinetor
+Partial Class UserControl1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents lblK0 As System.Windows.Forms.Label
+    Friend WithEvents gaugeVaha1 As GaugeInd.GaugeIndicator
+    Friend WithEvents gaugeVaha2 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicator5 As GaugeInd.GaugeIndicator
+    Friend WithEvents picK4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents picK10 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents OvalShape1 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents LineShape7 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape12 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape9 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape13 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents picK13 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents LineShape18 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape23 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape22 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents OvalShape2 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents LineShape21 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape20 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape19 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents OvalShape3 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents LineShape26 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape25 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape24 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape27 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape28 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picEtal1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK8 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK21 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents picK12 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK14 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape30 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape29 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picK15 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK16 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape31 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape15 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape16 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picK17 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape10 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape34 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape17 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape33 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape32 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picK20 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK24 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK19 As System.Windows.Forms.PictureBox
+    Friend WithEvents picEtal3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK18 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK23 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK22 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape39 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape38 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape37 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape36 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape35 As Microsoft.VisualBasic.PowerPacks.LineShape
+End Class
+End Namespace

@@ -1,0 +1,83 @@
+Namespace ControlComponent3Brinetor
+Partial Class UserControl1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents LineShape43 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picK29 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK30 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK31 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVB2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picVB1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK6 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK11 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape54 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape52 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape51 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape50 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape49 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape48 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape45 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape44 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape56 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape61 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape60 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape59 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents OvalShape11 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents OvalShape9 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents OvalShape8 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents OvalShape7 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents OvalShape6 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents OvalShape5 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents OvalShape4 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents LineShape65 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape64 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape63 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape14 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape71 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape70 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents RectangleShape5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents OvalShape13 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents lblVaha1 As System.Windows.Forms.Label
+    Friend WithEvents lblVaha2 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents picDole1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+
+End Class
+End Namespace

@@ -1,0 +1,74 @@
+Namespace ControlComponent3F300
+Partial Class UserControl1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblIndikComR As System.Windows.Forms.Label
+    Friend WithEvents picEtal2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picEtal4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK11 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblKK1 As System.Windows.Forms.Label
+    Friend WithEvents lblRV1 As System.Windows.Forms.Label
+    Friend WithEvents picRV4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblChyba As System.Windows.Forms.Label
+    Friend WithEvents picRV1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCe1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblIndikCom As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents GaugeIndicator1 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicatorP1 As GaugeInd.GaugeIndicator
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents GaugeIndicator2 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicator3 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicator4 As GaugeInd.GaugeIndicator
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents picRV2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picRV3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picRV5 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents lblK15 As System.Windows.Forms.Label
+    Friend WithEvents lblK14 As System.Windows.Forms.Label
+    Friend WithEvents lblK13 As System.Windows.Forms.Label
+    Friend WithEvents lblK12 As System.Windows.Forms.Label
+    Friend WithEvents lblK11 As System.Windows.Forms.Label
+    Friend WithEvents lblK10 As System.Windows.Forms.Label
+    Friend WithEvents lblK9 As System.Windows.Forms.Label
+    Friend WithEvents lblK8 As System.Windows.Forms.Label
+    Friend WithEvents lblK7 As System.Windows.Forms.Label
+    Friend WithEvents lblK6 As System.Windows.Forms.Label
+    Friend WithEvents lblK5 As System.Windows.Forms.Label
+    Friend WithEvents lblK4 As System.Windows.Forms.Label
+    Friend WithEvents lblK3 As System.Windows.Forms.Label
+    Friend WithEvents lblK2 As System.Windows.Forms.Label
+    Friend WithEvents lblK1 As System.Windows.Forms.Label
+    Friend WithEvents lblK0 As System.Windows.Forms.Label
+End Class
+End Namespace

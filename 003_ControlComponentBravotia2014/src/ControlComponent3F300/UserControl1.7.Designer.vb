@@ -1,0 +1,73 @@
+Namespace ControlComponent3F300
+Partial Class UserControl1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents LineShape40 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents RectangleShape6 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LineShape41 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picCe5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents LineShape47 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents picCe2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCe3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCe4 As System.Windows.Forms.PictureBox
+    Friend WithEvents LineShape55 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape53 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape66 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape62 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents LineShape69 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picK15 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents LineShape74 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LineShape78 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape72 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape67 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents GaugeIndicator6 As GaugeInd.GaugeIndicator
+    Friend WithEvents picVRZ1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents GaugeIndicatorP4 As GaugeInd.GaugeIndicator
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents GaugeKl4 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicatorP2 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicatorP3 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicatorP5 As GaugeInd.GaugeIndicator
+    Friend WithEvents GaugeIndicatorP7 As GaugeInd.GaugeIndicator
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents LineShape75 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape82 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape81 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picCe6 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCe7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents LineShape42 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape83 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape58 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape86 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape84 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape90 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape89 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape88 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents picK7 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK25 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents picK23 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents picK20 As System.Windows.Forms.PictureBox
+End Class
+End Namespace
