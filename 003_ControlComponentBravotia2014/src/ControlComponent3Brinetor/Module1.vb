@@ -126,18 +126,9 @@ Module Module1
     Friend PrijataSpr As String
     Friend PoslKl As Integer
     Friend Stat5 As UInt32
-    Friend vidFormGraf As Boolean
-    Friend FormGraf As Form1
     Friend DelKlX As Integer
-    Friend mKl As UInt32 ''Premenna ktora indikuje stav klapky pri dlhom volani
     Friend Const DelKlapky As UInt32 = 1
 
-    Friend HranicaAK(3) As UInt32
-    Friend DivTimeA(3) As UInt32
-    ''' <summary>
-    ''' Holds 257 samples by 4 columns (indices 0-256 and 0-3). DIVLimitA below is 5 by 2.
-    ''' </summary>
-    Friend DivSamplesA(256, 3) As Single
     Friend DIVLimitA(4, 1) As UInt32
 
 End Module

@@ -232,6 +232,243 @@ Partial Public Class UserControl1
         MakeExtCom(True)
     End Sub
 
+    ' vymena s jednotkou: prijem odpovede, potom poziadavka (30 bajtov: 10 prikaz dlzka Par ... sucet)
+    Sub MakeExtCom(ByVal Tx As Boolean)
+        Dim Par As Byte
+        Dim Poc As Integer
+        Dim PocV As Integer
+        Dim PocPb As Integer
+        Dim Slova() As Byte
+        Dim chksum As UInt16
+        Dim PocSlov As Integer
+        Dim MPVentil As Integer
+        Dim OffsKon As UInteger
+        Dim Kanal As Integer
+        Dim CKan As Integer
+        Dim Susl As Byte
+        Dim PriznakV As Byte
+        Dim Mess As String
+        Dim rKoh As ULong
+        Dim OVdrz As UInteger
+        ReDim Slova(50)
+        Casovac = Casovac + 1
+        Label1.Text = Str(Casovac)
+        On Error Resume Next
+        If SerialPort1.IsOpen = False Then SerialPort1.Open()
+        If Err.Number <> 0 Then
+            Label5.Visible = True
+            Label5.Text = "COM Err" & vbCrLf & Err.Description
+        Else
+            Label5.Visible = False
+        End If
+
+        'prijem spravy -spoluska
+        PrijmiSpravu()
+
+        If Tx = False Then Exit Sub
+        PoleK(0).BackColor = Color.Red
+
+        'Ochrana 
+        If Dovolene = True Then
+            If PrehodKl > 0 Then
+                If (PrehodKl And &H100) Then
+                    EtalonSkusky = 1
+                    Metoda = 1
+                    Prikaz = 1
+                    Parametre = &HFFFFF
+                    If (PrehodKl And 3) = 2 Then EtalonSkusky = 3
+                    If (PrehodKl And 3) = 3 Then EtalonSkusky = 4
+                End If
+                If (PrehodKl And 512) Then
+                    ParStop = 15
+                    Prikaz = 2
+                End If
+                PrehodKl = 0
+                Button10.Enabled = True
+                Button11.Enabled = True
+                Button12.Enabled = True
+            End If
+            If PrehodEt > 0 Then
+                If (PrehodEt And &H100) Then
+                    Prikaz = 1
+                    Parametre = &HFFFFF
+                End If
+                PrehodEt = PrehodEt And 7
+            End If
+        Else
+            PrehodKl = 0
+            PrehodEt = 0
+        End If
+
+        Par = 0
+        Select Case Prikaz
+
+            Case 0
+                If DajAn = 1 Then DajAn = 2
+                If DajAn = 2 Then
+                    Prikaz = 4
+                Else
+                    If DajExt = 1 Then DajExt = 2
+                    If DajExt = 2 Then
+                        Prikaz = 6
+                    Else
+                        If DajScope = 1 Then DajScope = 2
+                        If DajScope = 2 Then Prikaz = 7
+                    End If
+                End If
+
+            Case 1
+                If EtalonSkusky > 0 Then Par = EtalonSkusky - 1
+                'ak sa posila vzduch sus plyn je pridanie suseni plynu
+                If Metoda And 1 Then Par = Par Or &H8
+                If Metoda And 4 Then Par = Par Or &H10
+                If Metoda And 2 Then Par = Par Or &H40
+                If Metoda And 8 Then Par = Par Or &H80
+                If Metoda And &H80 Then Susl = Susl Or &H80
+                If Metoda And &H40 Then Susl = Susl Or &H40
+
+            Case 2
+                Par = ParStop
+                Susl = 0
+        End Select
+
+        ' ChrW/AscW: jeden znak = jeden bajt 0-255 (bez kodovej stranky)
+        Mess = STX & ChrW(Prikaz Or Susl) & ChrW(0) & ChrW(Par) & ChrW(Parametre And &HFF) & ChrW((Parametre >> 8) And &HFF) & ChrW((Parametre >> 16) And &HFF)
+        'tu je navrh na pridanie kohuta samostatneho
+        If PosliKohut = True Then
+            Kohuty = Kohuty Or &H8000000000&
+            PosliKohut = False
+        End If
+        If (Kohuty And &H8000000000&) <> 0 Then
+            Mess = Mess & ChrW(1)
+            rKoh = Kohuty
+        Else
+            If ((Stat4 And 2) = 0) Or (PoslatAMeret < 2) Then
+                Mess = Mess & ChrW(2)
+                rKoh = CULng(CInt(AdresaP(0)) + (CInt(AdresaP(1)) << 8) + (CInt(AdresaP(2)) << 16) + (CInt(AdresaP(3)) << 24))
+            Else
+                Mess = Mess & ChrW(0)
+                rKoh = Kohuty
+            End If
+        End If
+        OVdrz = CUInt(OtackyFM(0) * 163.84!)
+
+        Mess = Mess & ChrW(rKoh And 255) & ChrW((rKoh >> 8) And 255) & ChrW((rKoh >> 16) And 255) & ChrW((rKoh >> 24) And 255) & ChrW((rKoh >> 32) And 255) & ChrW(HesloC) & ChrW((OVdrz >> 8) And 255) & ChrW(OVdrz And 255)
+        PocV = 0
+        PocPb = 0
+        MPVentil = 0
+        'Ventily - pravidla
+        If NastavRV = 1 Then
+            NastavRV = 2
+            If ZVentil = 0 Then 'ak nie je zadefinovany ventil, tak ho nenastavujem
+                NastavRV = 0
+            Else
+                MPVentil = ZVentil
+                If ZVentil = 6 Then MPVentil = 7
+
+                Select Case ZVMod - 1
+                    Case 0
+                        PocV = Math.Abs(CInt(ZCasPohybu(0)))
+                        If ZVentil <> 6 Then
+                            MPVentil = MPVentil Or 8
+                            If ZCasPohybu(0) < 0 Then MPVentil = MPVentil Or 128
+                        Else
+                            PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
+                        End If
+                    Case 1
+                        If ZVentil <> 6 Then
+                            MPVentil = MPVentil Or 32
+                            PocV = VypocetADRaw(ZVentil, ZCasPohybu(0))
+                            PocPb = VypocetADRaw(ZVentil, ZCasPohybu(1))
+                        Else
+                            PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
+                        End If
+                    Case 2
+                        If ZVentil <> 6 Then
+                            MPVentil = MPVentil Or 16
+                            PocV = CInt(13107.2 * ZCasPohybu(0))
+                            PocPb = CInt(13107.2 * ZCasPohybu(1))
+                        Else
+                            OffsKon = CUInt(2 * ZCasPohybu(0))
+                            MPVentil = 0
+                            PriznakV = &H42
+                        End If
+                    Case 3
+                        PocV = 0
+                        MPVentil = MPVentil Or 16 Or 32
+                        PriznakV = 32
+                End Select
+
+                Select Case (ZVentil And 7) - 4
+                    Case 0
+                        MPVentil = MPVentil And &HF8 Or 1 Or 2
+                    Case 1
+                        MPVentil = MPVentil - 1
+                End Select
+            End If
+        End If
+
+        Mess = Mess & ChrW(MPVentil) & ChrW(PocV And 255) & ChrW((PocV >> 8) And 255) & ChrW(PocPb And 255) & ChrW((PocPb >> 8) And 255)
+        PocV = 13107.2 * OffsKon
+
+        Select Case EtalonSkusky
+            Case 0, 1, 2
+                Kanal = 5
+                CKan = 0
+            Case 3
+                Kanal = 6
+                CKan = 1
+            Case 4
+                Kanal = 7
+                CKan = 2
+        End Select
+
+        'MKonc 
+        PocPb = VypocetADRaw(Kanal, HranicaAK(CKan))
+
+        If Stat4 And 8 Then
+            PocPb = 255
+        Else
+            PocPb = (PocPb / 4)
+            If PocPb < 0 Then
+                PocPb = 0
+            ElseIf PocPb > 254 Then
+                PocPb = 254
+            End If
+        End If
+
+        Mess = Mess & ChrW(PriznakV) & ChrW(PocV And 255) & ChrW((PocV >> 8) And 255) & ChrW(RegKonst And 255) & ChrW(KFilter And 255) & ChrW((KFilter >> 8) And 255) & ChrW(PocPb)
+        Mid$(Mess, 3, 1) = ChrW(Len(Mess) - 3)
+        chksum = 0
+        Slova(0) = &H10
+        For Poc = 2 To Len(Mess)
+            chksum = (chksum + AscW(Mid$(Mess, Poc, 1))) And UInt16.MaxValue
+            Slova(Poc - 1) = AscW(Mid$(Mess, Poc, 1))
+        Next
+        Slova(Poc - 1) = chksum And 255
+        Slova(Poc) = (chksum >> 8) And 255
+
+        PocSlov = Poc + 1
+
+        SerialPort1.DiscardInBuffer()
+        If Prikaz <> 7 And Timer1.Interval > 1000 Then Timer1.Interval = 1000
+        If Prikaz = 7 Then Timer1.Interval = 2000
+        Select Case Prikaz
+            Case 4
+                CakamDlzku = 255
+            Case 6
+                CakamDlzku = 214
+            Case 7
+                CakamDlzku = 1289
+            Case Else
+                CakamDlzku = DlzkaVstupSpr
+        End Select
+        If SerialPort1.IsOpen = True Then SerialPort1.Write(Slova, 0, PocSlov)
+        lblIndikCom.Visible = Not lblIndikCom.Visible
+        Prikaz = 0
+        VyplnUdajeL(status, StavDA)
+    End Sub
+
     Private Sub PrehodKohut(ByVal Koh As ULong)
         If Dovolene = False Then Exit Sub
         ' Xor toggles only the bits set in Koh, e.g. Kohuty &H5 with Koh &H4 gives &H1.
@@ -265,6 +502,10 @@ Partial Public Class UserControl1
     Friend ParStop As UInteger
     Friend HFImp As UInteger
     Friend usedCom As Byte
+    Public status As ULong, Vstupy As UInteger, Ttime As Single, referenceFreq As Single, ReferenceVolume As Single, referenceFlow As Single
+    Friend Vystupy As ULong, KohutyO As ULong, VstupyE As Byte, fMState As UInteger, PresnyK As Single
+    Friend Vysielam As UInteger, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger
+    Private RiadV As Integer, Chyby485 As Integer
 
 End Class
 End Namespace

@@ -495,6 +495,18 @@ Partial Public Class UserControl1
         Next
     End Sub
 
+    ' odpoved E: meraci 0-16, styri hodnoty po 3 bajtoch od bajtu 8
+    Private Sub SpracujExt(ByVal Bufer() As Byte, ByVal Dlzka As UInteger)
+        Dim i, k, poz As Integer
+        For i = 0 To 16
+            For k = 0 To 3
+                poz = 8 + 3 * (4 * i + k)
+                If poz + 2 > Dlzka + 2 Then Exit Sub
+                VyslExt(i, k) = CVL(Bufer, poz)
+            Next
+        Next
+    End Sub
+
     Private Sub SpracujAnalog(ByVal Bufer() As Byte, ByVal Dlzka As UInteger)
         On Error Resume Next
         Dim filen As String
