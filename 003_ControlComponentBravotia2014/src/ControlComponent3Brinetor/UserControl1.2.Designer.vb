@@ -354,7 +354,6 @@ Partial Class UserControl1
         'SerialPort1
         '
         Me.SerialPort1.DtrEnable = True
-        Me.SerialPort1.ParityReplace = CType(255, Byte)
         '
         'CheckBox2
         '
