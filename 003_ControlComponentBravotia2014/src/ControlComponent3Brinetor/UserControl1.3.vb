@@ -197,7 +197,7 @@ Partial Public Class UserControl1
         FileOpen(1, File, OpenMode.Input)
         Input(1, CisloPortu)
         With SerialPort1
-            CisloPortu = usedCom
+            usedCom = CisloPortu
             .PortName = "COM" & Format(usedCom, "#0")
             If Err.Number <> 0 Then MsgBox("Error " & ControlChars.NewLine & Err.Description, MsgBoxStyle.Critical, "Error ")
         End With

@@ -274,7 +274,7 @@ Partial Public Class UserControl1
                             ' Converts to percent of the calibration span: raw at irVCalib(i,0)
                             ' gives 0 and at irVCalib(i,1) gives 100. Channels 0-5 are clamped to
                             ' 0..99; channels 6-7 only from above.
-                            Analogy(i) = 100 * (ASK - irVCalib(i, 0)) / (irVCalib(i, 1) - irVCalib(i, 0))
+                            Analogy(i) = 100 * (CSng(ASK) - irVCalib(i, 0)) / (irVCalib(i, 1) - irVCalib(i, 0))
                             AnalogyRaw(i, 0) = ASK
                             If (i < 6) And (Analogy(i) < 0) Then Analogy(i) = 0
                             If (Analogy(i) > 99) Then Analogy(i) = 99
@@ -360,7 +360,7 @@ Partial Public Class UserControl1
         Dim i, j As Integer
 
         ' The 32-bit time tag counts 5000 ticks per unit, so 10000 ticks give Ttime = 2.
-        TimeTag = CVL(Bufer, 187) + (CInt(Bufer(190)) << 24)          'TimeTag
+        TimeTag = CVL(Bufer, 187) + (CULng(Bufer(190)) << 24)          'TimeTag
         Ttime = TimeTag / 5000
 
         Dim Duz As UInteger = 84 ' Pulsy.Generator
@@ -462,8 +462,8 @@ Partial Public Class UserControl1
         Cas = 0
         IndexO = -1
         For i = 1 To Dlzka Step 4
-            ' CVL at i+8 reads up to byte i+10, so the loop stops before passing the buffer end.
-            If i + 10 > UBound(Bufer) Then Exit For
+            ' CVL at i+8 reads up to byte i+10, so the loop stops at the end of the data (Dlzka+2).
+            If i + 10 > Dlzka + 2 Then Exit For
             ' Each 4-byte record carries polarity in bit 7 and channel in bits 0-3 of byte i+7,
             ' plus a 3-byte time at i+8 scaled by 200.
             SN = Bufer(i + 7)
