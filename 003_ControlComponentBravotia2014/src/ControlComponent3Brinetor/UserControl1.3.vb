@@ -232,7 +232,7 @@ Partial Public Class UserControl1
         MakeExtCom(True)
     End Sub
 
-    ' vymena s jednotkou: prijem odpovede, potom poziadavka (30 bajtov: 10 prikaz dlzka Par ... sucet)
+    ' vymena s jednotkou: prijem odpovede, potom poziadavka (32 bajtov: 10 prikaz dlzka Par ... sucet)
     Sub MakeExtCom(ByVal Tx As Boolean)
         Dim Par As Byte
         Dim Poc As Integer
@@ -333,7 +333,7 @@ Partial Public Class UserControl1
         End Select
 
         ' ChrW/AscW: jeden znak = jeden bajt 0-255 (bez kodovej stranky)
-        Mess = STX & ChrW(Prikaz Or Susl) & ChrW(0) & ChrW(Par) & ChrW(Parametre And &HFF) & ChrW((Parametre >> 8) And &HFF) & ChrW((Parametre >> 16) And &HFF)
+        Mess = STX & ChrW(Prikaz Or Susl) & ChrW(0) & ChrW(Par) & ChrW(Parametre And &HFF) & ChrW((Parametre >> 8) And &HFF) & ChrW((Parametre >> 16) And &HFF) & ChrW(0)
         'tu je navrh na pridanie kohuta samostatneho
         If PosliKohut = True Then
             Kohuty = Kohuty Or &H8000000000&
@@ -437,7 +437,7 @@ Partial Public Class UserControl1
             End If
         End If
 
-        Mess = Mess & ChrW(PriznakV) & ChrW(PocV And 255) & ChrW((PocV >> 8) And 255) & ChrW(RegKonst And 255) & ChrW(KFilter And 255) & ChrW((KFilter >> 8) And 255) & ChrW(PocPb)
+        Mess = Mess & ChrW(PriznakV) & ChrW(PocV And 255) & ChrW((PocV >> 8) And 255) & ChrW(RegKonst And 255) & ChrW(0) & ChrW(KFilter And 255) & ChrW((KFilter >> 8) And 255) & ChrW(PocPb)
         Mid$(Mess, 3, 1) = ChrW(Len(Mess) - 3)
         chksum = 0
         Slova(0) = &H10
