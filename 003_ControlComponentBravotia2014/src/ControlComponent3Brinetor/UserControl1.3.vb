@@ -334,12 +334,9 @@ Partial Public Class UserControl1
 
         ' ChrW/AscW: jeden znak = jeden bajt 0-255 (bez kodovej stranky)
         Mess = STX & ChrW(Prikaz Or Susl) & ChrW(0) & ChrW(Par) & ChrW(Parametre And &HFF) & ChrW((Parametre >> 8) And &HFF) & ChrW((Parametre >> 16) And &HFF) & ChrW(0)
-        'tu je navrh na pridanie kohuta samostatneho
+        ' novu cestu poslem hned (bit 39 je tu cerpadlo Ce5, nie priznak)
         If PosliKohut = True Then
-            Kohuty = Kohuty Or &H8000000000&
             PosliKohut = False
-        End If
-        If (Kohuty And &H8000000000&) <> 0 Then
             Mess = Mess & ChrW(1)
             rKoh = Kohuty
         Else
@@ -504,7 +501,7 @@ Partial Public Class UserControl1
     Friend usedCom As Byte
     Public status As ULong, Vstupy As UInteger, Ttime As Single, referenceFreq As Single, ReferenceVolume As Single, referenceFlow As Single
     Friend Vystupy As ULong, KohutyO As ULong, VstupyE As Byte, fMState As UInteger, PresnyK As Single
-    Friend Vysielam As UInteger, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger
+    Friend Vysielam As UInteger, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger = DlzkaVstupSpr
     Private RiadV As Integer, Chyby485 As Integer
 
 End Class
