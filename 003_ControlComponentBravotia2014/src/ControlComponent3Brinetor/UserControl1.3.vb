@@ -464,6 +464,7 @@ Partial Public Class UserControl1
         lblIndikCom.Visible = Not lblIndikCom.Visible
         Prikaz = 0
         VyplnUdajeL(status, StavDA)
+        Err.Clear() ' chyba portu tu skoncila (Label5), nie pre dalsie obsluhy (Button13)
     End Sub
 
     Private Sub PrehodKohut(ByVal Koh As ULong)

@@ -646,6 +646,7 @@ Partial Public Class UserControl1
         ' Label2 and Label3 are only shown here; unchecking leaves them visible.
         ListBox1.Visible = CheckBox3.Checked
         ListBox2.Visible = CheckBox3.Checked
+        CheckBox4.Visible = CheckBox3.Checked
         If CheckBox3.Checked = True Then
             Label2.Visible = True
             Label3.Visible = True
