@@ -536,7 +536,6 @@ Partial Public Class UserControl1
         'SerialPort1
         '
         Me.SerialPort1.DtrEnable = True
-        Me.SerialPort1.ParityReplace = CType(255, Byte)
         '
         'CheckBox2
         '
