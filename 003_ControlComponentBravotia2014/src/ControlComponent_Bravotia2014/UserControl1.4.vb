@@ -181,10 +181,10 @@ ERROR_CATCH:  ' Error-handling routine.
                 ZCasPohybu(1) = valveValue(1)
                 NastavRV = 1
                 ' The lower bound is clamped before the upper one is fixed, so (10, 5) becomes
-                ' (10, 12). (150, 150) becomes (150, 152), which is above the 100 cap.
+                ' (10, 12). The 100 cap comes last, so (150, 150) becomes (150, 100).
                 If ZCasPohybu(0) < 0 Then ZCasPohybu(0) = 0
-                If ZCasPohybu(1) > 100 Then ZCasPohybu(1) = 100
                 If ZCasPohybu(1) < ZCasPohybu(0) Then ZCasPohybu(1) = ZCasPohybu(0) + 2
+                If ZCasPohybu(1) > 100 Then ZCasPohybu(1) = 100
             Case 3
                 ZVentil = ValveNo
                 ZVMod = ValveMode
@@ -195,8 +195,8 @@ ERROR_CATCH:  ' Error-handling routine.
                 ZCasPohybu(0) = valveValue(0) / 1000
                 ZCasPohybu(1) = valveValue(1) / 1000
                 If ZCasPohybu(0) < 0 Then ZCasPohybu(0) = 0
-                If ZCasPohybu(1) > 2.2 Then ZCasPohybu(1) = 2.2
                 If ZCasPohybu(1) < ZCasPohybu(0) Then ZCasPohybu(1) = ZCasPohybu(0) * 1.1
+                If ZCasPohybu(1) > 2.2 Then ZCasPohybu(1) = 2.2
 
                 StabRV = StabTime
                 If StabRV < 0 Then StabRV = 0

@@ -103,7 +103,7 @@ Partial Public Class UserControl1
         Label68.Text = Format(pressure(2) / 100, "#0.000") & " bar"
         Label69.Text = Format(pressure(3) / 100, "#0.000") & " bar"
         Label25.Text = Format(referenceFreq(0), "0.00000") & " kHz (" _
-                                & Format(ReferenceVolume(0), "###0.000") & " L )" _
+                                & Format(ReferenceVolume(0), "###0.000") & " L ) (" _
                                 & Format(ReferenceVolume(1), "###0.000") & " L )"
         ' The diagnostic list is rebuilt only while it is visible. It lists channels 1-6 and 9-16.
         If ListBox2.Visible Then
@@ -165,10 +165,10 @@ L0:
 
         ' CVL reads only 3 bytes, so byte 223 is added as the top byte to make the 32-bit tick
         ' count.
-        pocetch = CVL(Bufer, 220) + (CInt(Bufer(223)) << 24)
+        pocetch = CVL(Bufer, 220) + (CUInt(Bufer(223)) << 24)
         ' 5000 ticks per unit, so 25000 ticks gives Ttime = 5.
         Ttime = pocetch / 5000
-        TimeRef = CVL(Bufer, 240) / 1000 '1 klok = 1000Hz   
+        TimeRef = CVLL(Bufer, 240) / 1000 '1 klok = 1000Hz   
         ' TimeRef - referencny cas 
         If CheckBox3.Checked Then
             Label93.Text = Str(TimeRef)
@@ -567,6 +567,7 @@ L0:
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         ' Acts as a toggle. &H101 has low bits 1, so the next click clears it and sets
         ' EtalonSkusky to 255.

@@ -27,6 +27,7 @@ Partial Public Class UserControl1
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         ' The low three bits of PrehodEt hold the selected standard, with &H100 added on top, so
         ' 258 is 2 Or &H100. Clicking the standard already selected resets PrehodEt to 0 and
@@ -51,6 +52,7 @@ Partial Public Class UserControl1
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         If (PrehodEt And 7) = 3 Then
             PrehodEt = 0
@@ -72,6 +74,7 @@ Partial Public Class UserControl1
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         If (PrehodEt And 7) = 4 Then
             PrehodEt = 0
@@ -93,6 +96,7 @@ Partial Public Class UserControl1
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         If (PrehodEt And 7) = 5 Then
             PrehodEt = 0
@@ -364,6 +368,7 @@ Partial Public Class UserControl1
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         ' Any selected standard (low bits nonzero) is cleared here. Only when none is selected is
         ' standard 0 chosen, and 256 leaves those low bits at 0.
@@ -610,6 +615,7 @@ Partial Public Class UserControl1
         Label59.Visible = False
         Label60.Visible = False
         Label78.Visible = False
+        Label110.Visible = False
 
         If (PrehodEt And 7) = 6 Then
             PrehodEt = 0

@@ -100,6 +100,8 @@ Partial Public Class UserControl1
                 Par = ParStop
         End Select
 
+        ' KZ: Del0/Del1 (CheckBox5/6) zmenene cez ZmenKohut, posielaju sa s kohutmi
+        If KZ Then PosliKohut = True : KZ = False
         If PosliKohut = True Then
             PosliKohut = False
             Vol = 1
