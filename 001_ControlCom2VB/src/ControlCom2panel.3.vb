@@ -409,6 +409,18 @@ Partial Public Class ControlCom2panel
 
     End Sub
 
+    ' odpoved E: 13 x 4 hodnot po 3 bajtoch od bajtu 8
+    Private Sub SpracujExt(ByVal Bufer() As Byte, ByVal Dlzka As UInt32)
+        Dim i, k, poz As Integer
+        For i = 0 To 12
+            For k = 0 To 3
+                poz = 8 + 3 * (4 * i + k)
+                If poz + 2 > Dlzka + 2 Then Exit Sub
+                ExternalResults(i, k) = CVL(Bufer, poz)
+            Next
+        Next
+    End Sub
+
     Private Function DekodujTlak(ByVal Bufer() As Byte, ByVal Pozicia As UInt32, ByVal Par As Integer)
 
         Dim y As Single, pp(3) As Integer, i, j As Integer, eL As Long

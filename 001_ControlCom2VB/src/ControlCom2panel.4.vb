@@ -1,7 +1,7 @@
 Partial Public Class ControlCom2panel
     Inherits System.Windows.Forms.UserControl
 
-    Public Weight() As Single
+    Public Weight(1) As Single
     Public Dovolene As Boolean
     Friend usedCom As Byte
     Private f As UInteger

@@ -47,7 +47,7 @@ Partial Public Class ControlCom2panel
     Friend DajScope As UInteger
     Friend ZVentil As Byte
     Friend ZVMod As Byte
-    Friend ZCasPohybu() As Single
+    Friend ZCasPohybu(1) As Single
     Friend NastavRV As UInteger
     Friend RegKonst As Integer
     Friend KFilter As UInteger
@@ -62,6 +62,12 @@ Partial Public Class ControlCom2panel
     Friend AdresaP() As Byte
     Friend HranicaAK() As UInteger
     Friend KonstEt() As Single
+    Public etPulses(12) As UInteger, wMeterPuls(12) As UInteger, pressure(8) As Single, temperature(8) As Single, rValveStatus(5) As UInteger, RValvePosition(5) As Single, DIVSamples(256, 1) As Single, ScopeSamples(12, 1, 1024) As Integer, Analogy(16) As Single, AnalogyRaw(7, 2) As UInteger, ExternalResults(12, 3) As Single
+    Public StavDA As UInteger, divTime As UInteger, Ttime As Single, referenceFlow As Single, referenceFreq As Single, ReferenceVolume As Single, Vstupy As UInteger, ExternalCom As Boolean, fMState As UInteger
+    Friend ZTeplota(16) As Single, OtackyFM As Single, Meranie As Byte, PresnyK As Single, d As Boolean
+    Friend Prazdna As Color = Color.Gray, Voda As Color = Color.Blue, PrazdnaT As Color = Color.DimGray
+    Friend Vysielam As UInteger, KohutyO As ULong, Vystupy As ULong, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger
+    Private RiadV As Integer, Chyby485 As Integer
 
 
     Public ReadOnly Property StatusP() As ULong
