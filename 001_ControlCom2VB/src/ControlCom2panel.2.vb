@@ -106,7 +106,7 @@ Partial Public Class ControlCom2panel
                 Susl = 0
         End Select
 
-        Mess = Chr(Prikaz Or Susl) & Chr(Par) & Chr(Parametre And &HFF) & Chr((Parametre >> 8) And &HFF) & Chr((Parametre >> 16) And &HFF) & Chr(0)
+        Mess = StxChar & Chr(Prikaz Or Susl) & Chr(0) & Chr(Par) & Chr(Parametre And &HFF) & Chr((Parametre >> 8) And &HFF) & Chr((Parametre >> 16) And &HFF) & Chr(0)
         'tu je navrh na pridanie kohuta samostatneho
         If PosliKohut = True Then
             Kohuty = Kohuty Or &H8000000000&
@@ -256,7 +256,7 @@ Partial Public Class ControlCom2panel
         Prikaz = 0
         VyplnUdajeL(status, StavDA)
     End Sub
-    Private Sub ControlCom2panel_Load(sender As Object, e As EventArgs)
+    Private Sub ControlCom2panel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PoleK = New Object() {lblK0, lblK1, lblK2, lblK3, lblK4, lblK5, lblK6, lblK7, lblK8, lblK9, lblK10, lblK11, lblK12, lblK13, lblK14, lblK15}
         Timer1.Enabled = True
         Timer1.Start()

@@ -78,7 +78,6 @@ Partial Public Class ControlCom2panel
 
         Dim delka As UInt32
         Dim ixS(2) As String
-        Dim StavDA As UInt32 ' stav dávkovaca
         Dim v, w As UInt32
 
         Dim Bufer(1500) As Byte
@@ -470,19 +469,19 @@ Partial Public Class ControlCom2panel
         Call SendCommand(1, 1, 2, 10000, 0, 0, 0, 15, 0, 0)
     End Sub
 
-    Private Sub picRV1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV1.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(1, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(1, 1, {0.8, 0}) : End If
     End Sub
 
-    Private Sub picRV2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV2.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(2, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(2, 1, {0.8, 0}) : End If
     End Sub
 
-    Private Sub picRV3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV3.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(3, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(3, 1, {0.8, 0}) : End If
@@ -494,7 +493,7 @@ Partial Public Class ControlCom2panel
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(4, 1, {0.8, 0}) : End If
     End Sub
 
-    Private Sub picRV5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV5.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(5, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(5, 1, {0.8, 0}) : End If

@@ -27,44 +27,44 @@ Partial Public Class ControlCom2panel
 
 #Region "Kohutiky"
 
-    Private Sub picK6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK6.Click
         ' Each valve handler passes a single-bit mask, for example 131072 = 2^17.
         PrehodKohut(32)
     End Sub
 
-    Private Sub picK2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK2.Click
         PrehodKohut(2)
     End Sub
 
-    Private Sub picK3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK3.Click
         PrehodKohut(4)
     End Sub
 
-    Private Sub picK4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK4.Click
         PrehodKohut(8)
     End Sub
 
-    Private Sub picK5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK5.Click
         PrehodKohut(16)
     End Sub
 
-    Private Sub picK7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK7.Click
         PrehodKohut(64)
     End Sub
 
-    Private Sub picK10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK10.Click
         PrehodKohut(131072)
     End Sub
 
-    Private Sub picK11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK11.Click
         PrehodKohut(262144)
     End Sub
 
-    Private Sub picCe2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picCe2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picCe2.Click
         PrehodKohut(1048576)
     End Sub
 
-    Private Sub picK14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picK14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK14.Click
         PrehodKohut(2097152)
     End Sub
 
@@ -104,7 +104,7 @@ Partial Public Class ControlCom2panel
 
 #Region "etalon"
 
-    Private Sub picEt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picEt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEt1.Click
 
         If Dovolene = True Then
             ' All five labels are hidden first, so at most one of them shows afterwards.
@@ -134,7 +134,7 @@ Partial Public Class ControlCom2panel
 
     End Sub
 
-    Private Sub picEt2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picEt2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEt2.Click
 
         If Dovolene = True Then
             Label11.Visible = False
@@ -158,7 +158,7 @@ Partial Public Class ControlCom2panel
 
     End Sub
 
-    Private Sub picEt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picEt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEt3.Click
 
         If Dovolene = True Then
             Label11.Visible = False
@@ -182,7 +182,7 @@ Partial Public Class ControlCom2panel
 
     End Sub
 
-    Private Sub picEt4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picEt4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEt4.Click
 
         If Dovolene = True Then
             Label11.Visible = False
@@ -206,7 +206,7 @@ Partial Public Class ControlCom2panel
 
     End Sub
 
-    Private Sub picEt5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picEt5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEt5.Click
 
         If Dovolene = True Then
             Label11.Visible = False

@@ -66,7 +66,7 @@ Partial Public Class ControlCom2panel
     Public StavDA As UInteger, divTime As UInteger, Ttime As Single, referenceFlow As Single, referenceFreq As Single, ReferenceVolume As Single, Vstupy As UInteger, ExternalCom As Boolean, fMState As UInteger
     Friend ZTeplota(16) As Single, OtackyFM As Single, Meranie As Byte, PresnyK As Single, d As Boolean
     Friend Prazdna As Color = Color.Gray, Voda As Color = Color.Blue, PrazdnaT As Color = Color.DimGray
-    Friend Vysielam As UInteger, KohutyO As ULong, Vystupy As ULong, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger
+    Friend Vysielam As UInteger, KohutyO As ULong, Vystupy As ULong, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger = 166
     Private RiadV As Integer, Chyby485 As Integer
 
 
@@ -112,6 +112,7 @@ Partial Public Class ControlCom2panel
         ' CUInt rounds to the nearest whole number and throws OverflowException on a negative
         ' value.
         KFilter = CUInt(filterConstant)
+        OtackyFM = FMFreq
         HFImp = ShortImp
         RectangleShape1.Visible = Module1.Stav
         ListBox1.Items.Add("S.Comm. " & Str(ControlCommand) & ", " & Hex(Route) & ", ")
