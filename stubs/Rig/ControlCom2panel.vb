@@ -1,0 +1,176 @@
+' Stand-in for the test rig as ControlCom2panel (001_ControlCom2VB) talks to it: decodes the control's 32-byte
+' request (10 cmd len par parametre(3) 0 flag map(5) heslo pump(2,BE) rv(5) priznak offs(2) regk 0 kfilter(2)
+' mkonc sumLo sumHi) and answers with the 166-byte status frame, or with the K (DIV samples, 255 bytes), E (extremes,
+' 205 bytes) or S (scope edges, 1289 bytes) frame the request asks for. Every value comes from the requests received
+' and the time: valves and pumps follow the commanded map, the regulating valves move toward their command, the
+' meter pulses and the time counter run while a measurement runs, analogs, temperatures and pressures drift smoothly.
+Public Class ControlCom2panel
+    Implements IRigControl
+
+    Private ReadOnly start As DateTime = Now
+    Private last As Double, route As ULong, flaps As ULong, pump As Integer
+    Private measuring As Boolean, etalon As Integer, target As Integer
+    Private refPulses As Double, meterPulses(2) As Double, runTime As Double
+    Private rv() As Double = {300, 400, 500, 600, 700}, rvTarget() As Double = {300, 400, 500, 600, 700}
+
+    Public ReadOnly Property RequestLength As Integer Implements IRigControl.RequestLength
+        Get
+            Return 32
+        End Get
+    End Property
+
+    Private Shared Function W(r As Byte(), i As Integer) As Integer
+        Return r(i) Or (CInt(r(i + 1)) << 8)
+    End Function
+
+    Public Function Describe(r As Byte()) As String Implements IRigControl.Describe
+        Dim names() As String = {"poll", "start", "stop", "3", "K request", "5", "E request", "S request", "8"}
+        Dim cmd As Integer = r(1) And &H3F
+        Dim s As String = "cmd " & cmd & " " & If(cmd < names.Length, names(cmd), "?") & ", par " & Hex(r(3)) &
+            ", pulses " & (W(r, 4) Or (CInt(r(6)) << 16)) & ", " & {"map ", "new map ", "addresses "}(Math.Min(r(8), 2)) &
+            Hex(W(r, 9) Or (CLng(W(r, 11)) << 16) Or (CLng(r(13)) << 32)) & ", pump " & ((CInt(r(15)) << 8) Or r(16)) &
+            ", RegK " & r(25) & ", KFilter " & W(r, 27) & ", MKonc " & r(29) & ", heslo " & r(14)
+        If r(17) <> 0 Or r(22) <> 0 Then s &= ", RV addr " & (r(17) And 7) & " mode " & Hex(r(17) And &HF8) & " flag " & Hex(r(22)) &
+            " values " & W(r, 18) & "/" & W(r, 20) & " offs " & W(r, 23)
+        Return s
+    End Function
+
+    ' Analog input ch (0..1023): RV positions on 0-4, slow waves on 5-7.
+    Private Function Analog(ch As Integer, t As Double) As Integer
+        If ch < 5 Then Return CInt(rv(ch))
+        Return CInt(500 + 200 * Math.Sin(t / 7 + ch))
+    End Function
+
+    Private Function FlowHz(t As Double) As Double
+        Dim pumps As Integer = If((route And &H10000UL) <> 0, 1, 0) + If((route And &H100000UL) <> 0, 1, 0)
+        Return (100 + 400 * pumps) * (1 + pump / 16384.0) * (1 + 0.02 * Math.Sin(t / 5))
+    End Function
+
+    ' Runs the rig from the last request up to now.
+    Private Function Advance() As Double
+        Dim t As Double = (Now - start).TotalSeconds, dt As Double = t - last
+        last = t
+        If measuring Then
+            Dim q As Double = FlowHz(t) * dt
+            refPulses += q : runTime += dt
+            For k As Integer = 0 To 2
+                meterPulses(k) += q * (1 + 0.01 * (k + 1))
+            Next
+            If target > 0 AndAlso refPulses >= target Then measuring = False
+        End If
+        For i As Integer = 0 To 4
+            rv(i) += Math.Max(-200 * dt, Math.Min(200 * dt, rvTarget(i) - rv(i)))
+        Next
+        Return t
+    End Function
+
+    Private Sub Apply(r As Byte())
+        Select Case r(1) And &H3F
+            Case 1
+                measuring = True : etalon = r(3) And 7 : target = W(r, 4) Or (CInt(r(6)) << 16)
+                refPulses = 0 : runTime = 0 : meterPulses = New Double(2) {}
+                flaps = If(etalon = 2, &H4000UL, If(etalon = 0, &H8000UL, 0UL))
+            Case 2
+                measuring = False : flaps = 0
+        End Select
+        If r(8) < 2 Then route = (CULng(W(r, 9)) Or (CULng(W(r, 11)) << 16) Or (CULng(r(13)) << 32)) And &H7FFFFFFFFFUL
+        pump = (CInt(r(15)) << 8) Or r(16)
+        Dim ch As Integer = (r(17) And 7) - 1, a As Integer = W(r, 18), b As Integer = W(r, 20)
+        If ch < 0 Or ch > 4 Then Return
+        Select Case r(17) And &H38
+            Case 8 ' timed move: 20 per second of travel at 200 per second, bit 7 = down
+                rvTarget(ch) = rv(ch) + If((r(17) And &H80) <> 0, -1, 1) * 10 * a
+            Case &H20 ' position window in raw AD
+                rvTarget(ch) = (a + b) / 2
+            Case &H10 ' voltage window, 13107.2 per volt on a 0..5 V input
+                rvTarget(ch) = (a + b) / 2 / 64
+        End Select
+        rvTarget(ch) = Math.Max(0, Math.Min(1023, rvTarget(ch)))
+    End Sub
+
+    Private Shared Sub Put(d As Byte(), frameOffset As Integer, v As Long, n As Integer)
+        For k As Integer = 0 To n - 1
+            d(frameOffset - 4 + k) = CByte((v >> (8 * k)) And &HFF)
+        Next
+    End Sub
+
+    Public Function Answer(r As Byte()) As Byte() Implements IRigControl.Answer
+        Dim t As Double = Advance()
+        Apply(r)
+        Select Case r(1) And &H3F
+            Case 4 : Return DivSamples(t)
+            Case 6 : Return Extremes(t)
+            Case 7 : Return Scope(t)
+        End Select
+        Dim d(159) As Byte
+        Put(d, 5, If(measuring, &H100 Or etalon, 0), 4)
+        d(9 - 4) = 2 ' Stat4 bit 1: pressures valid
+        Put(d, 10, CLng((route And &HFFFF3FFFUL) Or flaps), 4)
+        Put(d, 15, If(pump > 0 Or (route And &H110000UL) <> 0, 1, 0), 2)
+        Put(d, 17, CLng(route And &HFFFFFFUL), 3)
+        For i As Integer = 0 To 7
+            Put(d, 35 - 2 * i, Analog(i, t), 2)
+            Put(d, 37 + 2 * i, CInt(200 + 10 * i + 20 * Math.Sin(t / 60 + i)), 2)
+        Next
+        For i As Integer = 0 To 1
+            Dim p() As Byte = BitConverter.GetBytes(CSng(100 + FlowHz(t) / 20 - 10 * i + 2 * Math.Sin(t / 9)))
+            Array.Reverse(p) : Array.Copy(p, 0, d, 53 + 4 * i - 4, 4)
+        Next
+        Put(d, 69, CLng(refPulses) And &HFFFFFF, 3)
+        For i As Integer = 0 To 4
+            d(74 + i - 4) = CByte(If(Math.Abs(rvTarget(i) - rv(i)) >= 1, 1, 2) << 5)
+        Next
+        For k As Integer = 0 To 2
+            Put(d, 80 + 3 * k, CLng(meterPulses(k)) And &HFFFFFF, 3)
+            Put(d, 116 + 2 * k, CLng(meterPulses(k)) And &HFFFF, 2)
+        Next
+        Put(d, 140, CLng(runTime * 5000) And &HFFFFFF, 3)
+        Put(d, 144, If(measuring, etalon + 1, 0), 2)
+        Put(d, 147, 10000, 2)
+        Put(d, 149, CLng(FlowHz(t) / 1000 * 2000), 2)
+        d(152 - 4) = 10
+        Return Frame(&H20, d)
+    End Function
+
+    ' K: divTime, channel mode, 245 samples (raw/4) of analog 5 over the last divTime*245 ms.
+    Private Function DivSamples(t As Double) As Byte()
+        Dim d(248) As Byte
+        d(0) = 10
+        For k As Integer = 4 To 248
+            d(k) = CByte(Analog(5, t - (248 - k) * 0.01) \ 4)
+        Next
+        Return Frame(AscW("K"c), d)
+    End Function
+
+    ' E: 13 x (min, max, ms of min, ms of max) of the analogs over the last 10 s, 24-bit each, from frame byte 8.
+    Private Function Extremes(t As Double) As Byte()
+        Dim d(198) As Byte
+        d(0) = 10
+        For i As Integer = 0 To 12
+            Dim lo As Integer = Integer.MaxValue, hi As Integer = -1, tlo, thi As Integer
+            For ms As Integer = 0 To 10000 Step 100
+                Dim v As Integer = Analog(i Mod 8, t - 10 + ms / 1000)
+                If v < lo Then lo = v : tlo = ms
+                If v > hi Then hi = v : thi = ms
+            Next
+            Dim vals() As Integer = {lo, hi, tlo, thi}
+            For k As Integer = 0 To 3
+                Put(d, 8 + 3 * (4 * i + k), vals(k), 3)
+            Next
+        Next
+        Return Frame(AscW("E"c), d)
+    End Function
+
+    ' S: 319 edge records (flags: bit 7 falling, bits 0-3 meter 0-3; 24-bit time in 10 us) of the meter pulses.
+    Private Function Scope(t As Double) As Byte()
+        Dim d(1282) As Byte, n As Integer = 319
+        Put(d, 4, n, 2) : Put(d, 6, n, 2)
+        Dim period As Double = 100000 / FlowHz(t)
+        For k As Integer = 0 To n - 1
+            Dim ch As Integer = k Mod 4, edge As Integer = (k \ 4) Mod 2
+            d(4 + 4 * k) = CByte(ch Or (edge << 7))
+            Put(d, 9 + 4 * k, CLng(((k \ 8) + edge / 2) * period + ch * 7) And &HFFFFFF, 3)
+        Next
+        Return Frame(AscW("S"c), d)
+    End Function
+End Class
