@@ -26,11 +26,11 @@ Public Class ControlCom2panel
     Public Function Describe(r As Byte()) As String Implements IRigControl.Describe
         Dim names() As String = {"poll", "start", "stop", "3", "K request", "5", "E request", "S request", "8"}
         Dim cmd As Integer = r(1) And &H3F
-        Dim s As String = "cmd " & cmd & " " & If(cmd < names.Length, names(cmd), "?") & ", par " & Hex(r(3)) &
+        Dim s As String = "cmd " & cmd & " " & If(cmd < names.Length, names(cmd), "?") & ", par " & Conversion.Hex(r(3)) &
             ", pulses " & (W(r, 4) Or (CInt(r(6)) << 16)) & ", " & {"map ", "new map ", "addresses "}(Math.Min(r(8), 2)) &
-            Hex(W(r, 9) Or (CLng(W(r, 11)) << 16) Or (CLng(r(13)) << 32)) & ", pump " & ((CInt(r(15)) << 8) Or r(16)) &
+            Conversion.Hex(W(r, 9) Or (CLng(W(r, 11)) << 16) Or (CLng(r(13)) << 32)) & ", pump " & ((CInt(r(15)) << 8) Or r(16)) &
             ", RegK " & r(25) & ", KFilter " & W(r, 27) & ", MKonc " & r(29) & ", heslo " & r(14)
-        If r(17) <> 0 Or r(22) <> 0 Then s &= ", RV addr " & (r(17) And 7) & " mode " & Hex(r(17) And &HF8) & " flag " & Hex(r(22)) &
+        If r(17) <> 0 Or r(22) <> 0 Then s &= ", RV addr " & (r(17) And 7) & " mode " & Conversion.Hex(r(17) And &HF8) & " flag " & Conversion.Hex(r(22)) &
             " values " & W(r, 18) & "/" & W(r, 20) & " offs " & W(r, 23)
         Return s
     End Function
