@@ -349,6 +349,7 @@ Partial Class ControlCom2panel
         Me.GroupBox1.Controls.Add(Me.TextBox2)
         Me.GroupBox1.Controls.Add(Me.Button13)
         Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.GroupBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!)
         Me.GroupBox1.Location = New System.Drawing.Point(759, 418)
         Me.GroupBox1.Size = New System.Drawing.Size(263, 156)
         Me.GroupBox1.Text = "Simulacia"
