@@ -78,7 +78,6 @@ Partial Public Class ControlCom2panel
 
         Dim delka As UInt32
         Dim ixS(2) As String
-        Dim StavDA As UInt32 ' stav dávkovaca
         Dim v, w As UInt32
 
         Dim Bufer(1500) As Byte
@@ -409,6 +408,18 @@ Partial Public Class ControlCom2panel
 
     End Sub
 
+    ' odpoved E: 13 x 4 hodnot po 3 bajtoch od bajtu 8
+    Private Sub SpracujExt(ByVal Bufer() As Byte, ByVal Dlzka As UInt32)
+        Dim i, k, poz As Integer
+        For i = 0 To 12
+            For k = 0 To 3
+                poz = 8 + 3 * (4 * i + k)
+                If poz + 2 > Dlzka + 2 Then Exit Sub
+                ExternalResults(i, k) = CVL(Bufer, poz)
+            Next
+        Next
+    End Sub
+
     Private Function DekodujTlak(ByVal Bufer() As Byte, ByVal Pozicia As UInt32, ByVal Par As Integer)
 
         Dim y As Single, pp(3) As Integer, i, j As Integer, eL As Long
@@ -458,19 +469,19 @@ Partial Public Class ControlCom2panel
         Call SendCommand(1, 1, 2, 10000, 0, 0, 0, 15, 0, 0)
     End Sub
 
-    Private Sub picRV1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV1.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(1, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(1, 1, {0.8, 0}) : End If
     End Sub
 
-    Private Sub picRV2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV2.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(2, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(2, 1, {0.8, 0}) : End If
     End Sub
 
-    Private Sub picRV3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV3.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(3, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(3, 1, {0.8, 0}) : End If
@@ -482,7 +493,7 @@ Partial Public Class ControlCom2panel
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(4, 1, {0.8, 0}) : End If
     End Sub
 
-    Private Sub picRV5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picRV5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picRV5.MouseClick
         If Dovolene = False Then Exit Sub
         If e.Button = System.Windows.Forms.MouseButtons.Left Then : Call ValveMove(5, 1, {-0.8, 0}) : End If
         If e.Button = System.Windows.Forms.MouseButtons.Right Then : Call ValveMove(5, 1, {0.8, 0}) : End If
