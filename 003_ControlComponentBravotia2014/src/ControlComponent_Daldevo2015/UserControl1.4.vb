@@ -250,11 +250,11 @@ Partial Public Class UserControl1
         TimeIsCh(1) = 50000
         Dim NawSet As UInteger
 
-        ' CheckBox8 is tested later and so overrides CheckBox9. Text above 255 makes the Byte
+        ' CheckBox9 and CheckBox8 add their flags together. Text above 255 makes the Byte
         ' conversion throw OverflowException.
         If CheckBox9.Checked = True Then KSet = &H10&
         znIntA = CType(Val(TextBox6.Text), Byte)
-        If CheckBox8.Checked = True Then KSet = &H4&
+        If CheckBox8.Checked = True Then KSet = KSet Or &H4&
         If CheckBox10.Checked = True And znIntA = 3 Then
             znIntA = CType(znIntA Or 4, Byte)
         End If
@@ -411,12 +411,13 @@ Partial Public Class UserControl1
     End Sub
 
     ''' <summary>
-    ''' Only the upper bound of 100 is applied here. Setting PosliKohut marks the new value for
+    ''' The value is kept within 0..100. Setting PosliKohut marks the new value for
     ''' sending.
     ''' </summary>
     Private Sub ZmenOtacky(ByVal Ktory As UInteger, ByVal Kolko As Single)
         OtackyFM(Ktory) = OtackyFM(Ktory) + Kolko
         If OtackyFM(Ktory) > 100 Then OtackyFM(Ktory) = 100
+        If OtackyFM(Ktory) < 0 Then OtackyFM(Ktory) = 0
         PosliKohut = True
     End Sub
 
@@ -694,11 +695,10 @@ Partial Public Class UserControl1
             FileOpen(3, "c:\skus\SwitchCount.txt", OpenMode.Output, OpenAccess.Write, OpenShare.Default)
             Print(3, TimeOfDay)
             idx = 0
-            ' The dump lists counters 0..71 only.
             Do
                 Print(3, vbCr & "D" & CType(idx, String) & vbTab & CType(SwitchCounter(idx), String))
                 idx = idx + 1
-            Loop Until idx > 71
+            Loop Until idx > 79
             FileClose(3)
         End If
     End Sub

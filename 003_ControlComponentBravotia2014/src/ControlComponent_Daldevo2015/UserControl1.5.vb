@@ -48,7 +48,7 @@ Partial Public Class UserControl1
 
         Me.SendCommand(16, 0, 0, pozaris, 0, KFilter, OtackyFM, 0, 0, 0)
 
-        Button20.BackColor = Color.Yellow
+        Button16.BackColor = Color.Yellow
     End Sub
     Private Sub picK15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picK15.Click
         Me.PrehodKohut(2 ^ 14)

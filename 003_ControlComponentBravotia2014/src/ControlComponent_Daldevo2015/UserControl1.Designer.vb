@@ -436,7 +436,6 @@ Partial Class UserControl1
         'SerialPort1
         '
         Me.SerialPort1.DtrEnable = True
-        Me.SerialPort1.ParityReplace = CType(255, Byte)
         Me.SerialPort1.WriteTimeout = 4000
         '
         'CheckBox2

@@ -65,6 +65,7 @@ Public Class frmScope
         p = New Pen(Color.Gray, 1)
 
         g = CreateGraphics()
+        Xpoc = LineShape1.X1 : Xkon = LineShape3.X2 : Ypoc = LineShape2.Y1 : Ykon = LineShape4.Y1
         mx = (Xkon - Xpoc) / 250
         my = (Ykon - Ypoc) / 100
         For Perioda = 10 To 90 Step 10 '90 stupni plus 0
