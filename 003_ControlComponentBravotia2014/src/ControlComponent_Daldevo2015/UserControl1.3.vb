@@ -154,6 +154,8 @@ Partial Public Class UserControl1
         RegKonst = 1
         KonstEt = New Single(3) {400, 200, 200, 20}
         MaxVaha = New UInteger(2) {10000, 600, 20}
+        usedCom = 1
+        SerialPort1.PortName = "COM" & Format(usedCom, "#0")
         ' Nothing is read before a whole status reply waits (a zero-length read breaks the port under Mono).
         CakamDlzku = DlzkaVstupSpr
         PosliKohut = True
