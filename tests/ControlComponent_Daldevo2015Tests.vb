@@ -1,0 +1,188 @@
+' ControlComponent_Daldevo2015: the control on a form, its SerialPort1 on a socat pty; the test plays the rig. Each
+' exchange is one MakeExtCom(True), the call Timer1's Tick makes: it reads the last reply and sends the next request.
+Public Class ControlComponent_Daldevo2015Tests
+
+    Private Shared Function Sum(b As Byte(), first As Integer, last As Integer) As Integer
+        Dim s As Integer = 0
+        For i As Integer = first To last
+            s += b(i)
+        Next
+        Return s And &HFFFF
+    End Function
+
+    Private Shared Function Part(b As Byte(), start As Integer, count As Integer) As Byte()
+        Dim r(count - 1) As Byte
+        Array.Copy(b, start, r, 0, count)
+        Return r
+    End Function
+
+    ' 10 01 len type data sumLo sumHi; frame index i of the reply is data(i - 4).
+    Private Shared Function Reply(type As Char, data As Byte()) As Byte()
+        Dim f(data.Length + 5) As Byte
+        f(0) = &H10 : f(1) = 1 : f(2) = CByte((data.Length + 1) And 255) : f(3) = CByte(AscW(type))
+        data.CopyTo(f, 4)
+        Dim s As Integer = Sum(f, 1, f.Length - 3)
+        f(f.Length - 2) = CByte(s And 255) : f(f.Length - 1) = CByte(s >> 8)
+        Return f
+    End Function
+
+    Private Class Rig
+        Implements IDisposable
+        Public ReadOnly Line As New SerialLine()
+        Public ReadOnly Form As New Form()
+        Public ReadOnly Ctl As New ControlComponent_Daldevo2015.UserControl1()
+
+        Public Sub New()
+            Form.Controls.Add(Ctl)
+            Form.Show()   ' Load: Dovolene, calibration defaults, Timer1
+            Ctl.ExternalCom = True   ' the test ticks, Timer1 stays off
+            Ctl.GetType().GetProperty("SerialPort1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl).PortName = Line.PortPath
+        End Sub
+
+        ' One tick: the reply given (if any) is waiting when the control reads; returns the request it sends.
+        Public Function Tick(Optional answer As Byte() = Nothing) As Byte()
+            If answer IsNot Nothing Then Line.Rig.Write(answer, 0, answer.Length) : Threading.Thread.Sleep(100)
+            Ctl.MakeExtCom(True)
+            Dim req As Byte() = Line.Receive(30)
+            Assert.Equal(Sum(req, 1, 27), req(28) Or (CInt(req(29)) << 8))
+            Return req
+        End Function
+
+        Public Sub Raise(name As String, handler As String, e As EventArgs)
+            Dim c As Control = Ctl.Controls.Find(name, True)(0)
+            c.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+        End Sub
+
+        Public Function Text(name As String) As String
+            Return Ctl.Controls.Find(name, True)(0).Text
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Ctl.GetType().GetProperty("SerialPort1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl).Close()
+            Form.Dispose()
+            Line.Dispose()
+        End Sub
+    End Class
+
+    ' A 282-byte status reply: status word, outputs, temperature 0 (1/1000 degC), pressure 0 (big-endian single).
+    Private Shared Function Status(st As ULong, outputs As ULong, t0 As Integer, p0 As Single) As Byte()
+        Dim d(275) As Byte
+        Array.Copy(BitConverter.GetBytes(st), 0, d, 1, 5)
+        Array.Copy(BitConverter.GetBytes(outputs), 0, d, 6, 5)
+        BitConverter.GetBytes(CUShort(t0)).CopyTo(d, 44)
+        Dim p As Byte() = BitConverter.GetBytes(p0)
+        Array.Reverse(p)
+        p.CopyTo(d, 60)
+        Return Reply(ChrW(&H20), d)
+    End Function
+
+    <Fact>
+    Public Sub TimerExchangeSendsTheRequestAndShowsTheStatusReply()
+        Using r As New Rig()
+            Dim req As Byte() = r.Tick()
+            Assert.Equal(New Byte() {&H10, 0, 25}, Part(req, 0, 3))
+            Dim st As Byte() = Status(&H200000103UL, &H200UL, 21500, 123.4F)
+            r.Tick(st)
+            Assert.Equal(&H200000103UL, r.Ctl.StatusP)
+            Assert.Equal("21.50 °C", r.Text("lblT0"))
+            Assert.Equal("1.234 bar", r.Text("lblP1"))
+            ' a reply with a wrong sum is dropped
+            st(100) = CByte(st(100) Xor 1) : st(5) = 7
+            r.Tick(st)
+            Assert.Equal(&H200000103UL, r.Ctl.StatusP)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SendCommandCarriesCommandPulsesRouteAndFilter()
+        Using r As New Rig()
+            Dim filt As UInteger() = {1, 2, 3, 4, 5, 6, 7, 8}
+            r.Ctl.SendCommand(1, 2, &H5UL, New UInteger() {100000, 50000}, 1 Or 4, filt, New Single() {0, 0, 0, 0}, 15, 0, 0)
+            Dim req As Byte() = r.Tick()
+            Assert.Equal(New Byte() {1, 25, &H19, &HA0, &H86, 1, 1, 5}, Part(req, 1, 8))   ' etalon 2-1, methods 8|10h
+            Assert.Equal(15, req(24))
+            r.Ctl.SendCommand(16, 0, 0, New UInteger() {0, 0}, 0, New UInteger() {0, 100, 0, 200, 100, 0, 100, 100}, New Single() {0, 0, 0, 0}, 0, 0, 0)
+            req = r.Tick(Status(0, 5, 0, 0))
+            Assert.Equal(New Byte() {16, 25}, Part(req, 1, 2))
+            Assert.Equal(New Byte() {0, 100, 0, 3, 200, 100, 0, 100, 100}, Part(req, 4, 9))
+            r.Ctl.SendCommand(2, 0, 0, New UInteger() {0, 0}, 0, filt, New Single() {0, 0, 0, 0}, 0, 0, 159)
+            req = r.Tick(Status(0, 5, 0, 0))
+            Assert.Equal(New Byte() {2, 25, 159}, Part(req, 1, 3))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValveMoveModesGiveValveCodeAndSetPoints()
+        Using r As New Rig()
+            r.Ctl.ValveMove(2, 1, New Single() {-0.8, 0}, 0)
+            Assert.Equal(New Byte() {2 Or 8 Or 128, 16, 0}, Part(r.Tick(), 16, 3))
+            r.Ctl.ValveMove(1, 2, New Single() {48, 52}, 0)
+            Assert.Equal(New Byte() {1 Or 32, 246, 0, 10, 1}, Part(r.Tick(Status(0, 0, 0, 0)), 16, 5))
+            r.Ctl.ValveMove(3, 3, New Single() {490, 510}, 0)
+            Dim req As Byte() = r.Tick(Status(0, 0, 0, 0))
+            Assert.Equal(3 Or 16, req(16))
+            Assert.Equal(6423, req(17) Or (CInt(req(18)) << 8))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DivScopeAndCounterRepliesReachGraphScopeAndCounters()
+        Using r As New Rig()
+            r.Raise("Button6", "OnClick", EventArgs.Empty)   ' Nabrat klapku: request 4, opens the graph form
+            Assert.Equal(4, r.Tick()(1))
+            Dim k(248) As Byte
+            k(0) = 50 : k(1) = 7
+            For i As Integer = 2 To 248
+                k(i) = CByte(Math.Min(128, i))
+            Next
+            r.Tick(Reply("K"c, k))
+            Assert.Equal(100UI, r.Ctl.divTime(0))
+            Assert.Equal(50.0F, r.Ctl.DIVSamples(62, 1))   ' byte 64 * 4 of 512
+            Assert.Equal(22UI, r.Ctl.divTime(1))    ' first crossing of DIV2's lower limit (10 %) at sample 11
+            r.Ctl.graphDraw()
+            r.Raise("Button8", "OnClick", EventArgs.Empty)   ' Nabrat scope
+            Assert.Equal(7, r.Tick()(1))
+            Dim s(1282) As Byte
+            s(0) = 2
+            s(4) = &H83 : s(5) = 10          ' channel 3 low at 10 ticks
+            s(8) = &H3 : s(9) = 20           ' channel 3 high at 20 ticks
+            r.Tick(Reply("S"c, s))
+            Assert.Equal(2, r.Ctl.ScopeSamples(3, 0, 0))
+            Assert.Equal({2000, -1}, {r.Ctl.ScopeSamples(3, 1, 1), r.Ctl.ScopeSamples(3, 0, 1)})
+            Assert.Equal(4000, r.Ctl.ScopeSamples(3, 0, 2))
+            r.Ctl.scopeDraw()
+            r.Raise("Button14", "OnClick", EventArgs.Empty)  ' Nabrat Counter
+            Assert.Equal(9, r.Tick(Status(0, 0, 0, 0))(1))
+            Dim c(351) As Byte
+            c(4 * 15) = 15 : c(4 * 16) = 99 : c(4 * 24) = 24
+            r.Tick(Reply("C"c, c))
+            Assert.Equal({15UI, 24UI}, {r.Ctl.SwitchCounter(15), r.Ctl.SwitchCounter(16)})   ' slots 16-23 skipped
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OperatorValveAndSpeedClicksTravelInTheRequest()
+        Using r As New Rig()
+            r.Tick()   ' Load's PosliKohut
+            r.Raise("picK1", "OnClick", EventArgs.Empty)
+            r.Raise("picK40", "OnClick", EventArgs.Empty)
+            Dim req As Byte() = r.Tick(Status(0, 0, 0, 0))
+            Assert.Equal(New Byte() {1, 1, 0, 0, 0, &H80}, Part(req, 7, 6))   ' selector 1, bits 0 and 39
+            Dim left As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), right As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
+            r.Raise("GaugeIndicatorP1", "OnMouseClick", left)
+            r.Raise("GaugeIndicatorP1", "OnMouseClick", right)
+            req = r.Tick(Status(0, &H8000000001UL, 0, 0))
+            Assert.Equal(CInt(5 * 163.84), (CInt(req(14)) << 8) Or req(15))   ' kept at 0, then +5 %
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OutputsDifferingFromTheRouteResendTheValves()
+        Using r As New Rig()
+            r.Tick()
+            Assert.NotEqual(1, r.Tick(Status(0, 0, 0, 0))(7))      ' outputs match the empty route
+            Assert.Equal(1, r.Tick(Status(0, &H10UL, 0, 0))(7))    ' the rig reports a valve the control did not set
+        End Using
+    End Sub
+
+End Class
