@@ -51,7 +51,7 @@ Partial Public Class UserControl1
     End Sub
 #End Region
 
-    Private Sub picEtal1_Click(sender As Object, e As EventArgs) ' == OM9 vpravo
+    Private Sub picEtal1_Click(sender As Object, e As EventArgs) Handles picEtal1.Click ' == OM9 vpravo
         If Dovolene = False Then
             Exit Sub
         End If
@@ -88,7 +88,7 @@ Partial Public Class UserControl1
             EtalonSkusky = 2 : PrehodEt = &H102I : Label58.Visible = True
         End If
     End Sub
-    Private Sub picEtal3_Click(sender As Object, e As EventArgs)
+    Private Sub picEtal3_Click(sender As Object, e As EventArgs) Handles picEtal3.Click
         If Dovolene = False Then
             Exit Sub
         End If
@@ -156,40 +156,40 @@ Partial Public Class UserControl1
         Button11.Enabled = False
     End Sub
 
-    Private Sub picK32_Click(sender As Object, e As EventArgs)
+    Private Sub picK32_Click(sender As Object, e As EventArgs) Handles picK32.Click
         PrehodKohut(2147483648UL)
     End Sub
-    Private Sub picK34_Click(sender As Object, e As EventArgs)
+    Private Sub picK34_Click(sender As Object, e As EventArgs) Handles picK34.Click
         PrehodKohut(8589934592UL)
     End Sub
-    Private Sub picK33_Click(sender As Object, e As EventArgs)
+    Private Sub picK33_Click(sender As Object, e As EventArgs) Handles picK33.Click
         PrehodKohut(4294967296UL)
     End Sub
 
-    Private Sub picK30_Click(sender As Object, e As EventArgs)
+    Private Sub picK30_Click(sender As Object, e As EventArgs) Handles picK30.Click
         PrehodKohut(536870912UL)
     End Sub
-    Private Sub picK31_Click(sender As Object, e As EventArgs)
+    Private Sub picK31_Click(sender As Object, e As EventArgs) Handles picK31.Click
         PrehodKohut(1073741824UL)
     End Sub
-    Private Sub picK27_Click(sender As Object, e As EventArgs)
+    Private Sub picK27_Click(sender As Object, e As EventArgs) Handles picK27.Click
         PrehodKohut(67108864UL)
     End Sub
-    Private Sub picK28_Click(sender As Object, e As EventArgs)
+    Private Sub picK28_Click(sender As Object, e As EventArgs) Handles picK28.Click
         PrehodKohut(134217728UL)
     End Sub
-    Private Sub picK22_Click(sender As Object, e As EventArgs)
+    Private Sub picK22_Click(sender As Object, e As EventArgs) Handles picK22.Click
         PrehodKohut(2097152UL)
     End Sub
-    Private Sub picK24_Click(sender As Object, e As EventArgs)
+    Private Sub picK24_Click(sender As Object, e As EventArgs) Handles picK24.Click
         PrehodKohut(8388608UL)
     End Sub
 
 
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles picVB1.Click
         PrehodKohut(1099511627776UL)
     End Sub
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles picVB2.Click
         PrehodKohut(2199023255552UL)
     End Sub
 
@@ -232,34 +232,34 @@ Partial Public Class UserControl1
         PrehodKohut(4503599627370496UL)
     End Sub
 
-    Private Sub picK12_Click(sender As Object, e As EventArgs)
+    Private Sub picK12_Click(sender As Object, e As EventArgs) Handles picK12.Click
         PrehodKohut(2048UL)        'kohut K12   
     End Sub
-    Private Sub picK13_Click(sender As Object, e As EventArgs)
+    Private Sub picK13_Click(sender As Object, e As EventArgs) Handles picK13.Click
         PrehodKohut(4096UL)        'kohut K13    
     End Sub
-    Private Sub picK14_Click_1(sender As Object, e As EventArgs)
+    Private Sub picK14_Click_1(sender As Object, e As EventArgs) Handles picK14.Click
         PrehodKohut(8192UL)        'kohut PP11   
     End Sub
-    Private Sub picK16_Click(sender As Object, e As EventArgs)
+    Private Sub picK16_Click(sender As Object, e As EventArgs) Handles picK16.Click
         PrehodKohut(32768UL)        'kohut K16    
     End Sub
-    Private Sub picK17_Click(sender As Object, e As EventArgs)
+    Private Sub picK17_Click(sender As Object, e As EventArgs) Handles picK17.Click
         PrehodKohut(65536UL)        'kohut K17   
     End Sub
-    Private Sub picK18_Click(sender As Object, e As EventArgs)
+    Private Sub picK18_Click(sender As Object, e As EventArgs) Handles picK18.Click
         PrehodKohut(131072UL)        'kohut K18    
     End Sub
     Private Sub picK9_Click(sender As Object, e As EventArgs) Handles picK9.Click
         PrehodKohut(256UL)
     End Sub
-    Private Sub picK21_Click(sender As Object, e As EventArgs)
+    Private Sub picK21_Click(sender As Object, e As EventArgs) Handles picK21.Click
         PrehodKohut(1048576UL)
     End Sub
-    Private Sub picK26_Click(sender As Object, e As EventArgs)
+    Private Sub picK26_Click(sender As Object, e As EventArgs) Handles picK26.Click
         PrehodKohut(33554432UL)
     End Sub
-    Private Sub picK29_Click(sender As Object, e As EventArgs)
+    Private Sub picK29_Click(sender As Object, e As EventArgs) Handles picK29.Click
         PrehodKohut(268435456UL)
     End Sub
 

@@ -51,6 +51,21 @@ Partial Public Class UserControl1
     Friend KonstEt(5) As Single
     Friend Mass(4) As Single
 
+    Public rRoute As ULong
+    Public Ttime As Single
+    Friend status As ULong
+    Friend KohutyO As ULong
+    Friend Prikaz As Byte
+    Friend DajAn, DajExt, DajScope As UInteger
+    Friend KFilter, HFImp As UInteger
+    Friend Metoda, Parametre, ParStop As UInteger
+    Friend RegKonst As Integer
+    Friend ZVentil, ZVMod As Byte
+    Friend NastavRV, StabRV As UInteger
+    Friend ReferenceVolume As Single
+    Friend Vstupy As UInteger
+    Friend usedCom As Byte
+
     Public Sub New()
         InitializeComponent()
     End Sub

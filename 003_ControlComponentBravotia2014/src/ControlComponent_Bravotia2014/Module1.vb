@@ -37,6 +37,7 @@ Module Module1
 
     Friend Casovac As UInt64
     Friend mKl As UInt32
+    Friend DelKlX As Integer
     Friend Stav As Boolean
     Friend StavyKohutov As UInt64
     Friend Const STX As Char = Chr(&H10)
