@@ -647,11 +647,11 @@ Partial Class UserControl1
         'Button15
         '
         Me.Button15.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.Button15.Location = New System.Drawing.Point(4, 151)
+        Me.Button15.Location = New System.Drawing.Point(131, 129)
         Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(69, 19)
+        Me.Button15.Size = New System.Drawing.Size(88, 19)
         Me.Button15.TabIndex = 71
-        Me.Button15.Text = "I11+I12"
+        Me.Button15.Text = "Etalon1+2"
         Me.Button15.UseVisualStyleBackColor = False
         '
         'LineShape68
@@ -695,14 +695,12 @@ Partial Class UserControl1
         '
         'Button16
         '
-        Me.Button16.BackColor = System.Drawing.Color.Teal
-        Me.Button16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.Button16.ForeColor = System.Drawing.Color.Yellow
-        Me.Button16.Location = New System.Drawing.Point(672, 25)
+        Me.Button16.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button16.Location = New System.Drawing.Point(131, 150)
         Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(54, 24)
-        Me.Button16.TabIndex = 416
-        Me.Button16.Text = "Test"
+        Me.Button16.Size = New System.Drawing.Size(88, 19)
+        Me.Button16.TabIndex = 72
+        Me.Button16.Text = "P7 50%"
         Me.Button16.UseVisualStyleBackColor = False
         '
         'CheckBox2
@@ -980,6 +978,33 @@ Partial Class UserControl1
         Me.Button13.Text = "Na COM"
         Me.Button13.UseVisualStyleBackColor = False
         '
+        'GroupBox1
+        '
+        Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.GroupBox1.Controls.Add(Me.Button15)
+        Me.GroupBox1.Controls.Add(Me.Button16)
+        Me.GroupBox1.Controls.Add(Me.TextBox1)
+        Me.GroupBox1.Controls.Add(Me.Button13)
+        Me.GroupBox1.Controls.Add(Me.CheckBox2)
+        Me.GroupBox1.Controls.Add(Me.CheckBox1)
+        Me.GroupBox1.Controls.Add(Me.Button9)
+        Me.GroupBox1.Controls.Add(Me.Button8)
+        Me.GroupBox1.Controls.Add(Me.Button7)
+        Me.GroupBox1.Controls.Add(Me.Label26)
+        Me.GroupBox1.Controls.Add(Me.Button6)
+        Me.GroupBox1.Controls.Add(Me.Button5)
+        Me.GroupBox1.Controls.Add(Me.Button4)
+        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.Button2)
+        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Location = New System.Drawing.Point(835, 404)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(263, 170)
+        Me.GroupBox1.TabIndex = 141
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Simulacia"
+        Me.GroupBox1.Visible = False
+        '
         'TextBox1
         '
         Me.TextBox1.Location = New System.Drawing.Point(76, 120)
@@ -987,6 +1012,16 @@ Partial Class UserControl1
         Me.TextBox1.Size = New System.Drawing.Size(22, 20)
         Me.TextBox1.TabIndex = 70
         Me.TextBox1.Text = "6"
+        '
+        'LineShape92
+        '
+        Me.LineShape92.BorderColor = System.Drawing.Color.Gray
+        Me.LineShape92.BorderWidth = 6
+        Me.LineShape92.Name = "LineShape92"
+        Me.LineShape92.X1 = 811
+        Me.LineShape92.X2 = 765
+        Me.LineShape92.Y1 = 159
+        Me.LineShape92.Y2 = 159
         '
         'OvalShape10
         '
