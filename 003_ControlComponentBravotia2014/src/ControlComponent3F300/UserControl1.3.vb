@@ -37,9 +37,9 @@ Partial Public Class UserControl1
         HranicaAK = DivEdge
 
         ' HranicaAK refers to the caller's DivEdge array, not a copy, so this clamp also changes
-        ' the caller's values. Indices 0 to 4 are read, so DivEdge needs at least five elements.
+        ' the caller's values. Indices 0 to 3 (DIV1-DIV4) are read, so DivEdge needs at least four.
         ' Each value ends in 1..100, e.g. 0 becomes 1 and 250 becomes 100.
-        For i = 0 To 4
+        For i = 0 To 3
             If HranicaAK(i) < 1 Then HranicaAK(i) = 1
             If HranicaAK(i) > 100 Then HranicaAK(i) = 100
         Next

@@ -467,7 +467,7 @@ Partial Public Class UserControl1
 
     Private Sub Button4_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' CheckBox1 takes precedence with mode 65. Otherwise CheckBox2 gives 129, and with neither
-        ' checked this sends mode 0, as Button1 does.
+        ' checked this sends mode 1.
         If Not CheckBox1.Checked Then
             If Not CheckBox2.Checked Then
                 SendCommand(1, 1, 2, 10000, 1, 0, OtackyFM, 15, 0, 0)

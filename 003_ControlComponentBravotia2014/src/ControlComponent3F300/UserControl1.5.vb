@@ -268,9 +268,10 @@ Partial Public Class UserControl1
     ''' entries.
     ''' </summary>
     Private Sub ZmenOtacky(Ktory As UInt32, Kolko As Single)
-        ' Only the upper end is clamped, at 100. For example, 95 + 5 gives 100, and a further
-        ' right click keeps it at 100.
+        ' Clamped to 0..100. For example, 95 + 5 gives 100, and a further right click keeps it at
+        ' 100; a left click at 0 keeps it at 0.
         OtackyFM(Ktory) += Kolko : If OtackyFM(Ktory) > 100 Then OtackyFM(Ktory) = 100
+        If OtackyFM(Ktory) < 0 Then OtackyFM(Ktory) = 0
         ' PosliKohut is set after every change, including one that was clamped at 100.
         PosliKohut = True
     End Sub
