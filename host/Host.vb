@@ -16,7 +16,7 @@ Public Module Host
     ' The host's part, done once: plain calibration arrays of the sizes the controls index.
     Public Sub SendCalibration(ctl As Object, com As Byte)
         If ctl.GetType().GetMethod("SendCalibData") Is Nothing Then Return
-        Dim rvCalib(15, 1) As UInteger, tempCalib(7, 2) As Single
+        Dim rvCalib(15, 1) As UInteger, tempCalib(7, 4) As Single
         For i As Integer = 0 To 15
             rvCalib(i, 1) = 1023
         Next
