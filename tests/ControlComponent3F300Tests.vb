@@ -1,0 +1,170 @@
+' ControlComponent3F300: the timer exchange, the host's calls and the operator's actions, through the control's own
+' MakeExtCom and handlers, on a socat line (SerialLine) where the test plays the rig.
+Public Class ControlComponent3F300Tests
+
+    ' The control on a shown form (Load runs), its port on the line as COM9 in the line's folder.
+    Private Function Start(line As SerialLine) As Object
+        IO.Directory.SetCurrentDirectory(line.Folder)
+        Dim c As Object = New ControlComponent3F300.UserControl1()
+        Dim f As New Form
+        f.Controls.Add(CType(c, Control))
+        f.Show()
+        Dim rv(15, 1) As UInteger, t(7, 4) As Single
+        For i As Integer = 0 To 15 : rv(i, 1) = 1000 : Next
+        For i As Integer = 0 To 7 : t(i, 1) = 0.1 : Next
+        c.SendCalibData(rv, New Byte() {1, 2, 3, 4}, 9, t, New Single() {1, 1, 1, 1, 1, 1}, New UInteger() {50, 50, 50, 50}, New UInteger() {100, 3000})
+        c.SendCommand(0, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)   ' route 0 (the globals outlive a control)
+        Return c
+    End Function
+
+    ' One tick: the request the control sends, after the rig's previous reply (if any) was taken.
+    Private Function Tick(c As Object, line As SerialLine) As Byte()
+        c.MakeExtCom(True)
+        Dim req As Byte() = line.Receive(46)
+        Assert.Equal(New Byte() {&H10, 41}, New Byte() {req(0), req(2)})
+        Dim s As Integer = 0
+        For i As Integer = 1 To 43 : s += req(i) : Next
+        Assert.Equal(s And &HFFFF, req(44) Or (CInt(req(45)) << 8))
+        Return req
+    End Function
+
+    Private Sub Reply(line As SerialLine, type As Byte, data As Byte(), Optional badSum As Boolean = False)
+        Dim f(data.Length + 5) As Byte
+        f(0) = &H10 : f(1) = 1 : f(2) = CByte((data.Length + 1) And 255) : f(3) = type
+        data.CopyTo(f, 4)
+        Dim s As Integer = 0
+        For i As Integer = 1 To f.Length - 3 : s += f(i) : Next
+        If badSum Then s += 1
+        f(f.Length - 2) = CByte(s And 255) : f(f.Length - 1) = CByte((s >> 8) And 255)
+        line.Rig.Write(f, 0, f.Length)
+        Threading.Thread.Sleep(300)
+    End Sub
+
+    ' A status reply's data (frame bytes 4..226): status running on meter 0, temperature 0 raw 250, pressure 0
+    ' 2.5 (reversed float), weight 0 12.5, meter 1 pulses 1234, time 10000 ticks.
+    Private Function StatusData() As Byte()
+        Dim d(222) As Byte
+        d(5 - 4) = 1 : d(9 - 4) = 2
+        d(37 - 4) = 250
+        Dim p As Byte() = BitConverter.GetBytes(2.5F), w As Byte() = BitConverter.GetBytes(12.5F)
+        For i As Integer = 0 To 3 : d(53 - 4 + i) = p(3 - i) : d(61 - 4 + i) = w(3 - i) : Next
+        d(107 - 4) = 1234 And 255 : d(108 - 4) = 1234 >> 8
+        d(211 - 4) = 10000 And 255 : d(212 - 4) = 10000 >> 8
+        Return d
+    End Function
+
+    <Fact>
+    Public Sub TimerExchange_ShowsTheStatusReply()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            Dim req As Byte() = Tick(c, line)
+            Assert.Equal(1, CInt(req(8)))   ' Load's PosliKohut: the route goes out
+            Reply(line, &H20, StatusData())
+            Tick(c, line)
+            Assert.Equal(&H200000001UL, CULng(c.StatusP))
+            Assert.Equal(1234UI, CUInt(c.wMeterPuls(1)))
+            Assert.Equal(2.0F, CSng(c.Ttime))
+            Assert.Equal(2.5F, CSng(c.pressure(0)))
+            Assert.Equal(12.5F, CSng(c.Weight(0)))
+            Assert.Equal(25.0F, CSng(c.temperature(0)), 3)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HostCalls_GoOutInTheRequest()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            Tick(c, line)
+            c.SendCommand(1, 3, 2, 70000, 4, 0, New Single() {50, 0, 0, 0, 0, 0, 0}, 7, 0, 0)
+            c.ValveMove(2, 1, New Single() {-0.8F, 0}, 0)
+            Dim req As Byte() = Tick(c, line)
+            Assert.Equal(New Byte() {1, 2 Or &H10, 70000 And 255, (70000 >> 8) And 255, 1}, New Byte() {req(1), req(3), req(4), req(5), req(6)})
+            Assert.Equal(New Byte() {1, 2, 0, 0, 0, &H80, 0, 1}, req.Skip(8).Take(8).ToArray())   ' flag 1, route 2, send bit 39, pump 1
+            Assert.Equal(CByte(2 Or 8 Or 128), req(29))   ' RV2 step, negative
+            Assert.Equal(CByte(16), req(30))
+            Assert.Equal(CByte(7), req(37))
+            c.SendCommand(2, 0, 0, 0, 0, 0, New Single() {50, 0, 0, 0, 0, 0, 0}, 0, 0, 159)
+            req = Tick(c, line)
+            Assert.Equal(New Byte() {2, 159}, New Byte() {req(1), req(3)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnalogAndScopeRequests_FillDivAndScopeSamples()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            Tick(c, line)
+            c.SendCommand(4, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
+            Assert.Equal(4, CInt(Tick(c, line)(1)))
+            Reply(line, &H20, StatusData())   ' not the awaited 'K': ignored, asked again
+            Assert.Equal(4, CInt(Tick(c, line)(1)))
+            Assert.Equal(0UL, CULng(c.StatusP))
+            Dim k(249) As Byte
+            k(0) = 50 : k(1) = 3   ' DIV2
+            For i As Integer = 2 To 249 : k(i) = CByte(Math.Min(255, i)) : Next
+            Reply(line, AscW("K"c), k)
+            Assert.Equal(0, CInt(Tick(c, line)(1)))
+            Assert.Equal(50UI, CUInt(c.divTime(0)))
+            Assert.Equal(100.0F * 4 * 12 / 1000, CSng(c.DIVSamples(10, 1)), 3)
+            c.SendCommand(7, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
+            Assert.Equal(7, CInt(Tick(c, line)(1)))
+            Dim s(1283) As Byte
+            s(0) = 8 : s(4) = &H82 : s(5) = 3 : s(8) = 2 : s(9) = 1
+            Reply(line, AscW("S"c), s)
+            Tick(c, line)
+            Assert.Equal(600, CInt(c.ScopeSamples(2, 1, 1)))
+            Assert.Equal(200, CInt(c.ScopeSamples(2, 0, 2)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BadSum_ReplyIsNotTaken()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            Tick(c, line)
+            Reply(line, &H20, StatusData(), badSum:=True)
+            Tick(c, line)
+            Assert.Equal(0UL, CULng(c.StatusP))
+        End Using
+    End Sub
+
+    Private Shared Sub Press(c As Object, name As String, Optional button As MouseButtons = MouseButtons.None)
+        Dim ctl As Control = CType(c, Control).Controls.Find(name, True)(0)
+        Dim m As Reflection.MethodInfo = GetType(Control).GetMethod(If(button = MouseButtons.None, "OnClick", "OnMouseClick"),
+                                                                   Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        m.Invoke(ctl, New Object() {If(button = MouseButtons.None, EventArgs.Empty, New MouseEventArgs(button, 1, 0, 0, 0))})
+    End Sub
+
+    <Fact>
+    Public Sub OperatorTaps_ReachTheRig()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            Tick(c, line)
+            Reply(line, &H20, New Byte(222) {})
+            Press(c, "picK12")                                 ' K12, joined by its Handles clause: bit 11
+            Press(c, "picCe1")                                 ' pump 1
+            Press(c, "GaugeIndicatorP1", MouseButtons.Right)   ' +5 %
+            Press(c, "GaugeIndicatorP2", MouseButtons.Left)    ' -5 % at 0 stays 0
+            Press(c, "picEtal3")                               ' etalon 3, joined by its Handles clause
+            Dim req As Byte() = Tick(c, line)
+            Assert.Equal(New Byte() {1, 2, &HFF, &HFF, &HF, 1}, New Byte() {req(1), req(3), req(4), req(5), req(6), req(8)})
+            Assert.Equal(&H1008000000800UL, BitConverter.ToUInt64(req.Skip(9).Take(7).Concat(New Byte() {0}).ToArray(), 0))
+            Assert.Equal(New Byte() {&H3, &H33, 0, 0}, req.Skip(17).Take(4).ToArray())   ' 5 % = 819
+            Press(c, "Button11")                               ' flap test DIV2: measure on 2 with method 1
+            req = Tick(c, line)
+            Assert.Equal(New Byte() {1, 1 Or 8}, New Byte() {req(1), req(3)})
+            Assert.True(CType(c, Control).Controls.Find("Button11", True)(0).Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GraphDraw_OpensOneGraphWindow()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            c.graphDraw()
+            c.graphDraw()
+            Assert.Equal(1, Application.OpenForms.OfType(Of ControlComponent_Bravotia2014.Form1)().Count())
+            For Each f As Form In Application.OpenForms.OfType(Of ControlComponent_Bravotia2014.Form1)().ToList() : f.Close() : Next
+        End Using
+    End Sub
+End Class
