@@ -62,7 +62,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Property
 
         Public Sub Refresh()
-            If Host IsNot Nothing Then Host.Invalidate()
+            If Host IsNot Nothing Then Host.Repaint()
         End Sub
 
         Protected Function NewPen() As Pen
@@ -72,6 +72,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Function
 
         Friend MustOverride Sub Paint(g As Graphics)
+        Friend MustOverride Sub Scale(f As SizeF)
     End Class
 
     Public Class LineShape
@@ -118,6 +119,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Using p As Pen = NewPen()
                 g.DrawLine(p, mX1, mY1, mX2, mY2)
             End Using
+        End Sub
+
+        Friend Overrides Sub Scale(f As SizeF)
+            mX1 = CInt(mX1 * f.Width) : mX2 = CInt(mX2 * f.Width)
+            mY1 = CInt(mY1 * f.Height) : mY2 = CInt(mY2 * f.Height)
         End Sub
     End Class
 
@@ -218,6 +224,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Using
         End Sub
 
+        Friend Overrides Sub Scale(f As SizeF)
+            mBounds = New Rectangle(CInt(mBounds.X * f.Width), CInt(mBounds.Y * f.Height),
+                                    CInt(mBounds.Width * f.Width), CInt(mBounds.Height * f.Height))
+        End Sub
+
         Protected MustOverride Sub FillArea(g As Graphics, b As Brush, r As Rectangle)
         Protected MustOverride Sub DrawArea(g As Graphics, p As Pen, r As Rectangle)
     End Class
@@ -264,25 +275,53 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Protected Overrides Sub InsertItem(index As Integer, item As Shape)
             MyBase.InsertItem(index, item)
             item.Host = Owner
-            Owner.Invalidate()
+            Owner.Repaint()
         End Sub
     End Class
 
+    ' The shapes are painted on the container's parent, beneath the parent's child controls, as the real
+    ' shapes are; the container itself shows no window of its own, so what the parent draws stays visible.
     Public Class ShapeContainer
         Inherits Control
         Public ReadOnly Property Shapes As ShapeCollection
 
         Public Sub New()
             Shapes = New ShapeCollection(Me)
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or
-                     ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
-            BackColor = Color.Transparent
         End Sub
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            MyBase.SetVisibleCore(False)
+        End Sub
+
+        ' Its window is kept empty, so it clips nothing of the parent.
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, 0, 0, specified)
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf PaintShapes
+        End Sub
+
+        Friend Sub Repaint()
+            If Parent IsNot Nothing Then Parent.Invalidate()
+        End Sub
+
+        Private Sub PaintShapes(sender As Object, e As PaintEventArgs)
+            If sender IsNot Parent Then Return
+            Dim state = e.Graphics.Save()
+            e.Graphics.TranslateTransform(Left, Top)
             For Each s As Shape In Shapes
                 If s.Visible Then s.Paint(e.Graphics)
+            Next
+            e.Graphics.Restore(state)
+        End Sub
+
+        ' The parent's automatic scaling (font size) moves and sizes the shapes with the controls beside them.
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each s As Shape In Shapes
+                s.Scale(factor)
             Next
         End Sub
     End Class
