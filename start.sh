@@ -5,6 +5,7 @@
 # for the rig stand-in, which logs the traffic to run/rig.log. Closing the window stops socat and the stand-in.
 set -euo pipefail
 cd "$(dirname "$0")"
+export FONTCONFIG_FILE=$PWD/stubs/fonts/fonts.conf
 name=${1:?usage: bash start.sh CONTROL [COM number]}
 com=${2:-1}
 dotnet build host/ExampleHost.vbproj -v q -nologo >/dev/null
