@@ -152,23 +152,25 @@ Public Class ControlComponent_Daldevo2015
         Return Frame(AscW("E"), d)
     End Function
 
-    ' Count, header, then 319 edge records (tag: bit 7 level, bits 0-3 channel; time in 1/5000 s since the last
-    ' scope reset): channel c toggles every (10 + 5c) ms, faster at a higher speed.
+    ' Count, header, then the edge records the scope memory took since the last scope reset, 319 at most (tag:
+    ' bit 7 level, bits 0-3 channel; time in 1/5000 s since the reset): channel c toggles every (10 + 5c) ms,
+    ' faster at a higher speed.
     Private Function Scope() As Byte()
-        Dim d(1283 - 1) As Byte, n As Integer = 319
-        Dim t0 As Double = (Seconds() - scopeStart) * 5000, nextAt(7) As Double, level(7) As Integer
+        Dim d(1283 - 1) As Byte, n As Integer = 0
+        Dim now As Double = (Seconds() - scopeStart) * 5000, nextAt(7) As Double, level(7) As Integer
         Dim period(7) As Double
         For c As Integer = 0 To 7
             period(c) = (50 + 25 * c) * 100 / (50 + speed)
-            nextAt(c) = t0 + period(c) * (c + 1) / 9
+            nextAt(c) = period(c) * (c + 1) / 9
         Next
-        For r As Integer = 0 To n - 1
+        Do While n < 319 AndAlso nextAt.Min() <= now
             Dim c As Integer = Array.IndexOf(nextAt, nextAt.Min())
             level(c) = 1 - level(c)
-            d(4 + 4 * r) = CByte(c Or (level(c) << 7))   ' frame index 8 + 4r
-            Put(d, 9 + 4 * r, CULng(nextAt(c)) And &HFFFFFFUL, 3)
+            d(4 + 4 * n) = CByte(c Or (level(c) << 7))   ' frame index 8 + 4n
+            Put(d, 9 + 4 * n, CULng(nextAt(c)) And &HFFFFFFUL, 3)
             nextAt(c) += period(c)
-        Next
+            n += 1
+        Loop
         Put(d, 4, CULng(n), 2)
         Return Frame(AscW("S"), d)
     End Function
