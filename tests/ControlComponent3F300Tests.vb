@@ -22,20 +22,13 @@ Public Class ControlComponent3F300Tests
         c.MakeExtCom(True)
         Dim req As Byte() = line.Receive(46)
         Assert.Equal(New Byte() {&H10, 41}, New Byte() {req(0), req(2)})
-        Dim s As Integer = 0
-        For i As Integer = 1 To 43 : s += req(i) : Next
-        Assert.Equal(s And &HFFFF, req(44) Or (CInt(req(45)) << 8))
+        Assert.True(Global.Rig.Framing.SumOk(req))
         Return req
     End Function
 
     Private Sub Reply(line As SerialLine, type As Byte, data As Byte(), Optional badSum As Boolean = False)
-        Dim f(data.Length + 5) As Byte
-        f(0) = &H10 : f(1) = 1 : f(2) = CByte((data.Length + 1) And 255) : f(3) = type
-        data.CopyTo(f, 4)
-        Dim s As Integer = 0
-        For i As Integer = 1 To f.Length - 3 : s += f(i) : Next
-        If badSum Then s += 1
-        f(f.Length - 2) = CByte(s And 255) : f(f.Length - 1) = CByte((s >> 8) And 255)
+        Dim f As Byte() = Global.Rig.Framing.Frame(type, data)
+        If badSum Then f(f.Length - 2) = CByte((f(f.Length - 2) + 1) And 255)
         line.Rig.Write(f, 0, f.Length)
         Threading.Thread.Sleep(300)
     End Sub

@@ -19,14 +19,7 @@ Public Class ControlComponent_Bravotia2014Tests
 
     ' A reply as the rig frames it: 10 01 len type data sumLo sumHi, sum of bytes 1..n-3.
     Private Shared Function Reply(type As Byte, data As Byte()) As Byte()
-        Dim f(data.Length + 5) As Byte, s As Integer = 0
-        f(0) = &H10 : f(1) = 1 : f(2) = CByte((data.Length + 1) And 255) : f(3) = type
-        data.CopyTo(f, 4)
-        For i As Integer = 1 To f.Length - 3
-            s += f(i)
-        Next
-        f(f.Length - 2) = CByte(s And 255) : f(f.Length - 1) = CByte((s >> 8) And 255)
-        Return f
+        Return Rig.Framing.Frame(type, data)
     End Function
 
     ' One timer tick: the rig's reply (if any) reaches the port, MakeExtCom reads it and sends the next request.
@@ -49,11 +42,7 @@ Public Class ControlComponent_Bravotia2014Tests
     End Function
 
     Private Shared Function Word(b As Byte(), at As Integer, n As Integer) As ULong
-        Dim v As ULong = 0
-        For i As Integer = n - 1 To 0 Step -1
-            v = (v << 8) Or b(at + i)
-        Next
-        Return v
+        Return Rig.Framing.ReadLE(b, at, n)
     End Function
 
     Private Shared Function Status(Optional bit8 As Boolean = True) As Byte()

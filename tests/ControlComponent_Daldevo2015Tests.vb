@@ -2,28 +2,15 @@
 ' exchange is one MakeExtCom(True), the call Timer1's Tick makes: it reads the last reply and sends the next request.
 Public Class ControlComponent_Daldevo2015Tests
 
-    Private Shared Function Sum(b As Byte(), first As Integer, last As Integer) As Integer
-        Dim s As Integer = 0
-        For i As Integer = first To last
-            s += b(i)
-        Next
-        Return s And &HFFFF
-    End Function
-
     Private Shared Function Part(b As Byte(), start As Integer, count As Integer) As Byte()
         Dim r(count - 1) As Byte
         Array.Copy(b, start, r, 0, count)
         Return r
     End Function
 
-    ' 10 01 len type data sumLo sumHi; frame index i of the reply is data(i - 4).
+    ' 10 01 len type data sumLo sumHi, as the rig frames it; frame index i of the reply is data(i - 4).
     Private Shared Function Reply(type As Char, data As Byte()) As Byte()
-        Dim f(data.Length + 5) As Byte
-        f(0) = &H10 : f(1) = 1 : f(2) = CByte((data.Length + 1) And 255) : f(3) = CByte(AscW(type))
-        data.CopyTo(f, 4)
-        Dim s As Integer = Sum(f, 1, f.Length - 3)
-        f(f.Length - 2) = CByte(s And 255) : f(f.Length - 1) = CByte(s >> 8)
-        Return f
+        Return Global.Rig.Framing.Frame(CByte(AscW(type)), data)
     End Function
 
     Private Class Rig
@@ -44,7 +31,7 @@ Public Class ControlComponent_Daldevo2015Tests
             If answer IsNot Nothing Then Line.Rig.Write(answer, 0, answer.Length) : Threading.Thread.Sleep(100)
             Ctl.MakeExtCom(True)
             Dim req As Byte() = Line.Receive(30)
-            Assert.Equal(Sum(req, 1, 27), req(28) Or (CInt(req(29)) << 8))
+            Assert.True(Global.Rig.Framing.SumOk(req))
             Return req
         End Function
 

@@ -34,26 +34,19 @@ Public Class ControlComponent3F300
         Dim c As Integer = req(1) And &HF
         Return If(c < names.Length, names(c), c.ToString()) & " par " & req(3).ToString("X2") &
             " pulses " & (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16)) &
-            " flag " & req(8) & " route " & Word(req, 9, 7).ToString("X") &
+            " flag " & req(8) & " route " & ReadLE(req, 9, 7).ToString("X") &
             " pumps " & String.Join("/", Enumerable.Range(0, 6).Select(Function(i) Math.Round(((CInt(req(17 + 2 * i)) << 8) Or req(18 + 2 * i)) / 163.84))) &
             " valve " & req(29).ToString("X2") & " " & (req(30) Or (CInt(req(31)) << 8)) & "/" & (req(32) Or (CInt(req(33)) << 8)) &
             " reg " & req(37) & " filt " & (req(39) Or (CInt(req(40)) << 8)) & " ad " & req(41)
     End Function
 
-    Private Shared Function Word(b As Byte(), at As Integer, n As Integer) As ULong
-        Dim v As ULong = 0
-        For i As Integer = n - 1 To 0 Step -1
-            v = (v << 8) Or b(at + i)
-        Next
-        Return v
-    End Function
 
     Public Function Answer(req As Byte()) As Byte() Implements IRigControl.Answer
         Dim now As Double = (Date.Now - t0).TotalSeconds
         Advance(now)
         Dim cmd As Integer = req(1) And &HF
         If req(8) = 1 Then
-            route = Word(req, 9, 7)
+            route = ReadLE(req, 9, 7)
             For i As Integer = 0 To 5
                 speed(i) = If((route >> (48 + i) And 1UL) <> 0, ((CInt(req(17 + 2 * i)) << 8) Or req(18 + 2 * i)) / 163.84, 0)
             Next

@@ -27,12 +27,12 @@ Public Class ControlComponent_Bravotia2014
 
     Public Function Describe(req As Byte()) As String Implements IRigControl.Describe
         Dim s As String = "cmd " & req(1) & " par " & req(3).ToString("X2")
-        If req(1) = 1 Then s &= " start etalon " & (req(3) And 7) & " ref " & U(req, 4, 3) & "/" & U(req, 7, 3)
-        If req(10) = 1 Then s &= " route " & U(req, 11, 5).ToString("X") & "/" & U(req, 16, 4).ToString("X")
+        If req(1) = 1 Then s &= " start etalon " & (req(3) And 7) & " ref " & ReadLE(req, 4, 3) & "/" & ReadLE(req, 7, 3)
+        If req(10) = 1 Then s &= " route " & ReadLE(req, 11, 5).ToString("X") & "/" & ReadLE(req, 16, 4).ToString("X")
         If req(10) = 2 Then s &= " meters " & req(11) & "," & req(12) & "," & req(13) & "," & req(14)
         s &= " pumps " & String.Join(",", req.Skip(20).Take(5).Select(Function(b) Math.Round(b / 2.55)))
-        If req(25) <> 0 Then s &= " RV" & req(25) & " mode " & req(26).ToString("X2") & " " & U(req, 27, 2) & ".." & U(req, 29, 2)
-        Return s & " filter " & U(req, 34, 2) & " DIV limit " & req(37)
+        If req(25) <> 0 Then s &= " RV" & req(25) & " mode " & req(26).ToString("X2") & " " & ReadLE(req, 27, 2) & ".." & ReadLE(req, 29, 2)
+        Return s & " filter " & ReadLE(req, 34, 2) & " DIV limit " & req(37)
     End Function
 
     Public Function Answer(req As Byte()) As Byte() Implements IRigControl.Answer
@@ -47,13 +47,6 @@ Public Class ControlComponent_Bravotia2014
         Return Stav()
     End Function
 
-    Private Shared Function U(b As Byte(), at As Integer, n As Integer) As ULong
-        Dim v As ULong = 0
-        For i As Integer = n - 1 To 0 Step -1
-            v = (v << 8) Or b(at + i)
-        Next
-        Return v
-    End Function
 
     Private Shared Sub Daj(d As Byte(), at As Integer, v As ULong, n As Integer)
         For i As Integer = 0 To n - 1
@@ -79,7 +72,7 @@ Public Class ControlComponent_Bravotia2014
                 Udalosti.Clear()
         End Select
         If req(10) = 1 Then
-            Dim k As ULong = U(req, 11, 5), kh As ULong = U(req, 16, 4)
+            Dim k As ULong = ReadLE(req, 11, 5), kh As ULong = ReadLE(req, 16, 4)
             For i As Integer = 0 To 71
                 If If(i < 40, ((k Xor Kohuty) >> i) And 1UL, ((kh Xor KohutyH) >> (i - 40)) And 1UL) <> 0 Then Prepnutia(i) += 1UI
             Next
@@ -91,7 +84,7 @@ Public Class ControlComponent_Bravotia2014
         Next
         Dim v As Integer = req(25) - 1, m As Byte = req(26)
         If v >= 0 AndAlso v < 8 Then
-            Dim a As Double = U(req, 27, 2), b As Double = U(req, 29, 2)
+            Dim a As Double = ReadLE(req, 27, 2), b As Double = ReadLE(req, 29, 2)
             If (m And &H30) = &H30 Then
                 ' repeat the last move
             ElseIf (m And 8) <> 0 Then

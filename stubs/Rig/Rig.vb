@@ -32,6 +32,15 @@ Public Module Framing
         Return n >= 4 AndAlso Sum(req, 1, n - 3) = (req(n - 2) Or (CInt(req(n - 1)) << 8))
     End Function
 
+    ' n bytes at b(at), little-endian.
+    Public Function ReadLE(b As Byte(), at As Integer, n As Integer) As ULong
+        Dim v As ULong = 0
+        For i As Integer = n - 1 To 0 Step -1
+            v = (v << 8) Or b(at + i)
+        Next
+        Return v
+    End Function
+
     Private Function Sum(b As Byte(), first As Integer, last As Integer) As Integer
         Dim s As Integer = 0
         For i As Integer = first To last
