@@ -135,6 +135,30 @@ Public Class ControlCom2panelTests
     End Sub
 
     <Fact>
+    Public Sub ScopeReply_FromTheRig_CountsItsRecordsButNotItsSum()
+        Using line As New SerialLine()
+            Dim c = Panel(line)
+            c.SendCommand(7, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+            Reply(c, line, New Rig.ControlCom2panel().Answer(Tick(c, line)))   ' 319 records, 80 of meter 0
+            Tick(c, line)
+            Assert.Equal(80, c.ScopeSamples(0, 0, 0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Status_WithAnAnalogBelowItsCalibratedZero_ClampsIt_AndParsesTheRest()
+        Using line As New SerialLine()
+            Dim c = Panel(line)
+            c.irVCalib(0, 0) = 300                      ' analog 0 comes as 256
+            Tick(c, line)
+            Reply(c, line, Status())
+            Tick(c, line)
+            Assert.Equal(0.0F, c.Analogy(0))
+            Assert.Equal("101.50 kPa", c.Label47.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SendCalibData_SetsThePortAndSendsTheMeterAddresses()
         Using line As New SerialLine()
             Dim c = Panel(line)

@@ -153,8 +153,8 @@ Partial Public Class ControlCom2panel
                     Case 1
                         If ZVentil <> 6 Then
                             MPVentil = MPVentil Or 32
-                            PocV = VypocetADRaw(ZVentil, ZCasPohybu(0))
-                            PocPb = VypocetADRaw(ZVentil, ZCasPohybu(1))
+                            PocV = VypocetADRaw(ZVentil - 1, ZCasPohybu(0))
+                            PocPb = VypocetADRaw(ZVentil - 1, ZCasPohybu(1))
                         Else
                             PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
                         End If

@@ -1612,7 +1612,7 @@ Partial Class ControlCom2panel
         '
         Me.Label47.AutoSize = True
         Me.Label47.BackColor = System.Drawing.Color.Transparent
-        Me.Label47.Location = New System.Drawing.Point(386, 230)
+        Me.Label47.Location = New System.Drawing.Point(404, 253)
         Me.Label47.Size = New System.Drawing.Size(34, 13)
         Me.Label47.Text = "VI4P"
         '
@@ -1620,7 +1620,7 @@ Partial Class ControlCom2panel
         '
         Me.Label48.AutoSize = True
         Me.Label48.BackColor = System.Drawing.Color.Transparent
-        Me.Label48.Location = New System.Drawing.Point(981, 181)
+        Me.Label48.Location = New System.Drawing.Point(960, 181)
         Me.Label48.Size = New System.Drawing.Size(30, 13)
         Me.Label48.Text = "VB1"
         '

@@ -231,7 +231,7 @@ Partial Public Class ControlCom2panel
                             End If
                             HesloC = HesloC And &HFF
                     End Select
-                    Analogy(i) = (100 * (v - irVCalib(i, 0))) / (irVCalib(i, 1) - irVCalib(i, 0))
+                    Analogy(i) = (100 * (CSng(v) - irVCalib(i, 0))) / (irVCalib(i, 1) - irVCalib(i, 0))
                     AnalogyRaw(i, 0) = v
                     If i < 5 And Analogy(i) < 0 Then Analogy(i) = 0
                     If Analogy(i) > 99 Then Analogy(i) = 99
@@ -358,7 +358,7 @@ Partial Public Class ControlCom2panel
         wsdl = 0 : zac = 0 : j = 0 : y = -1
 
         For i = 1 To Dlzka Step 4
-            If i + 10 > Bufer.GetUpperBound(0) Then Exit For
+            If i + 10 > Dlzka + 2 Then Exit For
             Bajt = Bufer(i + 7)
             Neg = Bajt And &H80S
             Chan = Bajt And &HFS
