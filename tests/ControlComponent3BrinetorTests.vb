@@ -87,7 +87,7 @@ Public Class ControlComponent3BrinetorTests
             Dim req As Byte() = Tick(c, line)
             Assert.Equal(New Byte() {1, 2 Or 8 Or &H10, &H70, &H11, 1, 0, 1, &H30, 0, 0, 0, 0}, req.Skip(1).Take(13).Where(Function(b, i) i <> 1).ToArray())
             Assert.Equal(New Byte() {&H20, 0, 2 Or 8 Or 128, 16, 0}, req.Skip(15).Take(5).ToArray())
-            Assert.Equal(7, CInt(req(25)))
+            Assert.Equal(New Byte() {7, 51}, New Byte() {req(25), req(26)})   ' RegK, the second pump's 20 %
             c.SendCommand(2, 0, &H30UL, 0, 0, 0, New Single() {50, 20}, 0, 0, 159)
             c.ValveMove(1, 2, New Single() {38, 42})
             req = Tick(c, line)
@@ -148,15 +148,17 @@ Public Class ControlComponent3BrinetorTests
             Press(c, "picK11")                                 ' valve bit 10
             Press(c, "picCe1")                                 ' pump bit 32 (no pump Ce5, bit 39, with it)
             Press(c, "GaugeIndicatorP1", MouseButtons.Right)   ' +5 %
+            Press(c, "GaugeIndicatorP4", MouseButtons.Right)   ' second pump +5 %
             Press(c, "picRV1", MouseButtons.Left)              ' RV1 step down
             Press(c, "picEtal1")                               ' reference meter 1: start on it
             Dim req As Byte() = Tick(c, line)
-            Assert.Equal(New Byte() {1, 0, &HFF, &HFF, &HF, 0, 1, 0, 4, 0, 0, 1, 3, &H33, 1 Or 8 Or 128, 16},
-                         New Byte() {req(1), req(3), req(4), req(5), req(6), req(7), req(8), req(9), req(10), req(11), req(12), req(13), req(15), req(16), req(17), req(18)})
+            Assert.Equal(New Byte() {1, 0, &HFF, &HFF, &HF, 0, 1, 0, 4, 0, 0, 1, 3, &H33, 1 Or 8 Or 128, 16, 13},
+                         New Byte() {req(1), req(3), req(4), req(5), req(6), req(7), req(8), req(9), req(10), req(11), req(12), req(13), req(15), req(16), req(17), req(18), req(26)})
             Press(c, "Button12")                               ' flap test Kl3: start on meter 4, method 1
+            Press(c, "picVRZ1", MouseButtons.Left)             ' VRZ1 (address 7) down by 550 * 16
             Assert.False(Find(c, "Button12").Enabled)
             req = Tick(c, line)
-            Assert.Equal(New Byte() {1, 3 Or 8}, New Byte() {req(1), req(3)})
+            Assert.Equal(New Byte() {1, 3 Or 8, 7 Or 128, 8800 And 255, 8800 >> 8}, New Byte() {req(1), req(3), req(17), req(18), req(19)})
             Assert.True(Find(c, "Button12").Enabled)
         End Using
     End Sub

@@ -1,5 +1,5 @@
 ' Stands in for the test rig's controller as ControlComponent3Brinetor talks to it: decodes the control's 32-byte
-' request (10 cmd len par parametre(3) 0 flag route-or-addresses(5) heslo pump(2,BE) rv(5) priznak offs(2) regk 0
+' request (10 cmd len par parametre(3) 0 flag route-or-addresses(5) heslo pump(2,BE) rv(5) priznak offs(2) regk pump2
 ' kfilter(2) mkonc sumLo sumHi) and answers with the status reply (type &H20, length &HD0, 213 bytes), the flap
 ' samples ('K', 255 bytes), the extremes ('E', 214 bytes) or the scope records ('S', 1289 bytes). Valves and pumps
 ' follow the commanded route, the regulating valves move towards their commands, a start opens the flap of its
@@ -11,7 +11,7 @@ Public Class ControlComponent3Brinetor
     Private ReadOnly t0 As Date = Date.Now
     Private lastT As Double
     Private route As ULong                    ' valves 2-31, pumps 32, 33, 37-39 as last commanded
-    Private pump As Double                    ' pump speed in %
+    Private pump As Double, pump2 As Double   ' pump speeds in %: the first, and the second (Ce4's)
     Private ReadOnly rv(6) As Double, rvTarget(6) As Double   ' regulating valves by address 1-7, in % of the AD span
     Private ReadOnly flap(2) As Double        ' flaps Kl1-3 in %
     Private flapBits As ULong                 ' Kl1-3, bits 34-36 of the outputs
@@ -40,7 +40,7 @@ Public Class ControlComponent3Brinetor
         Dim cmd As Integer = r(1) And &H3F
         Dim s As String = "cmd " & cmd & " " & If(cmd < names.Length, names(cmd), "?") & ", par " & r(3).ToString("X2") &
             ", pulses " & (W(r, 4) Or (CInt(r(6)) << 16)) & ", " & {"route ", "new route ", "addresses "}(Math.Min(r(8), 2)) &
-            Route40(r).ToString("X") & ", pump " & Math.Round(((CInt(r(15)) << 8) Or r(16)) / 163.84) & "%, RegK " & r(25) &
+            Route40(r).ToString("X") & ", pump " & Math.Round(((CInt(r(15)) << 8) Or r(16)) / 163.84) & "%, pump2 " & Math.Round(r(26) / 2.55) & "%, RegK " & r(25) &
             ", KFilter " & W(r, 27) & ", MKonc " & r(29) & ", heslo " & r(14)
         If r(17) <> 0 Or r(22) <> 0 Then s &= ", RV addr " & (r(17) And 7) & " mode " & (r(17) And &HF8).ToString("X2") & " flag " & r(22).ToString("X2") &
             " values " & W(r, 18) & "/" & W(r, 20) & " offs " & W(r, 23)
@@ -52,6 +52,7 @@ Public Class ControlComponent3Brinetor
         Advance(now)
         If r(8) = 2 Then addressed = True Else route = Route40(r) And &HE3FFFFFFFCUL
         pump = ((CInt(r(15)) << 8) Or r(16)) / 163.84
+        pump2 = r(26) / 2.55
         Valve(r)
         Select Case r(1) And &H3F
             Case 1
@@ -96,7 +97,7 @@ Public Class ControlComponent3Brinetor
         ElseIf (m And 16) <> 0 Then
             rvTarget(n) = (a + b) / 2 / 13107.2 / 2.2 * 100
         ElseIf n = 6 Then
-            rvTarget(n) += a / 550.0
+            rvTarget(n) += If((m And 128) <> 0, -a, a) / 550.0
         End If
         rvTarget(n) = Math.Max(0, Math.Min(100, rvTarget(n)))
     End Sub
@@ -112,10 +113,11 @@ Public Class ControlComponent3Brinetor
             flap(i) += Math.Max(-400 * dt, Math.Min(400 * dt, goal - flap(i)))
         Next
         Dim pumps As Integer = 0
-        For Each bit As Integer In {32, 33, 37, 38, 39}
+        For Each bit As Integer In {32, 33, 37, 39}
             If (route >> bit And 1UL) <> 0 Then pumps += 1
         Next
-        refRate = pumps * pump * 20 * (1 + 0.02 * Math.Sin(now / 5))   ' reference pulses per second
+        Dim ce4 As Double = If((route >> 38 And 1UL) <> 0, pump2, 0)
+        refRate = (pumps * pump + ce4) * 20 * (1 + 0.02 * Math.Sin(now / 5))   ' reference pulses per second
         If Not running Then Return
         runTime += dt
         refPulses += refRate * dt
@@ -150,7 +152,7 @@ Public Class ControlComponent3Brinetor
             put(40 + 2 * i, CULng(Math.Round(200 + 3 * i + 15 * Math.Sin(now / 120 + i))), 2)   ' tenths of a degree
         Next
         For i As Integer = 0 To 3   ' hundredths of a bar, big-endian floats
-            Dim b As Byte() = BitConverter.GetBytes(CSng(150 + 50 * i + 20 * Math.Sin(now / 45 + i) + pump))
+            Dim b As Byte() = BitConverter.GetBytes(CSng(150 + 50 * i + 20 * Math.Sin(now / 45 + i) + pump + pump2))
             For k As Integer = 0 To 3 : d(56 + 4 * i + k - 4) = b(3 - k) : Next
         Next
         put(72, CULng(refPulses) And &HFFFFFFUL, 3)
@@ -171,7 +173,7 @@ Public Class ControlComponent3Brinetor
             put(171 + 2 * (k - 9), CULng(pulses(k)) And &HFFFFUL, 2)
         Next
         put(187, CULng(runTime * 5000), 4)
-        put(191, CULng(Math.Round(rv(3) * 550)), 2)
+        put(191, CULng(Math.Round(rv(4) * 550)), 2)   ' RV5
         put(194, 1000, 2)
         put(196, If(running, CULng(refRate / 5), 0UL), 2)
         d(199 - 4) = CByte(90 + 15 * flapMoved)

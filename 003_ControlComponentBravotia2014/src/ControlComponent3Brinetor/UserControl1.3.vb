@@ -366,17 +366,17 @@ Partial Public Class UserControl1
                 Select Case ZVMod - 1
                     Case 0
                         PocV = Math.Abs(CInt(ZCasPohybu(0)))
+                        If ZCasPohybu(0) < 0 Then MPVentil = MPVentil Or 128
                         If ZVentil <> 6 Then
                             MPVentil = MPVentil Or 8
-                            If ZCasPohybu(0) < 0 Then MPVentil = MPVentil Or 128
                         Else
                             PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
                         End If
                     Case 1
                         If ZVentil <> 6 Then
                             MPVentil = MPVentil Or 32
-                            PocV = VypocetADRaw(ZVentil, ZCasPohybu(0))
-                            PocPb = VypocetADRaw(ZVentil, ZCasPohybu(1))
+                            PocV = VypocetADRaw(ZVentil - 1, ZCasPohybu(0))
+                            PocPb = VypocetADRaw(ZVentil - 1, ZCasPohybu(1))
                         Else
                             PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
                         End If
@@ -394,13 +394,6 @@ Partial Public Class UserControl1
                         PocV = 0
                         MPVentil = MPVentil Or 16 Or 32
                         PriznakV = 32
-                End Select
-
-                Select Case (ZVentil And 7) - 4
-                    Case 0
-                        MPVentil = MPVentil And &HF8 Or 1 Or 2
-                    Case 1
-                        MPVentil = MPVentil - 1
                 End Select
             End If
         End If
@@ -434,7 +427,7 @@ Partial Public Class UserControl1
             End If
         End If
 
-        Mess = Mess & ChrW(PriznakV) & ChrW(PocV And 255) & ChrW((PocV >> 8) And 255) & ChrW(RegKonst And 255) & ChrW(0) & ChrW(KFilter And 255) & ChrW((KFilter >> 8) And 255) & ChrW(PocPb)
+        Mess = Mess & ChrW(PriznakV) & ChrW(PocV And 255) & ChrW((PocV >> 8) And 255) & ChrW(RegKonst And 255) & ChrW(CInt(OtackyFM(1) * 2.55!) And 255) & ChrW(KFilter And 255) & ChrW((KFilter >> 8) And 255) & ChrW(PocPb)
         Mid$(Mess, 3, 1) = ChrW(Len(Mess) - 3)
         chksum = 0
         Slova(0) = &H10

@@ -358,6 +358,7 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        On Error Resume Next
         With SerialPort1
             CisloPortu = Val(TextBox1.Text)
             ' SerialPort cannot change PortName while open, so the port is closed first and is not
