@@ -30,7 +30,7 @@ Public Class ControlComponent_Daldevo2015Tests
         Public Function Tick(Optional answer As Byte() = Nothing) As Byte()
             If answer IsNot Nothing Then Line.Rig.Write(answer, 0, answer.Length) : Threading.Thread.Sleep(100)
             Ctl.MakeExtCom(True)
-            Dim req As Byte() = Line.Receive(30)
+            Dim req As Byte() = Line.Receive(37)
             Assert.True(Global.Rig.Framing.SumOk(req))
             Return req
         End Function
@@ -55,7 +55,7 @@ Public Class ControlComponent_Daldevo2015Tests
     Private Shared Function Status(st As ULong, outputs As ULong, t0 As Integer, p0 As Single) As Byte()
         Dim d(275) As Byte
         Array.Copy(BitConverter.GetBytes(st), 0, d, 1, 5)
-        Array.Copy(BitConverter.GetBytes(outputs), 0, d, 6, 5)
+        Array.Copy(BitConverter.GetBytes(outputs), 0, d, 6, 6)
         BitConverter.GetBytes(CUShort(t0)).CopyTo(d, 44)
         Dim p As Byte() = BitConverter.GetBytes(p0)
         Array.Reverse(p)
@@ -67,7 +67,7 @@ Public Class ControlComponent_Daldevo2015Tests
     Public Sub TimerExchangeSendsTheRequestAndShowsTheStatusReply()
         Using r As New Rig()
             Dim req As Byte() = r.Tick()
-            Assert.Equal(New Byte() {&H10, 0, 25}, Part(req, 0, 3))
+            Assert.Equal(New Byte() {&H10, 0, 32}, Part(req, 0, 3))
             Dim st As Byte() = Status(&H200000103UL, &H200UL, 21500, 123.4F)
             r.Tick(st)
             Assert.Equal(&H200000103UL, r.Ctl.StatusP)
@@ -86,15 +86,15 @@ Public Class ControlComponent_Daldevo2015Tests
             Dim filt As UInteger() = {1, 2, 3, 4, 5, 6, 7, 8}
             r.Ctl.SendCommand(1, 2, &H5UL, New UInteger() {100000, 50000}, 1 Or 4, filt, New Single() {0, 0, 0, 0}, 15, 0, 0)
             Dim req As Byte() = r.Tick()
-            Assert.Equal(New Byte() {1, 25, &H19, &HA0, &H86, 1, 1, 5}, Part(req, 1, 8))   ' etalon 2-1, methods 8|10h
-            Assert.Equal(15, req(24))
+            Assert.Equal(New Byte() {1, 32, &H19, &HA0, &H86, 1, 1, 5}, Part(req, 1, 8))   ' etalon 2-1, methods 8|10h
+            Assert.Equal(15, req(29))
             r.Ctl.SendCommand(16, 0, 0, New UInteger() {0, 0}, 0, New UInteger() {0, 100, 0, 200, 100, 0, 100, 100}, New Single() {0, 0, 0, 0}, 0, 0, 0)
             req = r.Tick(Status(0, 5, 0, 0))
-            Assert.Equal(New Byte() {16, 25}, Part(req, 1, 2))
+            Assert.Equal(New Byte() {16, 32}, Part(req, 1, 2))
             Assert.Equal(New Byte() {0, 100, 0, 3, 200, 100, 0, 100, 100}, Part(req, 4, 9))
             r.Ctl.SendCommand(2, 0, 0, New UInteger() {0, 0}, 0, filt, New Single() {0, 0, 0, 0}, 0, 0, 159)
             req = r.Tick(Status(0, 5, 0, 0))
-            Assert.Equal(New Byte() {2, 25, 159}, Part(req, 1, 3))
+            Assert.Equal(New Byte() {2, 32, 159}, Part(req, 1, 3))
         End Using
     End Sub
 
@@ -102,13 +102,13 @@ Public Class ControlComponent_Daldevo2015Tests
     Public Sub ValveMoveModesGiveValveCodeAndSetPoints()
         Using r As New Rig()
             r.Ctl.ValveMove(2, 1, New Single() {-0.8, 0}, 0)
-            Assert.Equal(New Byte() {2 Or 8 Or 128, 16, 0}, Part(r.Tick(), 16, 3))
+            Assert.Equal(New Byte() {2, 8 Or 128, 16, 0}, Part(r.Tick(), 20, 4))
             r.Ctl.ValveMove(1, 2, New Single() {48, 52}, 0)
-            Assert.Equal(New Byte() {1 Or 32, 246, 0, 10, 1}, Part(r.Tick(Status(0, 0, 0, 0)), 16, 5))
+            Assert.Equal(New Byte() {1, 32, 246, 0, 10, 1}, Part(r.Tick(Status(0, 0, 0, 0)), 20, 6))
             r.Ctl.ValveMove(3, 3, New Single() {490, 510}, 0)
             Dim req As Byte() = r.Tick(Status(0, 0, 0, 0))
-            Assert.Equal(3 Or 16, req(16))
-            Assert.Equal(6423, req(17) Or (CInt(req(18)) << 8))
+            Assert.Equal(New Byte() {3, 16}, Part(req, 20, 2))
+            Assert.Equal(6423, req(22) Or (CInt(req(23)) << 8))
         End Using
     End Sub
 
@@ -126,7 +126,10 @@ Public Class ControlComponent_Daldevo2015Tests
             Assert.Equal(100UI, r.Ctl.divTime(0))
             Assert.Equal(50.0F, r.Ctl.DIVSamples(62, 1))   ' byte 64 * 4 of 512
             Assert.Equal(22UI, r.Ctl.divTime(1))    ' first crossing of DIV2's lower limit (10 %) at sample 11
-            r.Ctl.graphDraw()
+            r.Ctl.graphDraw()   ' the window Button6 opened, drawn from DIV2's 'K' data
+            Assert.Equal(1, Application.OpenForms.OfType(Of ControlComponent_Daldevo2015.Form1)().Count())
+            Assert.Equal({1UI, 100UI}, {ControlComponent_Daldevo2015.Module1.mKl, ControlComponent_Daldevo2015.Module1.DivTimeA(1)})
+            Assert.Equal(50.0F, ControlComponent_Daldevo2015.Module1.DivSamplesA(62, 1))
             r.Raise("Button8", "OnClick", EventArgs.Empty)   ' Nabrat scope
             Assert.Equal(7, r.Tick()(1))
             Dim s(1282) As Byte
@@ -137,13 +140,17 @@ Public Class ControlComponent_Daldevo2015Tests
             Assert.Equal(2, r.Ctl.ScopeSamples(3, 0, 0))
             Assert.Equal({2000, -1}, {r.Ctl.ScopeSamples(3, 1, 1), r.Ctl.ScopeSamples(3, 0, 1)})
             Assert.Equal(4000, r.Ctl.ScopeSamples(3, 0, 2))
-            r.Ctl.scopeDraw()
+            Assert.Equal(0, r.Ctl.ScopeSamples(0, 0, 0))   ' only the 2 records the count gives, not the empty slots
+            r.Ctl.scopeDraw()   ' the window Button8 opened, drawn from the 'S' data
+            Assert.Equal(1, Application.OpenForms.OfType(Of ControlComponent_Daldevo2015.frmScope)().Count())
+            Assert.Equal({2, 4000}, {CInt(ControlComponent_Daldevo2015.Module1.PocetScope), ControlComponent_Daldevo2015.Module1.ScopeSamplesG(3, 0, 2)})
             r.Raise("Button14", "OnClick", EventArgs.Empty)  ' Nabrat Counter
             Assert.Equal(9, r.Tick(Status(0, 0, 0, 0))(1))
             Dim c(351) As Byte
             c(4 * 15) = 15 : c(4 * 16) = 99 : c(4 * 24) = 24
             r.Tick(Reply("C"c, c))
             Assert.Equal({15UI, 24UI}, {r.Ctl.SwitchCounter(15), r.Ctl.SwitchCounter(16)})   ' slots 16-23 skipped
+            For Each f As Form In Application.OpenForms.OfType(Of Form)().Where(Function(w) TypeOf w Is ControlComponent_Daldevo2015.Form1 OrElse TypeOf w Is ControlComponent_Daldevo2015.frmScope).ToList() : f.Close() : Next
         End Using
     End Sub
 
@@ -159,7 +166,29 @@ Public Class ControlComponent_Daldevo2015Tests
             r.Raise("GaugeIndicatorP1", "OnMouseClick", left)
             r.Raise("GaugeIndicatorP1", "OnMouseClick", right)
             req = r.Tick(Status(0, &H8000000001UL, 0, 0))
-            Assert.Equal(CInt(5 * 163.84), (CInt(req(14)) << 8) Or req(15))   ' kept at 0, then +5 %
+            Assert.Equal(CInt(5 * 163.84), (CInt(req(16)) << 8) Or req(17))   ' kept at 0, then +5 %
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KCheckboxSetsTheCombinedMethodFlag()
+        Using r As New Rig()
+            CType(r.Ctl.Controls.Find("CheckBox9", True)(0), CheckBox).Checked = True   ' K
+            r.Raise("Button4", "OnClick", EventArgs.Empty)   ' Start
+            Assert.Equal(&H20, r.Tick()(3) And &H20)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValveBitsAbove39TravelAndAreComparedWithMaskKoh()
+        Using r As New Rig()
+            r.Tick()
+            r.Raise("picCe4", "OnClick", EventArgs.Empty)   ' bit 50
+            CType(r.Ctl.Controls.Find("CheckBox6", True)(0), CheckBox).Checked = True   ' D1, bit 46
+            Dim req As Byte() = r.Tick(Status(0, 0, 0, 0)), route As ULong = r.Ctl.rRoute
+            Assert.Equal(New Byte() {1, &H40, 4}, {req(7), req(13), req(14)})   ' selector 1, bits 40-55 of the route
+            Assert.NotEqual(1, r.Tick(Status(0, route And Not (1UL << 50), 0, 0))(7))   ' Ce4 lies outside MaskKoh
+            Assert.Equal(1, r.Tick(Status(0, route And Not (1UL << 46), 0, 0))(7))   ' D1 missing from the outputs: the valves go again
         End Using
     End Sub
 

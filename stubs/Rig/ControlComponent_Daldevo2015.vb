@@ -1,22 +1,23 @@
-' Stands in for the Daldevo test rig that ControlComponent_Daldevo2015 drives: it reads the control's 30-byte
-' request (10, command, 25, Par, 3 bytes Parametre, selector, 5 bytes, HesloC, speed hi/lo, valve code, 2 set-points,
-' PriznakV, offset, RegKonst, filter, DIV threshold, sum) and answers with the 282-byte status reply (type 20h, fields
-' at the control's Module1 positions), or with 'K' (DIV samples), 'E' (extremes), 'S' (scope records) or 'C'
-' (switch counters) when asked. Valves follow the commanded route, regulating valves move toward their set-points,
-' pulses and the time tag run only while a measurement runs; every value comes from the requests and the clock.
+' Stands in for the Daldevo test rig that ControlComponent_Daldevo2015 drives: it reads the control's 37-byte
+' request (10, command, 32, Par, 3 bytes Parametre, selector, 7 bytes, HesloC, speeds of pumps 1 and 2 hi/lo, valve,
+' valve code, 2 set-points, PriznakV, offset, RegKonst, filter, DIV threshold, stab time, HF, sum) and answers with
+' the 282-byte status reply (type 20h, fields at the control's Module1 positions, outputs 6 bytes), or with 'K' (DIV
+' samples), 'E' (extremes), 'S' (scope records) or 'C' (switch counters) when asked. Valves follow the commanded route,
+' regulating valves move toward their set-points, pulses and the time tag run only while a measurement runs; every
+' value comes from the requests and the clock.
 Public Class ControlComponent_Daldevo2015
     Implements IRigControl
 
     Private ReadOnly clock As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
     Private route As ULong, addressesKnown As Boolean, speed As Double, etalon As Integer, filter(7) As Byte
     Private measuring As Boolean, runTime As Double, pulses As Double, lastTick As Double, scopeStart As Double
-    Private ReadOnly position(7) As Double, target(7) As Double, low(7) As Integer, high(7) As Integer
+    Private ReadOnly position(8) As Double, target(8) As Double, low(7) As Integer, high(7) As Integer
     Private ReadOnly switches(87) As UInteger
     Private divChannel As Integer
 
     Public ReadOnly Property RequestLength As Integer Implements IRigControl.RequestLength
         Get
-            Return 30
+            Return 37
         End Get
     End Property
 
@@ -32,26 +33,26 @@ Public Class ControlComponent_Daldevo2015
             Case 3 : s &= ", filter " & String.Join(",", FilterOf(req))
         End Select
         If cmd = 1 Then s &= ", pulses " & (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16))
-        s &= ", speed " & ((CInt(req(14)) << 8 Or req(15)) / 163.84).ToString("0.0") & " %"
-        If req(16) <> 0 Then s &= ", valve code " & req(16).ToString("X2") & " " & Word(req, 17) & "/" & Word(req, 19)
-        Return s & ", DIV threshold " & req(27)
+        s &= ", heslo " & req(15) & ", speed " & ((CInt(req(16)) << 8 Or req(17)) / 163.84).ToString("0.0") & "/" & ((CInt(req(18)) << 8 Or req(19)) / 163.84).ToString("0.0") & " %"
+        If req(20) <> 0 Then s &= ", valve " & req(20) & " code " & req(21).ToString("X2") & " " & Word(req, 22) & "/" & Word(req, 24)
+        Return s & ", DIV threshold " & req(32) & ", stab " & req(33) & ", HF " & req(34)
     End Function
 
     Public Function Answer(req As Byte()) As Byte() Implements IRigControl.Answer
         Run()
         Dim cmd As Integer = req(1) And &H3F
-        speed = (CInt(req(14)) << 8 Or req(15)) / 163.84
+        speed = (CInt(req(16)) << 8 Or req(17)) / 163.84
         Select Case req(7)
             Case 1
                 Dim r As ULong = Block(req)
-                For b As Integer = 0 To 39
+                For b As Integer = 0 To 55
                     If ((r Xor route) >> b And 1UL) <> 0 Then switches(b) += 1UI
                 Next
                 route = r
             Case 2 : addressesKnown = True
             Case 3 : filter = FilterOf(req)
         End Select
-        If req(16) <> 0 Then Regulate(req(16), Word(req, 17), Word(req, 19))
+        If req(20) <> 0 Then Regulate(req(20), req(21), Word(req, 22), Word(req, 24))
         Select Case cmd
             Case 1
                 measuring = True : etalon = req(3) And 7 : runTime = 0 : pulses = 0
@@ -77,15 +78,14 @@ Public Class ControlComponent_Daldevo2015
             runTime += dt
             pulses += dt * (200 + 20 * speed)
         End If
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To 8
             position(i) += Math.Max(-40 * dt, Math.Min(40 * dt, target(i) - position(i)))
         Next
     End Sub
 
-    ' Valve code: bits 0-2 the valve, 8 timed step (128 = closing), 32 position band (raw values), 16 frequency band.
-    Private Sub Regulate(code As Integer, a As Integer, b As Integer)
-        Dim v As Integer = (code And 7) - 1
-        If v < 0 Then Return
+    ' Valve n (1-9); code 8 timed step (128 = closing), 32 position band (raw values), 16 frequency band.
+    Private Sub Regulate(valve As Integer, code As Integer, a As Integer, b As Integer)
+        Dim v As Integer = Math.Min(valve, 9) - 1
         If (code And 8) <> 0 Then
             target(v) = Math.Max(0, Math.Min(512, target(v) + If((code And 128) <> 0, -a, a)))
         ElseIf (code And 32) <> 0 Then
@@ -104,7 +104,7 @@ Public Class ControlComponent_Daldevo2015
         Dim d(276 - 1) As Byte
         Dim st As ULong = CULng(etalon) Or If(measuring, &H100UL, 0UL) Or If(addressesKnown, &H200000000UL, 0UL)
         Put(d, 5, st, 5)
-        Put(d, 10, route, 5)
+        Put(d, 10, route, 6)
         For i As Integer = 0 To 7
             Dim a As Integer = Analog(i)
             Put(d, 32 + 2 * i, CULng(a), 2)
@@ -193,7 +193,7 @@ Public Class ControlComponent_Daldevo2015
 
     Private Shared Function Block(req As Byte()) As ULong
         Dim r As ULong = 0
-        For i As Integer = 0 To 4
+        For i As Integer = 0 To 6
             r = r Or (CULng(req(8 + i)) << (8 * i))
         Next
         Return r

@@ -9,7 +9,7 @@ Module Module1
 
     Friend mRoute As ULong
     Friend Const STX As Char = ChrW(16)
-    Friend Const DlzkaO As Integer = 30
+    Friend Const DlzkaO As Integer = 37
     Friend Const RozlCasu As Integer = 5000
     ''' <summary>
     ''' VB array bounds are upper indexes, so PoleK has 33 slots.

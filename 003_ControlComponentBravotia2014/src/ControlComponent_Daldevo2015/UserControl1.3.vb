@@ -168,9 +168,10 @@ Partial Public Class UserControl1
 
     ''' <summary>
     ''' Reads the last reply, then sends one request of DlzkaO bytes: 10, command, length (DlzkaO - 5), Par,
-    ''' Parametre(0) (3 bytes), selector (1 valves, 2 meter addresses, 3 filter, 0 none), 5 bytes for it,
-    ''' HesloC, speed (high byte first), valve code, 2 valve set-points, PriznakV, offset, RegKonst,
-    ''' KFilter(0) (2 bytes), DIV threshold, and the 16-bit sum of bytes 1 to DlzkaO - 3, low byte first.
+    ''' Parametre(0) (3 bytes), selector (1 valves, 2 meter addresses, 3 filter, 0 none), 7 bytes for it,
+    ''' HesloC, speeds of pumps 1 and 2 (high byte first), valve, valve code, 2 valve set-points, PriznakV,
+    ''' offset, RegKonst, KFilter(0) (2 bytes), DIV threshold, StabRV, HF (1 or 0), and the 16-bit sum of
+    ''' bytes 1 to DlzkaO - 3, low byte first.
     ''' </summary>
     Sub MakeExtCom(ByVal Tx As Boolean)
         Dim Par As Byte
@@ -187,7 +188,8 @@ Partial Public Class UserControl1
         Dim PriznakV As Byte
         Dim Vyber As Byte
         Dim rKoh As ULong
-        Dim OVdrz As UInteger
+        Dim OVdrz, OVdrz2 As UInteger
+        Dim Ventil As Byte
         Casovac = Casovac + 1
         On Error Resume Next
         Timer1.Enabled = Not ExternalCom
@@ -252,6 +254,7 @@ Partial Public Class UserControl1
                 If EtalonSkusky > 0 Then Par = EtalonSkusky - 1
                 If Metoda And 1 Then Par = Par Or &H8
                 If Metoda And 4 Then Par = Par Or &H10
+                If Metoda And 16 Then Par = Par Or &H20
                 If Metoda And 2 Then Par = Par Or &H40
                 If Metoda And 8 Then Par = Par Or &H80
                 If Metoda And &H80 Then Susl = Susl Or &H80
@@ -274,6 +277,7 @@ Partial Public Class UserControl1
             rKoh = Kohuty
         End If
         OVdrz = CUInt(OtackyFM(0) * 163.84!)
+        OVdrz2 = CUInt(OtackyFM(1) * 163.84!)
 
         PocV = 0
         PocPb = 0
@@ -283,8 +287,8 @@ Partial Public Class UserControl1
             If ZVentil = 0 Then
                 NastavRV = 0
             Else
-                MPVentil = ZVentil
-                If ZVentil = 6 Then MPVentil = 7
+                Ventil = ZVentil
+                If ZVentil = 6 Then Ventil = 7
                 Select Case ZVMod - 1
                     Case 0
                         PocV = Math.Abs(CInt(ZCasPohybu(0)))
@@ -317,17 +321,12 @@ Partial Public Class UserControl1
                         MPVentil = MPVentil Or 16 Or 32
                         PriznakV = 32
                 End Select
-                Select Case (ZVentil And 7) - 4
-                    Case 0
-                        MPVentil = MPVentil And &HF8 Or 1 Or 2
-                    Case 1
-                        MPVentil = MPVentil - 1
-                End Select
             End If
         End If
         Dim Slova() As Byte = {&H10, Prikaz Or Susl, DlzkaO - 5, Par, Parametre(0) And 255, (Parametre(0) >> 8) And 255, (Parametre(0) >> 16) And 255, Vyber,
-            rKoh And 255, (rKoh >> 8) And 255, (rKoh >> 16) And 255, (rKoh >> 24) And 255, (rKoh >> 32) And 255, HesloC, (OVdrz >> 8) And 255, OVdrz And 255,
-            MPVentil, PocV And 255, (PocV >> 8) And 255, PocPb And 255, (PocPb >> 8) And 255, PriznakV, 0, 0, RegKonst, KFilter(0) And 255, (KFilter(0) >> 8) And 255, 0, 0, 0}
+            rKoh And 255, (rKoh >> 8) And 255, (rKoh >> 16) And 255, (rKoh >> 24) And 255, (rKoh >> 32) And 255, (rKoh >> 40) And 255, (rKoh >> 48) And 255, HesloC, (OVdrz >> 8) And 255, OVdrz And 255,
+            (OVdrz2 >> 8) And 255, OVdrz2 And 255, Ventil, MPVentil, PocV And 255, (PocV >> 8) And 255, PocPb And 255, (PocPb >> 8) And 255, PriznakV, 0, 0, RegKonst, KFilter(0) And 255, (KFilter(0) >> 8) And 255, 0,
+            StabRV And 255, If(HFImp <> 0, 1, 0), 0, 0}
         PocV = 13107.2 * OffsKon
         Select Case EtalonSkusky
             Case 0, 1, 2
@@ -348,7 +347,7 @@ Partial Public Class UserControl1
                 PocPb = 254
             End If
         End If
-        Slova(22) = PocV And 255 : Slova(23) = (PocV >> 8) And 255 : Slova(27) = PocPb
+        Slova(27) = PocV And 255 : Slova(28) = (PocV >> 8) And 255 : Slova(32) = PocPb
         ' The filter request carries the eight filter constants in place of Parametre and the valves.
         If Prikaz = 16 Then
             Slova(7) = 3
@@ -395,6 +394,7 @@ Partial Public Class UserControl1
         Dim chksum As UInteger
         Dim i As Integer
         Dim v As UInteger
+        Dim y As UInteger
         Dim Tlak As UInteger
 
         With SerialPort1
@@ -454,14 +454,29 @@ Partial Public Class UserControl1
                 Stat5 = Bufer(pozStat5 - 1)
                 Chyby485 = CVI(Bufer, PozChyb485 - 1)
                 status = status Or (CULng(Chyby485) << 40)
-                Vystupy = CVLL(Bufer, PozVyst - 1) Or (CULng(Bufer(PozVyst + 3)) << 32)
-                If ((Vystupy Xor Kohuty) And &HFFFFFFFFFFUL) <> 0 Then PosliKohut = True
+                Vystupy = CVLL(Bufer, PozVyst - 1) Or (CULng(Bufer(PozVyst + 3)) << 32) Or (CULng(Bufer(PozVyst + 4)) << 40)
+                If ((Vystupy Xor Kohuty) And MaskKoh) <> 0 Then PosliKohut = True
                 rRoute = Kohuty
                 Label3.Text = Hex(Kohuty)
                 Label2.Text = Hex(Vystupy)
                 Vstupy = CVLL(Bufer, PozVst - 1)
+                HesloC = 0
                 For i = 0 To 7
                     v = CVI(Bufer, PozAnalog - 1 + i + i)
+                    Select Case i
+                        Case 0 : y = v
+                        Case 1, 2 : HesloC += v
+                        Case 3
+                            HesloC = (HesloC + v) Xor (y)
+                            HesloC = ((HesloC And &HFF) + (HesloC \ 256)) And &HFF
+                            If HesloC < 5 Then
+                            ElseIf HesloC < 100 Then
+                                HesloC += 22
+                            Else
+                                HesloC -= 3
+                            End If
+                            HesloC = HesloC And &HFF
+                    End Select
                     AnalogyRaw(i, 0) = v
                     Analogy(i) = 100 * (CInt(v) - CInt(irVCalib(i, 0))) / (CInt(irVCalib(i, 1)) - CInt(irVCalib(i, 0)))
                     If Analogy(i) < 0 Then Analogy(i) = 0
@@ -508,7 +523,7 @@ Partial Public Class UserControl1
         For i = 0 To 20
             Pozice(i) = 1
         Next
-        For i = 8 To Dlzka - 1 Step 4
+        For i = 8 To Math.Min(Dlzka - 1, 4 + 4 * PosScope) Step 4
             SN = Bufer(i)
             Pol = If((SN And &H80) <> 0, 1, 0)
             Kanal = SN And &HF

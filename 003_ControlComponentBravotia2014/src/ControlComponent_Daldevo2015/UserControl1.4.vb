@@ -484,12 +484,14 @@ Partial Public Class UserControl1
 
     Private Sub TextBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox2.KeyPress
         If (Dovolene) Then
-            ' Applies only on Enter, with the time clamped to 0..100.
+            ' Applies only on Enter: the value clamped to 2..98 with a +-2 window around it, as Button3 does.
             If e.KeyChar = vbCr Then
                 ZVentil = 9
                 ZCasPohybu(0) = CType(Val(TextBox2.Text), Single)
-                If ZCasPohybu(0) < 0 Then ZCasPohybu(0) = 0
-                If ZCasPohybu(0) > 100 Then ZCasPohybu(0) = 100
+                If ZCasPohybu(0) < 2 Then ZCasPohybu(0) = 2
+                If ZCasPohybu(0) > 98 Then ZCasPohybu(0) = 98
+                ZCasPohybu(1) = ZCasPohybu(0) + 2
+                ZCasPohybu(0) = ZCasPohybu(0) - 2
                 NastavRV = 1
                 ZVMod = 2
             End If
