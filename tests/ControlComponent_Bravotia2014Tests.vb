@@ -185,4 +185,53 @@ Public Class ControlComponent_Bravotia2014Tests
             Assert.Equal(0UL, c.StatusP)
         End Using
     End Sub
+    <Fact>
+    Public Sub TwoBlockRequestsInOneTick_AreServedInTurnThenTheStatusAgain()
+        Using line As New SerialLine()
+            Dim c = Panel(line)
+            c.SendCommand(9, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
+            c.SendCommand(6, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
+            Assert.Equal(6, Tick(c, line, Nothing)(1))
+            Assert.Equal(9, Tick(c, line, Reply(Asc("E"), New Byte(198) {}))(1))
+            Assert.Equal(0, Tick(c, line, Reply(Asc("D"), New Byte(351) {}))(1))
+            Tick(c, line, Status())
+            Assert.Equal(&H200000103UL, c.StatusP)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExtremesReply_LandsInVyslExt()
+        Using line As New SerialLine()
+            Dim c = Panel(line)
+            c.SendCommand(6, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
+            Tick(c, line, Nothing)
+            Dim e(198) As Byte
+            e(0) = 5 : e(62) = 1 : e(63) = 2              ' channel 0 min 5, channel 15 max &H201
+            Tick(c, line, Reply(Asc("E"), e))
+            Assert.Equal(New Single() {5, &H201}, New Single() {c.VyslExt(0, 0), c.VyslExt(15, 1)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GraphDrawTwice_OneWindowShowingTheKData()
+        Using line As New SerialLine()
+            Dim c = Panel(line)
+            c.SendCommand(4, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
+            Tick(c, line, Nothing)
+            Dim k(248) As Byte
+            k(0) = 120 : k(1) = 4                        ' DIV3, samples 64 of 0..503 -> 50.9 %
+            For i As Integer = 2 To 248
+                k(i) = 64
+            Next
+            Tick(c, line, Reply(Asc("K"), k))
+            c.graphDraw()
+            c.graphDraw()
+            Application.DoEvents()
+            Dim f = Application.OpenForms.OfType(Of ControlComponent_Bravotia2014.Form1)().Single()
+            Dim px As New Drawing.Bitmap(1, 1)           ' the screen at sample 105 of the trace
+            Drawing.Graphics.FromImage(px).CopyFromScreen(f.PointToScreen(New Drawing.Point(42 + 105 * 796 \ 250, CInt(406 - 3.7 * 50.9))), Drawing.Point.Empty, px.Size)
+            f.Close()
+            Assert.Equal(f.linLeg3.BorderColor.ToArgb(), px.GetPixel(0, 0).ToArgb())
+        End Using
+    End Sub
 End Class

@@ -415,11 +415,12 @@ Partial Public Class UserControl1
         If Dovolene Then
             If e.KeyChar = Chr(13) Then
                 ZVentil = 9
-                ' Pressing Enter sets the time for ZVentil 9, clamped to 0-100. Non-numeric text
-                ' gives 0.
+                ' Pressing Enter sets a +-2 band for ZVentil 9 around the value clamped to 2-98 (as
+                ' Reg.pos.). Non-numeric text gives 0..4.
                 ZCasPohybu(0) = CSng(Val(TextBox2.Text))
-                If ZCasPohybu(0) < 0 Then ZCasPohybu(0) = 0
-                If ZCasPohybu(0) > 100 Then ZCasPohybu(0) = 100
+                If ZCasPohybu(0) < 2 Then ZCasPohybu(0) = 2
+                If ZCasPohybu(0) > 98 Then ZCasPohybu(0) = 98
+                ZCasPohybu = New Single() {ZCasPohybu(0) - 2, ZCasPohybu(0) + 2}
                 NastavRV = 1
                 ZVMod = 2
             End If
@@ -675,6 +676,7 @@ Partial Public Class UserControl1
             FormGraf = New Form1()
             FormGraf.Show()
             FormGraf.Refresh()
+            Application.DoEvents() ' prvy paint formy pod Mono by zmazal graf
         End If
 
         FormGraf.KresliGraf()

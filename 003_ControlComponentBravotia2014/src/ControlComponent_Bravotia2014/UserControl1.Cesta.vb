@@ -1,5 +1,3 @@
-Imports Microsoft.VisualBasic.PowerPacks
-
 Namespace ControlComponent_Bravotia2014
 Partial Public Class UserControl1
     Inherits System.Windows.Forms.UserControl
@@ -150,7 +148,7 @@ Partial Public Class UserControl1
 
     ' Obrazky ImageList1: zatvoreny 0 (vodorovny) / 10 (zvisly), otvoreny s vodou 2 / 3, otvoreny bez vody 4 / 1.
     ' Otvoreny kohut prepusti farbu vstupu do rury, zatvoreny ju necha prazdnu.
-    Private Sub KresliKohutAV(ByVal cesta As ULong, ByVal cestaH As ULong, ByVal Koh As UInteger, ByVal picKoh As PictureBox, ByVal Rura As LineShape, ByVal VstFar As Color, ByVal Vert As Boolean)
+    Private Sub KresliKohutAV(ByVal cesta As ULong, ByVal cestaH As ULong, ByVal Koh As UInteger, ByVal picKoh As PictureBox, ByVal Rura As Microsoft.VisualBasic.PowerPacks.LineShape, ByVal VstFar As Color, ByVal Vert As Boolean)
         Dim Far As Color = Prazdna
         If JeOtv(cesta, cestaH, Koh) Then
             If VstFar = Voda Then
@@ -166,7 +164,7 @@ Partial Public Class UserControl1
     End Sub
 
     ' Cerpadlo: obrazok 7 ked bezi, 5 ked stoji; vytlak je voda ked bezi.
-    Private Sub KresliCerp(ByVal cesta As ULong, ByVal cestaH As ULong, ByVal Koh As UInteger, ByVal picKoh As PictureBox, ByVal Rura As LineShape)
+    Private Sub KresliCerp(ByVal cesta As ULong, ByVal cestaH As ULong, ByVal Koh As UInteger, ByVal picKoh As PictureBox, ByVal Rura As Microsoft.VisualBasic.PowerPacks.LineShape)
         If JeOtv(cesta, cestaH, Koh) Then
             picKoh.Image = ImageList1.Images(7)
             Rura.BorderColor = Voda

@@ -75,9 +75,9 @@ Partial Public Class UserControl1
         Select Case Prikaz
             Case 0
                 If DajAn = 1 Then DajAn = 2
-                If DajExt = 1 Then DajExt = 2
-                If DajScope = 1 Then DajScope = 2
-                If DajSwitch = 1 Then DajSwitch = 2
+                If DajExt = 1 And DajAn <> 2 Then DajExt = 2
+                If DajScope = 1 And DajAn <> 2 And DajExt <> 2 Then DajScope = 2
+                If DajSwitch = 1 And DajAn <> 2 And DajExt <> 2 And DajScope <> 2 Then DajSwitch = 2
                 If DajAn = 2 Then
                     Prikaz = 4
                 ElseIf DajExt = 2 Then
@@ -163,7 +163,7 @@ Partial Public Class UserControl1
         For i As Integer = 0 To 3
             Slova(16 + i) = (KohutyH >> (8 * i)) And 255
         Next
-        Slova(25) = ZVentil
+        Slova(25) = If(MPVentil <> 0, ZVentil, 0)
         Slova(26) = MPVentil
         Slova(27) = PocV And 255
         Slova(28) = (PocV >> 8) And 255
@@ -262,6 +262,9 @@ Partial Public Class UserControl1
             End If
         ElseIf DajExt = 2 Then
             DajExt = 3
+            For i = 0 To 15 ' extremy: min a max kanala i (2+2 bajty)
+                VyslExt(i, 0) = CVI(Bufer, 4 + 4 * i) : VyslExt(i, 1) = CVI(Bufer, 6 + 4 * i)
+            Next
         ElseIf DajScope = 2 Then
             DajScope = 3
         ElseIf DajSwitch = 2 Then
