@@ -79,6 +79,8 @@ Public Class ControlComponent3F300Tests
             c.SendCommand(2, 0, 0, 0, 0, 0, New Single() {50, 0, 0, 0, 0, 0, 0}, 0, 0, 159)
             req = Tick(c, line)
             Assert.Equal(New Byte() {2, 159}, New Byte() {req(1), req(3)})
+            c.ValveMove(5, 1, New Single() {0.8F, 0}, 0)
+            Assert.Equal(CByte(5 Or 8), Tick(c, line)(29))   ' RV5 goes out as valve 5
         End Using
     End Sub
 
@@ -102,11 +104,27 @@ Public Class ControlComponent3F300Tests
             c.SendCommand(7, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
             Assert.Equal(7, CInt(Tick(c, line)(1)))
             Dim s(1283) As Byte
-            s(0) = 8 : s(4) = &H82 : s(5) = 3 : s(8) = 2 : s(9) = 1
+            s(0) = 8 : s(4) = &H82 : s(5) = 3 : s(8) = 2 : s(9) = 1 : s(12) = 2 : s(13) = 9   ' the last past the count
             Reply(line, AscW("S"c), s)
             Tick(c, line)
             Assert.Equal(600, CInt(c.ScopeSamples(2, 1, 1)))
             Assert.Equal(200, CInt(c.ScopeSamples(2, 0, 2)))
+            Assert.Equal(2, CInt(c.ScopeSamples(2, 0, 0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExtremesRequest_FillsVyslExt()
+        Using line As New SerialLine()
+            Dim c As Object = Start(line)
+            Tick(c, line)
+            c.SendCommand(6, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
+            Assert.Equal(6, CInt(Tick(c, line)(1)))
+            Dim d(199) As Byte
+            d(12) = 44 : d(14) = 2 : d(15) = 3   ' channel 3: lowest 44, highest 770
+            Reply(line, AscW("E"c), d)
+            Tick(c, line)
+            Assert.Equal(New Single() {44, 770}, New Single() {c.VyslExt(3, 0), c.VyslExt(3, 1)})
         End Using
     End Sub
 
@@ -143,9 +161,9 @@ Public Class ControlComponent3F300Tests
             Assert.Equal(New Byte() {1, 2, &HFF, &HFF, &HF, 1}, New Byte() {req(1), req(3), req(4), req(5), req(6), req(8)})
             Assert.Equal(&H1008000000800UL, BitConverter.ToUInt64(req.Skip(9).Take(7).Concat(New Byte() {0}).ToArray(), 0))
             Assert.Equal(New Byte() {&H3, &H33, 0, 0}, req.Skip(17).Take(4).ToArray())   ' 5 % = 819
-            Press(c, "Button11")                               ' flap test DIV2: measure on 2 with method 1
+            Press(c, "Button11")                               ' flap test DIV2: measure on etalon 3 with method 1
             req = Tick(c, line)
-            Assert.Equal(New Byte() {1, 1 Or 8}, New Byte() {req(1), req(3)})
+            Assert.Equal(New Byte() {1, 2 Or 8}, New Byte() {req(1), req(3)})
             Assert.True(CType(c, Control).Controls.Find("Button11", True)(0).Enabled)
         End Using
     End Sub

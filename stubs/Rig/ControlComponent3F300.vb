@@ -59,8 +59,9 @@ Public Class ControlComponent3F300
                 running = True : meter = req(3) And 7 : perMeter = (req(3) And &H10) <> 0
                 runTime = 0 : refPulses = 0
                 Array.Clear(pulses, 0, pulses.Length)
-                If (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16)) = &HFFFFF AndAlso meter < 4 Then
-                    flapBits = flapBits Or (1UL << (34 + meter)) : flapMoved = meter : flapStart = now
+                If (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16)) = &HFFFFF AndAlso meter < 5 Then
+                    flapMoved = Math.Max(0, meter - 1)   ' etalons 1+2 DIV1, 3-5 DIV2-4
+                    flapBits = flapBits Or (1UL << (34 + flapMoved)) : flapStart = now
                 End If
             Case 2
                 running = False

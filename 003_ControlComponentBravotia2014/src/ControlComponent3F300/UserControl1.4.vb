@@ -235,7 +235,7 @@ Partial Public Class UserControl1
         For IND = 1 To 16 : ScopeSamples(IND, 0, 0) = 0 : Next
         Val1 = 0 : Val2 = 0 : Stvrt = -1 : Mer = 0
 
-        For IND = 1 To Dlzka Step 4
+        For IND = 1 To PocBajt Step 4
             ADC = Bufer(IND + 7)
             ' Bit 7 of the tag selects trace 0 or 1, and the low nibble selects the channel, so
             ' Param is always 0 to 15.

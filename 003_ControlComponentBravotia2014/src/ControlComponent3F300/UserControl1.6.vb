@@ -46,6 +46,7 @@ Partial Public Class UserControl1
             If PrehodKl > 0 Then
                 If (PrehodKl And &H100) Then
                     EtalonSkusky = PrehodKl And 7
+                    If EtalonSkusky > 1 Then EtalonSkusky = EtalonSkusky + 1
                     Metoda = 1
                     Prikaz = 1
                     Parametre = &HFFFFF
@@ -147,12 +148,13 @@ Partial Public Class UserControl1
                             If ZCasPohybu(0) < 0 Then MPVentil = MPVentil Or 128
                         Else
                             PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
+                            If ZCasPohybu(0) < 0 Then MPVentil = MPVentil Or 128
                         End If
                     Case 1
                         If ZVentil <> 6 Then
                             MPVentil = MPVentil Or 32
-                            PocV = VypocetADRaw(ZVentil, ZCasPohybu(0))
-                            PocPb = VypocetADRaw(ZVentil, ZCasPohybu(1))
+                            PocV = VypocetADRaw(ZVentil - 1, ZCasPohybu(0))
+                            PocPb = VypocetADRaw(ZVentil - 1, ZCasPohybu(1))
                         Else
                             PocV = Math.Abs(CInt(550 * ZCasPohybu(0)))
                         End If
@@ -170,13 +172,6 @@ Partial Public Class UserControl1
                         PocV = 0
                         MPVentil = MPVentil Or 16 Or 32
                         PriznakV = 32
-                End Select
-
-                Select Case (ZVentil And 7) - 4
-                    Case 0
-                        MPVentil = MPVentil And &HF8 Or 1 Or 2
-                    Case 1
-                        MPVentil = MPVentil - 1
                 End Select
             End If
         End If
@@ -242,6 +237,7 @@ Partial Public Class UserControl1
         lblIndikCom.Visible = Not lblIndikCom.Visible
         Prikaz = 0
         VyplnUdajeL(status, StavDA)
+        Err.Clear() ' chyba portu tu skoncila (Label5), nie pre dalsie obsluhy (Button13)
     End Sub
 
     ''' <summary>
@@ -303,6 +299,10 @@ Partial Public Class UserControl1
                 End If
             ElseIf DajExt = 2 Then
                 DajExt = 3
+                ' odpoved E: kanaly 0-11, najnizsie a najvyssie slovo po 2 bajtoch od bajtu 4
+                For i = 0 To 11
+                    VyslExt(i, 0) = CVI(Bufer, 4 + 4 * i) : VyslExt(i, 1) = CVI(Bufer, 6 + 4 * i)
+                Next
             ElseIf DajScope = 2 Then
                 DajScope = 3
                 SpracujScope(Bufer, delka)
