@@ -104,7 +104,7 @@ Public Class ControlComponent3F300Tests
             c.SendCommand(7, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
             Assert.Equal(7, CInt(Tick(c, line)(1)))
             Dim s(1283) As Byte
-            s(0) = 8 : s(4) = &H82 : s(5) = 3 : s(8) = 2 : s(9) = 1 : s(12) = 2 : s(13) = 9   ' the last past the count
+            s(0) = 8 : s(4) = &H82 : s(5) = 3 : s(8) = 2 : s(9) = 1 : s(12) = 2 : s(13) = 9   ' the third record lies past the byte count
             Reply(line, AscW("S"c), s)
             Tick(c, line)
             Assert.Equal(600, CInt(c.ScopeSamples(2, 1, 1)))
