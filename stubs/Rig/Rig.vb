@@ -41,6 +41,13 @@ Public Module Framing
         Return v
     End Function
 
+    ' n bytes of v at b(at), little-endian.
+    Public Sub PutLE(b As Byte(), at As Integer, v As Long, n As Integer)
+        For i As Integer = 0 To n - 1
+            b(at + i) = CByte((v >> (8 * i)) And &HFF)
+        Next
+    End Sub
+
     Private Function Sum(b As Byte(), first As Integer, last As Integer) As Integer
         Dim s As Integer = 0
         For i As Integer = first To last
