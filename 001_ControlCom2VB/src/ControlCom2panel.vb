@@ -62,12 +62,42 @@ Partial Public Class ControlCom2panel
     Friend AdresaP() As Byte
     Friend HranicaAK() As UInteger
     Friend KonstEt() As Single
-    Public etPulses(12) As UInteger, wMeterPuls(12) As UInteger, pressure(8) As Single, temperature(8) As Single, rValveStatus(5) As UInteger, RValvePosition(5) As Single, DIVSamples(256, 1) As Single, ScopeSamples(12, 1, 1024) As Integer, Analogy(16) As Single, AnalogyRaw(7, 2) As UInteger, ExternalResults(12, 3) As Single
-    Public StavDA As UInteger, divTime As UInteger, Ttime As Single, referenceFlow As Single, referenceFreq As Single, ReferenceVolume As Single, Vstupy As UInteger, ExternalCom As Boolean, fMState As UInteger
-    Friend ZTeplota(16) As Single, OtackyFM As Single, Meranie As Byte, PresnyK As Single, d As Boolean
-    Friend Prazdna As Color = Color.Gray, Voda As Color = Color.Blue, PrazdnaT As Color = Color.DimGray
-    Friend Vysielam As UInteger, KohutyO As ULong, Vystupy As ULong, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger = 166
-    Private RiadV As Integer, Chyby485 As Integer
+    Public etPulses(12) As UInteger
+    Public wMeterPuls(12) As UInteger
+    Public pressure(8) As Single
+    Public temperature(8) As Single
+    Public rValveStatus(5) As UInteger
+    Public RValvePosition(5) As Single
+    Public DIVSamples(256, 1) As Single
+    Public ScopeSamples(12, 1, 1024) As Integer
+    Public Analogy(16) As Single
+    Public AnalogyRaw(7, 2) As UInteger
+    Public ExternalResults(12, 3) As Single
+    Public StavDA As UInteger
+    Public divTime As UInteger
+    Public Ttime As Single
+    Public referenceFlow As Single
+    Public referenceFreq As Single
+    Public ReferenceVolume As Single
+    Public Vstupy As UInteger
+    Public ExternalCom As Boolean
+    Public fMState As UInteger
+    Friend ZTeplota(16) As Single
+    Friend OtackyFM As Single
+    Friend Meranie As Byte
+    Friend PresnyK As Single
+    Friend d As Boolean
+    Friend Prazdna As Color = Color.Gray
+    Friend Voda As Color = Color.Blue
+    Friend PrazdnaT As Color = Color.DimGray
+    Friend Vysielam As UInteger
+    Friend KohutyO As ULong
+    Friend Vystupy As ULong
+    Friend StavRegQ As UInteger
+    Friend PDlzka As UInteger
+    Friend CakamDlzku As UInteger = 166
+    Private RiadV As Integer
+    Private Chyby485 As Integer
 
 
     Public ReadOnly Property StatusP() As ULong

@@ -493,10 +493,23 @@ Partial Public Class UserControl1
     Friend ParStop As UInteger
     Friend HFImp As UInteger
     Friend usedCom As Byte
-    Public status As ULong, Vstupy As UInteger, Ttime As Single, referenceFreq As Single, ReferenceVolume As Single, referenceFlow As Single
-    Friend Vystupy As ULong, KohutyO As ULong, VstupyE As Byte, fMState As UInteger, PresnyK As Single
-    Friend Vysielam As UInteger, StavRegQ As UInteger, PDlzka As UInteger, CakamDlzku As UInteger = DlzkaVstupSpr
-    Private RiadV As Integer, Chyby485 As Integer
+    Public status As ULong
+    Public Vstupy As UInteger
+    Public Ttime As Single
+    Public referenceFreq As Single
+    Public ReferenceVolume As Single
+    Public referenceFlow As Single
+    Friend Vystupy As ULong
+    Friend KohutyO As ULong
+    Friend VstupyE As Byte
+    Friend fMState As UInteger
+    Friend PresnyK As Single
+    Friend Vysielam As UInteger
+    Friend StavRegQ As UInteger
+    Friend PDlzka As UInteger
+    Friend CakamDlzku As UInteger = DlzkaVstupSpr
+    Private RiadV As Integer
+    Private Chyby485 As Integer
 
 End Class
 End Namespace

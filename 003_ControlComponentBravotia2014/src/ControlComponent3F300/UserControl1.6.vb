@@ -2,12 +2,6 @@ Namespace ControlComponent3F300
 Partial Public Class UserControl1
     Inherits System.Windows.Forms.UserControl
 
-    Friend CakamDlzku As Integer
-    Friend HesloC As UInteger
-    Friend StavDA As UInteger
-    Friend Chyby485 As UInteger
-    Friend Vystupy As ULong
-
     'vseobecna cast: prijem odpovede, poskladanie a odoslanie poziadavky
     Sub MakeExtCom(ByVal Tx As Boolean)
         Dim Par As Byte

@@ -56,15 +56,27 @@ Partial Public Class UserControl1
     Friend status As ULong
     Friend KohutyO As ULong
     Friend Prikaz As Byte
-    Friend DajAn, DajExt, DajScope As UInteger
-    Friend KFilter, HFImp As UInteger
-    Friend Metoda, Parametre, ParStop As UInteger
+    Friend DajAn As UInteger
+    Friend DajExt As UInteger
+    Friend DajScope As UInteger
+    Friend KFilter As UInteger
+    Friend HFImp As UInteger
+    Friend Metoda As UInteger
+    Friend Parametre As UInteger
+    Friend ParStop As UInteger
     Friend RegKonst As Integer
-    Friend ZVentil, ZVMod As Byte
-    Friend NastavRV, StabRV As UInteger
+    Friend ZVentil As Byte
+    Friend ZVMod As Byte
+    Friend NastavRV As UInteger
+    Friend StabRV As UInteger
     Friend ReferenceVolume As Single
     Friend Vstupy As UInteger
     Friend usedCom As Byte
+    Friend CakamDlzku As Integer
+    Friend HesloC As UInteger
+    Friend StavDA As UInteger
+    Friend Chyby485 As UInteger
+    Friend Vystupy As ULong
 
     Public Sub New()
         InitializeComponent()
