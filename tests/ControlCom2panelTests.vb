@@ -8,7 +8,7 @@ Public Class ControlCom2panelTests
         Dim f As New Form
         f.Controls.Add(c)
         f.Show()
-        If line IsNot Nothing Then c.SerialPort1.PortName = line.PortPath
+        If line IsNot Nothing Then c.SerialPort1.PortName = line.PortPath : line.Port = c.SerialPort1
         Return c
     End Function
 
@@ -18,33 +18,20 @@ Public Class ControlCom2panelTests
         Return line.Receive(32)
     End Function
 
-    Private Shared Sub Reply(c As ControlCom2VB.ControlCom2panel, line As SerialLine, frame As Byte())
-        line.Rig.Write(frame, 0, frame.Length)
-        Dim deadline As Date = Date.Now.AddSeconds(5)
-        Do While c.SerialPort1.BytesToRead < frame.Length AndAlso Date.Now < deadline
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
-    ' Little-endian value v in n bytes at frame offset off of a reply's data (data starts at frame byte 4).
-    Private Shared Sub Put(d As Byte(), off As Integer, v As Long, n As Integer)
-        For k As Integer = 0 To n - 1
-            d(off - 4 + k) = CByte((v >> (8 * k)) And &HFF)
-        Next
-    End Sub
-
+    ' A status reply's data; frame byte i is d(i - 4).
     Private Shared Function Status(Optional vystupy As Long = 0) As Byte()
         Dim d(159) As Byte
-        Put(d, 5, &H101, 4)                          ' measurement on, meter 1
+        Rig.Framing.PutLE(d, 5 - 4, &H101, 4)        ' measurement on, meter 1
         d(9 - 4) = 2                                 ' Stat4: pressures valid
-        Put(d, 10, vystupy, 4)
-        Put(d, 35, 256, 2) : Put(d, 33, 128, 2) : Put(d, 31, 64, 2) : Put(d, 29, 32, 2)   ' analogs 0-3
-        Put(d, 37, 20000, 2)                         ' temperature 0
+        Rig.Framing.PutLE(d, 10 - 4, vystupy, 4)
+        Rig.Framing.PutLE(d, 35 - 4, 256, 2) : Rig.Framing.PutLE(d, 33 - 4, 128, 2)   ' analogs 0-3
+        Rig.Framing.PutLE(d, 31 - 4, 64, 2) : Rig.Framing.PutLE(d, 29 - 4, 32, 2)
+        Rig.Framing.PutLE(d, 37 - 4, 20000, 2)       ' temperature 0
         Dim p() As Byte = BitConverter.GetBytes(101.5F)
         Array.Reverse(p) : p.CopyTo(d, 53 - 4)       ' pressure 0, big-endian float
-        Put(d, 69, 7200, 3)                          ' reference pulses
-        Put(d, 144, 2, 2) : Put(d, 147, 10000, 2) : Put(d, 149, 2000, 2)
-        Return Rig.Framing.Frame(&H20, d)
+        Rig.Framing.PutLE(d, 69 - 4, 7200, 3)        ' reference pulses
+        Rig.Framing.PutLE(d, 144 - 4, 2, 2) : Rig.Framing.PutLE(d, 147 - 4, 10000, 2) : Rig.Framing.PutLE(d, 149 - 4, 2000, 2)
+        Return d
     End Function
 
     Private Shared Sub Raise(ctl As Control, name As String, e As EventArgs)
@@ -62,7 +49,7 @@ Public Class ControlCom2panelTests
             Dim req = Tick(c, line)
             Assert.Equal(New Byte() {&H10, 0, 27}, req.Take(3).ToArray())
             Assert.True(Rig.Framing.SumOk(req))
-            Reply(c, line, Status())
+            line.Reply(&H20, Status())
             req = Tick(c, line)
             Assert.Equal(Drawing.Color.GreenYellow, c.lblIndikComR.BackColor)
             Assert.Equal("Stat: 200000101", c.Label6.Text)
@@ -82,9 +69,7 @@ Public Class ControlCom2panelTests
         Using line As New SerialLine()
             Dim c = Panel(line)
             Tick(c, line)
-            Dim bad = Status()
-            bad(bad.Length - 1) = CByte(bad(bad.Length - 1) Xor 1)
-            Reply(c, line, bad)
+            line.Reply(&H20, Status(), badSum:=True)
             Tick(c, line)
             Assert.Equal(Drawing.Color.Cyan, c.lblIndikComR.BackColor)
             Assert.Equal(0UL, c.StatusP)
@@ -118,13 +103,13 @@ Public Class ControlCom2panelTests
             Dim k(248) As Byte
             k(0) = 7 : k(4) = 64                        ' divTime 7; first sample (frame byte 8) 64 -> 4*64 of 0..512
             Dim e(198) As Byte
-            Put(e, 11, 1234, 3)                         ' ExternalResults(0, 1)
+            Rig.Framing.PutLE(e, 11 - 4, 1234, 3)       ' ExternalResults(0, 1)
             Dim s(1282) As Byte
-            Put(s, 4, 1, 2) : s(4) = 1 : Put(s, 9, 5, 3) ' one record: meter 1, rising edge at 5
+            Rig.Framing.PutLE(s, 4 - 4, 1, 2) : s(4) = 1 : Rig.Framing.PutLE(s, 9 - 4, 5, 3)   ' one record: meter 1, rising edge at 5
             For Each r In {(4, "K"c, k), (6, "E"c, e), (7, "S"c, s)}
                 c.SendCommand(CUInt(r.Item1), 0, 0, 0, 0, 0, 0, 0, 0, 0)
                 Assert.Equal(CByte(r.Item1), Tick(c, line)(1))
-                Reply(c, line, Rig.Framing.Frame(AscW(r.Item2), r.Item3))
+                line.Reply(AscW(r.Item2), r.Item3)
                 Assert.Equal(0, Tick(c, line)(1))   ' taken in: no repeat of the request
             Next
             Assert.Equal(7UI, c.divTime)
@@ -139,7 +124,7 @@ Public Class ControlCom2panelTests
         Using line As New SerialLine()
             Dim c = Panel(line)
             c.SendCommand(7, 0, 0, 0, 0, 0, 0, 0, 0, 0)
-            Reply(c, line, New Rig.ControlCom2panel().Answer(Tick(c, line)))   ' 319 records, 80 of meter 0
+            line.Reply(New Rig.ControlCom2panel().Answer(Tick(c, line)))   ' 319 records, 80 of meter 0
             Tick(c, line)
             Assert.Equal(80, c.ScopeSamples(0, 0, 0))
         End Using
@@ -151,7 +136,7 @@ Public Class ControlCom2panelTests
             Dim c = Panel(line)
             c.irVCalib(0, 0) = 300                      ' analog 0 comes as 256
             Tick(c, line)
-            Reply(c, line, Status())
+            line.Reply(&H20, Status())
             Tick(c, line)
             Assert.Equal(0.0F, c.Analogy(0))
             Assert.Equal("101.50 kPa", c.Label47.Text)
@@ -236,7 +221,7 @@ Public Class ControlCom2panelTests
             Assert.True(c.Button10.Enabled)
             Click(c.Button11)
             Assert.Equal(New Byte() {1, 27, 8}, Tick(c, line).Skip(1).Take(3).ToArray())     ' start at meter 1
-            Reply(c, line, Status(&H4000))                                                     ' flap A open
+            line.Reply(&H20, Status(&H4000))                                                   ' flap A open
             Tick(c, line)
             Click(c.Button10)
             Assert.Equal(New Byte() {2, 27, &HF}, Tick(c, line).Skip(1).Take(3).ToArray())   ' stop

@@ -3,12 +3,13 @@
 Public Class ControlComponent3F300Tests
 
     ' The control on a shown form (Load runs), its port on the line as COM9 in the line's folder.
-    Private Function Start(line As SerialLine) As Object
+    Private Function Start(line As SerialLine) As ControlComponent3F300.UserControl1
         IO.Directory.SetCurrentDirectory(line.Folder)
-        Dim c As Object = New ControlComponent3F300.UserControl1()
+        Dim c As New ControlComponent3F300.UserControl1()
         Dim f As New Form
-        f.Controls.Add(CType(c, Control))
+        f.Controls.Add(c)
         f.Show()
+        line.Port = c.SerialPort1
         Dim rv(15, 1) As UInteger, t(7, 4) As Single
         For i As Integer = 0 To 15 : rv(i, 1) = 1000 : Next
         For i As Integer = 0 To 7 : t(i, 1) = 0.1 : Next
@@ -18,20 +19,10 @@ Public Class ControlComponent3F300Tests
     End Function
 
     ' One tick: the request the control sends, after the rig's previous reply (if any) was taken.
-    Private Function Tick(c As Object, line As SerialLine) As Byte()
+    Private Function Tick(c As ControlComponent3F300.UserControl1, line As SerialLine) As Byte()
         c.MakeExtCom(True)
-        Dim req As Byte() = line.Receive(46)
-        Assert.Equal(New Byte() {&H10, 41}, New Byte() {req(0), req(2)})
-        Assert.True(Global.Rig.Framing.SumOk(req))
-        Return req
+        Return line.Receive(46)
     End Function
-
-    Private Sub Reply(line As SerialLine, type As Byte, data As Byte(), Optional badSum As Boolean = False)
-        Dim f As Byte() = Global.Rig.Framing.Frame(type, data)
-        If badSum Then f(f.Length - 2) = CByte((f(f.Length - 2) + 1) And 255)
-        line.Rig.Write(f, 0, f.Length)
-        Threading.Thread.Sleep(300)
-    End Sub
 
     ' A status reply's data (frame bytes 4..226): status running on meter 0, temperature 0 raw 250, pressure 0
     ' 2.5 (reversed float), weight 0 12.5, meter 1 pulses 1234, time 10000 ticks.
@@ -41,32 +32,32 @@ Public Class ControlComponent3F300Tests
         d(37 - 4) = 250
         Dim p As Byte() = BitConverter.GetBytes(2.5F), w As Byte() = BitConverter.GetBytes(12.5F)
         For i As Integer = 0 To 3 : d(53 - 4 + i) = p(3 - i) : d(61 - 4 + i) = w(3 - i) : Next
-        d(107 - 4) = 1234 And 255 : d(108 - 4) = 1234 >> 8
-        d(211 - 4) = 10000 And 255 : d(212 - 4) = 10000 >> 8
+        Global.Rig.Framing.PutLE(d, 107 - 4, 1234, 2)
+        Global.Rig.Framing.PutLE(d, 211 - 4, 10000, 2)
         Return d
     End Function
 
     <Fact>
     Public Sub TimerExchange_ShowsTheStatusReply()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             Dim req As Byte() = Tick(c, line)
             Assert.Equal(1, CInt(req(8)))   ' Load's PosliKohut: the route goes out
-            Reply(line, &H20, StatusData())
+            line.Reply(&H20, StatusData())
             Tick(c, line)
-            Assert.Equal(&H200000001UL, CULng(c.StatusP))
-            Assert.Equal(1234UI, CUInt(c.wMeterPuls(1)))
-            Assert.Equal(2.0F, CSng(c.Ttime))
-            Assert.Equal(2.5F, CSng(c.pressure(0)))
-            Assert.Equal(12.5F, CSng(c.Weight(0)))
-            Assert.Equal(25.0F, CSng(c.temperature(0)), 3)
+            Assert.Equal(&H200000001UL, c.StatusP)
+            Assert.Equal(1234UI, c.wMeterPuls(1))
+            Assert.Equal(2.0F, c.Ttime)
+            Assert.Equal(2.5F, c.pressure(0))
+            Assert.Equal(12.5F, c.Weight(0))
+            Assert.Equal(25.0F, c.temperature(0), 3)
         End Using
     End Sub
 
     <Fact>
     Public Sub HostCalls_GoOutInTheRequest()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             Tick(c, line)
             c.SendCommand(1, 3, 2, 70000, 4, 0, New Single() {50, 0, 0, 0, 0, 0, 0}, 7, 0, 0)
             c.ValveMove(2, 1, New Single() {-0.8F, 0}, 0)
@@ -87,42 +78,42 @@ Public Class ControlComponent3F300Tests
     <Fact>
     Public Sub AnalogAndScopeRequests_FillDivAndScopeSamples()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             Tick(c, line)
             c.SendCommand(4, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
             Assert.Equal(4, CInt(Tick(c, line)(1)))
-            Reply(line, &H20, StatusData())   ' not the awaited 'K': ignored, asked again
+            line.Reply(&H20, StatusData())   ' not the awaited 'K': ignored, asked again
             Assert.Equal(4, CInt(Tick(c, line)(1)))
-            Assert.Equal(0UL, CULng(c.StatusP))
+            Assert.Equal(0UL, c.StatusP)
             Dim k(249) As Byte
             k(0) = 50 : k(1) = 3   ' DIV2
             For i As Integer = 2 To 249 : k(i) = CByte(Math.Min(255, i)) : Next
-            Reply(line, AscW("K"c), k)
+            line.Reply(AscW("K"c), k)
             Assert.Equal(0, CInt(Tick(c, line)(1)))
-            Assert.Equal(50UI, CUInt(c.divTime(0)))
-            Assert.Equal(100.0F * 4 * 12 / 1000, CSng(c.DIVSamples(10, 1)), 3)
+            Assert.Equal(50UI, c.divTime(0))
+            Assert.Equal(100.0F * 4 * 12 / 1000, c.DIVSamples(10, 1), 3)
             c.SendCommand(7, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
             Assert.Equal(7, CInt(Tick(c, line)(1)))
             Dim s(1283) As Byte
             s(0) = 8 : s(4) = &H82 : s(5) = 3 : s(8) = 2 : s(9) = 1 : s(12) = 2 : s(13) = 9   ' the third record lies past the byte count
-            Reply(line, AscW("S"c), s)
+            line.Reply(AscW("S"c), s)
             Tick(c, line)
-            Assert.Equal(600, CInt(c.ScopeSamples(2, 1, 1)))
-            Assert.Equal(200, CInt(c.ScopeSamples(2, 0, 2)))
-            Assert.Equal(2, CInt(c.ScopeSamples(2, 0, 0)))
+            Assert.Equal(600, c.ScopeSamples(2, 1, 1))
+            Assert.Equal(200, c.ScopeSamples(2, 0, 2))
+            Assert.Equal(2, c.ScopeSamples(2, 0, 0))
         End Using
     End Sub
 
     <Fact>
     Public Sub ExtremesRequest_FillsVyslExt()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             Tick(c, line)
             c.SendCommand(6, 0, 0, 0, 0, 0, New Single(6) {}, 0, 0, 0)
             Assert.Equal(6, CInt(Tick(c, line)(1)))
             Dim d(199) As Byte
-            d(12) = 44 : d(14) = 2 : d(15) = 3   ' channel 3: lowest 44, highest 770
-            Reply(line, AscW("E"c), d)
+            d(12) = 44 : Global.Rig.Framing.PutLE(d, 14, 770, 2)   ' channel 3: lowest 44, highest 770
+            line.Reply(AscW("E"c), d)
             Tick(c, line)
             Assert.Equal(New Single() {44, 770}, New Single() {c.VyslExt(3, 0), c.VyslExt(3, 1)})
         End Using
@@ -131,27 +122,20 @@ Public Class ControlComponent3F300Tests
     <Fact>
     Public Sub BadSum_ReplyIsNotTaken()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             Tick(c, line)
-            Reply(line, &H20, StatusData(), badSum:=True)
+            line.Reply(&H20, StatusData(), badSum:=True)
             Tick(c, line)
-            Assert.Equal(0UL, CULng(c.StatusP))
+            Assert.Equal(0UL, c.StatusP)
         End Using
-    End Sub
-
-    Private Shared Sub Press(c As Object, name As String, Optional button As MouseButtons = MouseButtons.None)
-        Dim ctl As Control = CType(c, Control).Controls.Find(name, True)(0)
-        Dim m As Reflection.MethodInfo = GetType(Control).GetMethod(If(button = MouseButtons.None, "OnClick", "OnMouseClick"),
-                                                                   Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        m.Invoke(ctl, New Object() {If(button = MouseButtons.None, EventArgs.Empty, New MouseEventArgs(button, 1, 0, 0, 0))})
     End Sub
 
     <Fact>
     Public Sub OperatorTaps_ReachTheRig()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             Tick(c, line)
-            Reply(line, &H20, New Byte(222) {})
+            line.Reply(&H20, New Byte(222) {})
             Press(c, "picK12")                                 ' K12, joined by its Handles clause: bit 11
             Press(c, "picCe1")                                 ' pump 1
             Press(c, "GaugeIndicatorP1", MouseButtons.Right)   ' +5 %
@@ -159,19 +143,19 @@ Public Class ControlComponent3F300Tests
             Press(c, "picEtal3")                               ' etalon 3, joined by its Handles clause
             Dim req As Byte() = Tick(c, line)
             Assert.Equal(New Byte() {1, 2, &HFF, &HFF, &HF, 1}, New Byte() {req(1), req(3), req(4), req(5), req(6), req(8)})
-            Assert.Equal(&H1008000000800UL, BitConverter.ToUInt64(req.Skip(9).Take(7).Concat(New Byte() {0}).ToArray(), 0))
+            Assert.Equal(&H1008000000800UL, Global.Rig.Framing.ReadLE(req, 9, 7))
             Assert.Equal(New Byte() {&H3, &H33, 0, 0}, req.Skip(17).Take(4).ToArray())   ' 5 % = 819
             Press(c, "Button11")                               ' flap test DIV2: measure on etalon 3 with method 1
             req = Tick(c, line)
             Assert.Equal(New Byte() {1, 2 Or 8}, New Byte() {req(1), req(3)})
-            Assert.True(CType(c, Control).Controls.Find("Button11", True)(0).Enabled)
+            Assert.True(c.Button11.Enabled)
         End Using
     End Sub
 
     <Fact>
     Public Sub GraphDraw_OpensOneGraphWindow()
         Using line As New SerialLine()
-            Dim c As Object = Start(line)
+            Dim c = Start(line)
             c.graphDraw()
             c.graphDraw()
             Assert.Equal(1, Application.OpenForms.OfType(Of ControlComponent_Bravotia2014.Form1)().Count())

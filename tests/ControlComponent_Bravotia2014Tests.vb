@@ -13,24 +13,14 @@ Public Class ControlComponent_Bravotia2014Tests
         If line IsNot Nothing Then
             c.SerialPort1.PortName = line.PortPath
             ControlComponent_Bravotia2014.Module1.CisloPortu = 9
+            line.Port = c.SerialPort1
         End If
         Return c
     End Function
 
-    ' A reply as the rig frames it: 10 01 len type data sumLo sumHi, sum of bytes 1..n-3.
-    Private Shared Function Reply(type As Byte, data As Byte()) As Byte()
-        Return Rig.Framing.Frame(type, data)
-    End Function
-
     ' One timer tick: the rig's reply (if any) reaches the port, MakeExtCom reads it and sends the next request.
     Private Shared Function Tick(c As ControlComponent_Bravotia2014.UserControl1, line As SerialLine, rx As Byte()) As Byte()
-        If rx IsNot Nothing Then
-            line.Rig.Write(rx, 0, rx.Length)
-            Dim until As Date = Date.Now.AddSeconds(3)
-            Do While c.SerialPort1.BytesToRead < rx.Length AndAlso Date.Now < until
-                Threading.Thread.Sleep(20)
-            Loop
-        End If
+        line.Reply(rx)
         c.MakeExtCom(True)
         Return line.Receive(41)
     End Function
@@ -41,18 +31,14 @@ Public Class ControlComponent_Bravotia2014Tests
         Return p
     End Function
 
-    Private Shared Function Word(b As Byte(), at As Integer, n As Integer) As ULong
-        Return Rig.Framing.ReadLE(b, at, n)
-    End Function
-
     Private Shared Function Status(Optional bit8 As Boolean = True) As Byte()
         Dim d(243) As Byte
         d(1) = 3 : d(2) = If(bit8, 1, 0) : d(5) = 2      ' status &H103 (etalon 3 measuring), Stat4 bit 1
         d(64) = 200                                      ' T0 raw 200 -> 0.2 degC with Load's AAA
-        d(32 + 2 * 13) = 0 : d(33 + 2 * 13) = 1          ' analog 13 = 256 of 0..512 -> balance 1 at 50 %
+        Rig.Framing.PutLE(d, 32 + 2 * 13, 256, 2)        ' analog 13 = 256 of 0..512 -> balance 1 at 50 %
         d(96) = 100                                      ' etalon pulses
-        d(216) = &H88 : d(217) = &H13                    ' 5000 ticks -> 1 s
-        Return Reply(&H20, d)
+        Rig.Framing.PutLE(d, 216, 5000, 2)               ' 5000 ticks -> 1 s
+        Return Rig.Framing.Frame(&H20, d)
     End Function
 
     <Fact>
@@ -62,14 +48,10 @@ Public Class ControlComponent_Bravotia2014Tests
             c.SendCommand(0, 0, &H5204UL, &H1801UL, New UInteger() {0, 0}, 0, 0, New Single() {100, 0, 0, 0, 0, 0}, 0, 0, 0)
             Dim req As Byte() = Tick(c, line, Nothing)
             Assert.Equal(New Byte() {&H10, 0, 36}, Part(req, 0, 3))
-            Dim sum As Integer = 0
-            For i As Integer = 1 To 38
-                sum += req(i)
-            Next
-            Assert.Equal(CULng(sum And &HFFFF), Word(req, 39, 2))
+            Assert.True(Rig.Framing.SumOk(req))
             Assert.Equal(1, req(10))                     ' route follows
-            Assert.Equal(&H5204UL, Word(req, 11, 5))
-            Assert.Equal(&H1801UL, Word(req, 16, 4))
+            Assert.Equal(&H5204UL, Rig.Framing.ReadLE(req, 11, 5))
+            Assert.Equal(&H1801UL, Rig.Framing.ReadLE(req, 16, 4))
             Assert.Equal(255, req(20))                   ' pump 1 at 100 %
             Tick(c, line, Status())
             Assert.Equal(&H200000103UL, c.StatusP)
@@ -91,8 +73,8 @@ Public Class ControlComponent_Bravotia2014Tests
             Dim req As Byte() = Tick(c, line, Status())
             Assert.Equal(1 Or &H40, CInt(req(1)))        ' start, Ext
             Assert.Equal(3 Or 8 Or &H10 Or &H20, CInt(req(3)))
-            Assert.Equal(100000UL, Word(req, 4, 3))
-            Assert.Equal(50000UL, Word(req, 7, 3))
+            Assert.Equal(100000UL, Rig.Framing.ReadLE(req, 4, 3))
+            Assert.Equal(50000UL, Rig.Framing.ReadLE(req, 7, 3))
             Assert.Equal(New Byte() {2, 32, 205, 0, 51, 1}, Part(req, 25, 6))   ' RV2 band 40..60 % of 0..512
             Assert.Equal(New Byte() {15, 0, 7, 0, 1}, Part(req, 32, 5))
             c.SendCommand(2, 0, 0, 0, New UInteger() {0, 0}, 0, 0, New Single() {0, 0, 0, 0, 0, 0}, 0, 0, &H9F)
@@ -103,7 +85,7 @@ Public Class ControlComponent_Bravotia2014Tests
             Assert.Equal(9, Tick(c, line, Status())(1))
             Dim counters(351) As Byte
             counters(4 * 8) = 7 : counters(4 * 24) = 9
-            Tick(c, line, Reply(Asc("D"), counters))
+            Tick(c, line, Rig.Framing.Frame(Asc("D"), counters))
             Assert.Equal(7UI, c.SwitchCounter(0))
             Assert.Equal(9UI, c.SwitchCounter(8))
 
@@ -116,7 +98,7 @@ Public Class ControlComponent_Bravotia2014Tests
             For i As Integer = 2 To 248
                 k(i) = 128
             Next
-            Tick(c, line, Reply(Asc("K"), k))
+            Tick(c, line, Rig.Framing.Frame(Asc("K"), k))
             Assert.Equal(0UI, c.DajAn)
             Assert.Equal(2UI, ControlComponent_Bravotia2014.Module1.mKl)
             Assert.Equal(120UI, ControlComponent_Bravotia2014.Module1.DivTimeA(2))
@@ -134,8 +116,8 @@ Public Class ControlComponent_Bravotia2014Tests
             click(c.picCe1)
             Dim req As Byte() = Tick(c, line, Nothing)
             Assert.Equal(1, req(10))
-            Assert.Equal(1UL, Word(req, 11, 5))
-            Assert.Equal(1UL, Word(req, 16, 4))
+            Assert.Equal(1UL, Rig.Framing.ReadLE(req, 11, 5))
+            Assert.Equal(1UL, Rig.Framing.ReadLE(req, 16, 4))
             click(c.Button10)                            ' flap Kl1 closed: start on DIV1
             Assert.False(c.Button10.Enabled)
             req = Tick(c, line, Status())
@@ -192,8 +174,8 @@ Public Class ControlComponent_Bravotia2014Tests
             c.SendCommand(9, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
             c.SendCommand(6, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
             Assert.Equal(6, Tick(c, line, Nothing)(1))
-            Assert.Equal(9, Tick(c, line, Reply(Asc("E"), New Byte(198) {}))(1))
-            Assert.Equal(0, Tick(c, line, Reply(Asc("D"), New Byte(351) {}))(1))
+            Assert.Equal(9, Tick(c, line, Rig.Framing.Frame(Asc("E"), New Byte(198) {}))(1))
+            Assert.Equal(0, Tick(c, line, Rig.Framing.Frame(Asc("D"), New Byte(351) {}))(1))
             Tick(c, line, Status())
             Assert.Equal(&H200000103UL, c.StatusP)
         End Using
@@ -206,8 +188,8 @@ Public Class ControlComponent_Bravotia2014Tests
             c.SendCommand(6, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
             Tick(c, line, Nothing)
             Dim e(198) As Byte
-            e(0) = 5 : e(62) = 1 : e(63) = 2              ' channel 0 min 5, channel 15 max &H201
-            Tick(c, line, Reply(Asc("E"), e))
+            e(0) = 5 : Rig.Framing.PutLE(e, 62, &H201, 2)  ' channel 0 min 5, channel 15 max &H201
+            Tick(c, line, Rig.Framing.Frame(Asc("E"), e))
             Assert.Equal(New Single() {5, &H201}, New Single() {c.VyslExt(0, 0), c.VyslExt(15, 1)})
         End Using
     End Sub
@@ -223,7 +205,7 @@ Public Class ControlComponent_Bravotia2014Tests
             For i As Integer = 2 To 248
                 k(i) = 64
             Next
-            Tick(c, line, Reply(Asc("K"), k))
+            Tick(c, line, Rig.Framing.Frame(Asc("K"), k))
             c.graphDraw()
             c.graphDraw()
             Application.DoEvents()

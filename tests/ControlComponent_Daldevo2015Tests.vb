@@ -8,11 +8,6 @@ Public Class ControlComponent_Daldevo2015Tests
         Return r
     End Function
 
-    ' 10 01 len type data sumLo sumHi, as the rig frames it; frame index i of the reply is data(i - 4).
-    Private Shared Function Reply(type As Char, data As Byte()) As Byte()
-        Return Global.Rig.Framing.Frame(CByte(AscW(type)), data)
-    End Function
-
     Private Class Rig
         Implements IDisposable
         Public ReadOnly Line As New SerialLine()
@@ -23,16 +18,14 @@ Public Class ControlComponent_Daldevo2015Tests
             Form.Controls.Add(Ctl)
             Form.Show()   ' Load: Dovolene, calibration defaults, Timer1
             Ctl.ExternalCom = True   ' the test ticks, Timer1 stays off
-            Ctl.GetType().GetProperty("SerialPort1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl).PortName = Line.PortPath
+            Ctl.SerialPort1.PortName = Line.PortPath : Line.Port = Ctl.SerialPort1
         End Sub
 
         ' One tick: the reply given (if any) is waiting when the control reads; returns the request it sends.
         Public Function Tick(Optional answer As Byte() = Nothing) As Byte()
-            If answer IsNot Nothing Then Line.Rig.Write(answer, 0, answer.Length) : Threading.Thread.Sleep(100)
+            Line.Reply(answer)
             Ctl.MakeExtCom(True)
-            Dim req As Byte() = Line.Receive(37)
-            Assert.True(Global.Rig.Framing.SumOk(req))
-            Return req
+            Return Line.Receive(37)
         End Function
 
         Public Sub Raise(name As String, handler As String, e As EventArgs)
@@ -45,7 +38,7 @@ Public Class ControlComponent_Daldevo2015Tests
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            Ctl.GetType().GetProperty("SerialPort1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Ctl).Close()
+            Ctl.SerialPort1.Close()
             Form.Dispose()
             Line.Dispose()
         End Sub
@@ -54,13 +47,13 @@ Public Class ControlComponent_Daldevo2015Tests
     ' A 282-byte status reply: status word, outputs, temperature 0 (1/1000 degC), pressure 0 (big-endian single).
     Private Shared Function Status(st As ULong, outputs As ULong, t0 As Integer, p0 As Single) As Byte()
         Dim d(275) As Byte
-        Array.Copy(BitConverter.GetBytes(st), 0, d, 1, 5)
-        Array.Copy(BitConverter.GetBytes(outputs), 0, d, 6, 6)
-        BitConverter.GetBytes(CUShort(t0)).CopyTo(d, 44)
+        Global.Rig.Framing.PutLE(d, 1, CLng(st), 5)
+        Global.Rig.Framing.PutLE(d, 6, CLng(outputs), 6)
+        Global.Rig.Framing.PutLE(d, 44, t0, 2)
         Dim p As Byte() = BitConverter.GetBytes(p0)
         Array.Reverse(p)
         p.CopyTo(d, 60)
-        Return Reply(ChrW(&H20), d)
+        Return Global.Rig.Framing.Frame(&H20, d)
     End Function
 
     <Fact>
@@ -108,7 +101,7 @@ Public Class ControlComponent_Daldevo2015Tests
             r.Ctl.ValveMove(3, 3, New Single() {490, 510}, 0)
             Dim req As Byte() = r.Tick(Status(0, 0, 0, 0))
             Assert.Equal(New Byte() {3, 16}, Part(req, 20, 2))
-            Assert.Equal(6423, req(22) Or (CInt(req(23)) << 8))
+            Assert.Equal(6423UL, Global.Rig.Framing.ReadLE(req, 22, 2))
         End Using
     End Sub
 
@@ -122,7 +115,7 @@ Public Class ControlComponent_Daldevo2015Tests
             For i As Integer = 2 To 248
                 k(i) = CByte(Math.Min(128, i))
             Next
-            r.Tick(Reply("K"c, k))
+            r.Tick(Global.Rig.Framing.Frame(AscW("K"c), k))
             Assert.Equal(100UI, r.Ctl.divTime(0))
             Assert.Equal(50.0F, r.Ctl.DIVSamples(62, 1))   ' byte 64 * 4 of 512
             Assert.Equal(22UI, r.Ctl.divTime(1))    ' first crossing of DIV2's lower limit (10 %) at sample 11
@@ -136,7 +129,7 @@ Public Class ControlComponent_Daldevo2015Tests
             s(0) = 2
             s(4) = &H83 : s(5) = 10          ' channel 3 low at 10 ticks
             s(8) = &H3 : s(9) = 20           ' channel 3 high at 20 ticks
-            r.Tick(Reply("S"c, s))
+            r.Tick(Global.Rig.Framing.Frame(AscW("S"c), s))
             Assert.Equal(2, r.Ctl.ScopeSamples(3, 0, 0))
             Assert.Equal({2000, -1}, {r.Ctl.ScopeSamples(3, 1, 1), r.Ctl.ScopeSamples(3, 0, 1)})
             Assert.Equal(4000, r.Ctl.ScopeSamples(3, 0, 2))
@@ -148,7 +141,7 @@ Public Class ControlComponent_Daldevo2015Tests
             Assert.Equal(9, r.Tick(Status(0, 0, 0, 0))(1))
             Dim c(351) As Byte
             c(4 * 15) = 15 : c(4 * 16) = 99 : c(4 * 24) = 24
-            r.Tick(Reply("C"c, c))
+            r.Tick(Global.Rig.Framing.Frame(AscW("C"c), c))
             Assert.Equal({15UI, 24UI}, {r.Ctl.SwitchCounter(15), r.Ctl.SwitchCounter(16)})   ' slots 16-23 skipped
             For Each f As Form In Application.OpenForms.OfType(Of Form)().Where(Function(w) TypeOf w Is ControlComponent_Daldevo2015.Form1 OrElse TypeOf w Is ControlComponent_Daldevo2015.frmScope).ToList() : f.Close() : Next
         End Using
