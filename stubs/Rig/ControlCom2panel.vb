@@ -19,19 +19,15 @@ Public Class ControlCom2panel
         End Get
     End Property
 
-    Private Shared Function W(r As Byte(), i As Integer) As Integer
-        Return r(i) Or (CInt(r(i + 1)) << 8)
-    End Function
-
     Public Function Describe(r As Byte()) As String Implements IRigControl.Describe
         Dim names() As String = {"poll", "start", "stop", "3", "K request", "5", "E request", "S request", "8"}
         Dim cmd As Integer = r(1) And &H3F
         Dim s As String = "cmd " & cmd & " " & If(cmd < names.Length, names(cmd), "?") & ", par " & Conversion.Hex(r(3)) &
-            ", pulses " & (W(r, 4) Or (CInt(r(6)) << 16)) & ", " & {"map ", "new map ", "addresses "}(Math.Min(r(8), 2)) &
-            Conversion.Hex(W(r, 9) Or (CLng(W(r, 11)) << 16) Or (CLng(r(13)) << 32)) & ", pump " & ((CInt(r(15)) << 8) Or r(16)) &
-            ", RegK " & r(25) & ", KFilter " & W(r, 27) & ", MKonc " & r(29) & ", heslo " & r(14)
+            ", pulses " & ReadLE(r, 4, 3) & ", " & {"map ", "new map ", "addresses "}(Math.Min(r(8), 2)) &
+            Conversion.Hex(ReadLE(r, 9, 5)) & ", pump " & ((CInt(r(15)) << 8) Or r(16)) &
+            ", RegK " & r(25) & ", KFilter " & ReadLE(r, 27, 2) & ", MKonc " & r(29) & ", heslo " & r(14)
         If r(17) <> 0 Or r(22) <> 0 Then s &= ", RV addr " & (r(17) And 7) & " mode " & Conversion.Hex(r(17) And &HF8) & " flag " & Conversion.Hex(r(22)) &
-            " values " & W(r, 18) & "/" & W(r, 20) & " offs " & W(r, 23)
+            " values " & ReadLE(r, 18, 2) & "/" & ReadLE(r, 20, 2) & " offs " & ReadLE(r, 23, 2)
         Return s
     End Function
 
@@ -67,15 +63,15 @@ Public Class ControlCom2panel
     Private Sub Apply(r As Byte())
         Select Case r(1) And &H3F
             Case 1
-                measuring = True : etalon = r(3) And 7 : target = W(r, 4) Or (CInt(r(6)) << 16)
+                measuring = True : etalon = r(3) And 7 : target = ReadLE(r, 4, 3)
                 refPulses = 0 : runTime = 0 : meterPulses = New Double(2) {}
                 flaps = If(etalon = 2, &H4000UL, If(etalon = 0, &H8000UL, 0UL))
             Case 2
                 measuring = False : flaps = 0
         End Select
-        If r(8) < 2 Then route = (CULng(W(r, 9)) Or (CULng(W(r, 11)) << 16) Or (CULng(r(13)) << 32)) And &H7FFFFFFFFFUL
+        If r(8) < 2 Then route = ReadLE(r, 9, 5) And &H7FFFFFFFFFUL
         pump = (CInt(r(15)) << 8) Or r(16)
-        Dim ch As Integer = (r(17) And 7) - 1, a As Integer = W(r, 18), b As Integer = W(r, 20)
+        Dim ch As Integer = (r(17) And 7) - 1, a As Integer = ReadLE(r, 18, 2), b As Integer = ReadLE(r, 20, 2)
         If ch < 0 Or ch > 4 Then Return
         Select Case r(17) And &H38
             Case 8 ' timed move: 20 per second of travel at 200 per second, bit 7 = down
@@ -88,12 +84,6 @@ Public Class ControlCom2panel
         rvTarget(ch) = Math.Max(0, Math.Min(1023, rvTarget(ch)))
     End Sub
 
-    Private Shared Sub Put(d As Byte(), frameOffset As Integer, v As Long, n As Integer)
-        For k As Integer = 0 To n - 1
-            d(frameOffset - 4 + k) = CByte((v >> (8 * k)) And &HFF)
-        Next
-    End Sub
-
     Public Function Answer(r As Byte()) As Byte() Implements IRigControl.Answer
         Dim t As Double = Advance()
         Apply(r)
@@ -103,31 +93,31 @@ Public Class ControlCom2panel
             Case 7 : Return Scope(t)
         End Select
         Dim d(159) As Byte
-        Put(d, 5, If(measuring, &H100 Or etalon, 0), 4)
+        PutLE(d, 5 - 4, If(measuring, &H100 Or etalon, 0), 4)
         d(9 - 4) = 2 ' Stat4 bit 1: pressures valid
-        Put(d, 10, CLng((route And &HFFFF3FFFUL) Or flaps), 4)
-        Put(d, 15, If(pump > 0 Or (route And &H110000UL) <> 0, 1, 0), 2)
-        Put(d, 17, CLng(route And &HFFFFFFUL), 3)
+        PutLE(d, 10 - 4, CLng((route And &HFFFF3FFFUL) Or flaps), 4)
+        PutLE(d, 15 - 4, If(pump > 0 Or (route And &H110000UL) <> 0, 1, 0), 2)
+        PutLE(d, 17 - 4, CLng(route And &HFFFFFFUL), 3)
         For i As Integer = 0 To 7
-            Put(d, 35 - 2 * i, Analog(i, t), 2)
-            Put(d, 37 + 2 * i, CInt(200 + 10 * i + 20 * Math.Sin(t / 60 + i)), 2)
+            PutLE(d, 35 - 2 * i - 4, Analog(i, t), 2)
+            PutLE(d, 37 + 2 * i - 4, CInt(200 + 10 * i + 20 * Math.Sin(t / 60 + i)), 2)
         Next
         For i As Integer = 0 To 1
             Dim p() As Byte = BitConverter.GetBytes(CSng(100 + FlowHz(t) / 20 - 10 * i + 2 * Math.Sin(t / 9)))
             Array.Reverse(p) : Array.Copy(p, 0, d, 53 + 4 * i - 4, 4)
         Next
-        Put(d, 69, CLng(refPulses) And &HFFFFFF, 3)
+        PutLE(d, 69 - 4, CLng(refPulses) And &HFFFFFF, 3)
         For i As Integer = 0 To 4
             d(74 + i - 4) = CByte(If(Math.Abs(rvTarget(i) - rv(i)) >= 1, 1, 2) << 5)
         Next
         For k As Integer = 0 To 2
-            Put(d, 80 + 3 * k, CLng(meterPulses(k)) And &HFFFFFF, 3)
-            Put(d, 116 + 2 * k, CLng(meterPulses(k)) And &HFFFF, 2)
+            PutLE(d, 80 + 3 * k - 4, CLng(meterPulses(k)) And &HFFFFFF, 3)
+            PutLE(d, 116 + 2 * k - 4, CLng(meterPulses(k)) And &HFFFF, 2)
         Next
-        Put(d, 140, CLng(runTime * 5000) And &HFFFFFF, 3)
-        Put(d, 144, If(measuring, etalon + 1, 0), 2)
-        Put(d, 147, 10000, 2)
-        Put(d, 149, CLng(FlowHz(t) / 1000 * 2000), 2)
+        PutLE(d, 140 - 4, CLng(runTime * 5000) And &HFFFFFF, 3)
+        PutLE(d, 144 - 4, If(measuring, etalon + 1, 0), 2)
+        PutLE(d, 147 - 4, 10000, 2)
+        PutLE(d, 149 - 4, CLng(FlowHz(t) / 1000 * 2000), 2)
         d(152 - 4) = 10
         Return Frame(&H20, d)
     End Function
@@ -155,7 +145,7 @@ Public Class ControlCom2panel
             Next
             Dim vals() As Integer = {lo, hi, tlo, thi}
             For k As Integer = 0 To 3
-                Put(d, 8 + 3 * (4 * i + k), vals(k), 3)
+                PutLE(d, 4 + 3 * (4 * i + k), vals(k), 3)
             Next
         Next
         Return Frame(AscW("E"c), d)
@@ -164,12 +154,12 @@ Public Class ControlCom2panel
     ' S: 319 edge records (flags: bit 7 falling, bits 0-3 meter 0-3; 24-bit time in 10 us) of the meter pulses.
     Private Function Scope(t As Double) As Byte()
         Dim d(1282) As Byte, n As Integer = 319
-        Put(d, 4, n, 2) : Put(d, 6, n, 2)
+        PutLE(d, 0, n, 2) : PutLE(d, 2, n, 2)
         Dim period As Double = 100000 / FlowHz(t)
         For k As Integer = 0 To n - 1
             Dim ch As Integer = k Mod 4, edge As Integer = (k \ 4) Mod 2
             d(4 + 4 * k) = CByte(ch Or (edge << 7))
-            Put(d, 9 + 4 * k, CLng(((k \ 8) + edge / 2) * period + ch * 7) And &HFFFFFF, 3)
+            PutLE(d, 5 + 4 * k, CLng(((k \ 8) + edge / 2) * period + ch * 7) And &HFFFFFF, 3)
         Next
         Return Frame(AscW("S"c), d)
     End Function

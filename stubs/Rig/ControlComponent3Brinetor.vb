@@ -27,37 +27,29 @@ Public Class ControlComponent3Brinetor
         End Get
     End Property
 
-    Private Shared Function W(r As Byte(), i As Integer) As Integer
-        Return r(i) Or (CInt(r(i + 1)) << 8)
-    End Function
-
-    Private Shared Function Route40(r As Byte()) As ULong
-        Return CULng(W(r, 9)) Or (CULng(W(r, 11)) << 16) Or (CULng(r(13)) << 32)
-    End Function
-
     Public Function Describe(r As Byte()) As String Implements IRigControl.Describe
         Dim names() As String = {"poll", "start", "stop", "3", "K request", "5", "E request", "S request", "reset scope"}
         Dim cmd As Integer = r(1) And &H3F
         Dim s As String = "cmd " & cmd & " " & If(cmd < names.Length, names(cmd), "?") & ", par " & r(3).ToString("X2") &
-            ", pulses " & (W(r, 4) Or (CInt(r(6)) << 16)) & ", " & {"route ", "new route ", "addresses "}(Math.Min(r(8), 2)) &
-            Route40(r).ToString("X") & ", pump " & Math.Round(((CInt(r(15)) << 8) Or r(16)) / 163.84) & "%, pump2 " & Math.Round(r(26) / 2.55) & "%, RegK " & r(25) &
-            ", KFilter " & W(r, 27) & ", MKonc " & r(29) & ", heslo " & r(14)
+            ", pulses " & ReadLE(r, 4, 3) & ", " & {"route ", "new route ", "addresses "}(Math.Min(r(8), 2)) &
+            ReadLE(r, 9, 5).ToString("X") & ", pump " & Math.Round(((CInt(r(15)) << 8) Or r(16)) / 163.84) & "%, pump2 " & Math.Round(r(26) / 2.55) & "%, RegK " & r(25) &
+            ", KFilter " & ReadLE(r, 27, 2) & ", MKonc " & r(29) & ", heslo " & r(14)
         If r(17) <> 0 Or r(22) <> 0 Then s &= ", RV addr " & (r(17) And 7) & " mode " & (r(17) And &HF8).ToString("X2") & " flag " & r(22).ToString("X2") &
-            " values " & W(r, 18) & "/" & W(r, 20) & " offs " & W(r, 23)
+            " values " & ReadLE(r, 18, 2) & "/" & ReadLE(r, 20, 2) & " offs " & ReadLE(r, 23, 2)
         Return s
     End Function
 
     Public Function Answer(r As Byte()) As Byte() Implements IRigControl.Answer
         Dim now As Double = (Date.Now - t0).TotalSeconds
         Advance(now)
-        If r(8) = 2 Then addressed = True Else route = Route40(r) And &HE3FFFFFFFCUL
+        If r(8) = 2 Then addressed = True Else route = ReadLE(r, 9, 5) And &HE3FFFFFFFCUL
         pump = ((CInt(r(15)) << 8) Or r(16)) / 163.84
         pump2 = r(26) / 2.55
         Valve(r)
         Select Case r(1) And &H3F
             Case 1
                 running = True : etalon = r(3) And 7 : perMeter = (r(3) And &H10) <> 0
-                target = W(r, 4) Or (CInt(r(6)) << 16)
+                target = ReadLE(r, 4, 3)
                 runTime = 0 : refPulses = 0
                 Array.Clear(pulses, 0, pulses.Length)
                 MoveFlaps(1UL << (34 + {0, 0, 1, 2, 2, 2, 2, 2}(etalon)), now)
@@ -85,7 +77,7 @@ Public Class ControlComponent3Brinetor
     ' Regulating valves: address in bits 0-2 (7 = VRZ1); bit 3 a step (bit 7 down), bit 5 an AD window, bit 4 a time
     ' window, bits 4 and 5 together stop the valve where it is.
     Private Sub Valve(r As Byte())
-        Dim m As Integer = r(17), a As Integer = W(r, 18), b As Integer = W(r, 20)
+        Dim m As Integer = r(17), a As Integer = ReadLE(r, 18, 2), b As Integer = ReadLE(r, 20, 2)
         Dim n As Integer = (m And 7) - 1
         If n < 0 Then Return
         If (m And &H30) = &H30 Then
@@ -132,50 +124,45 @@ Public Class ControlComponent3Brinetor
 
     Private Function Status(now As Double) As Byte()
         Dim d(206) As Byte   ' frame bytes 4..210
-        Dim put = Sub(at As Integer, v As ULong, n As Integer)
-                      For i As Integer = 0 To n - 1
-                          d(at - 4 + i) = CByte((v >> (8 * i)) And &HFFUL)
-                      Next
-                  End Sub
-        put(5, If(running, &H100UL Or CULng(etalon And 3), 0UL), 4)
+        PutLE(d, 5 - 4, If(running, &H100UL Or CULng(etalon And 3), 0UL), 4)
         d(9 - 4) = CByte(If(addressed, 2, 0))
-        put(10, route Or flapBits, 5)
-        put(15, route >> 32 And &HFFUL, 2)
+        PutLE(d, 10 - 4, route Or flapBits, 5)
+        PutLE(d, 15 - 4, route >> 32 And &HFFUL, 2)
         Dim inputs As ULong = 0
         For i As Integer = 0 To 2
             If flap(i) >= 99 Then inputs = inputs Or (1UL << (5 + i))
         Next
-        put(20, inputs, 3)
+        PutLE(d, 20 - 4, inputs, 3)
         For i As Integer = 0 To 7
             Dim p As Double = If(i < 4, rv(i), If(i = 4, 40 + 10 * Math.Sin(now / 20), flap(i - 5)))
-            put(38 - 2 * i, CULng(Math.Round(p * 1023 / 100)), 2)
-            put(40 + 2 * i, CULng(Math.Round(200 + 3 * i + 15 * Math.Sin(now / 120 + i))), 2)   ' tenths of a degree
+            PutLE(d, 38 - 2 * i - 4, CULng(Math.Round(p * 1023 / 100)), 2)
+            PutLE(d, 40 + 2 * i - 4, CULng(Math.Round(200 + 3 * i + 15 * Math.Sin(now / 120 + i))), 2)   ' tenths of a degree
         Next
         For i As Integer = 0 To 3   ' hundredths of a bar, big-endian floats
             Dim b As Byte() = BitConverter.GetBytes(CSng(150 + 50 * i + 20 * Math.Sin(now / 45 + i) + pump + pump2))
             For k As Integer = 0 To 3 : d(56 + 4 * i + k - 4) = b(3 - k) : Next
         Next
-        put(72, CULng(refPulses) And &HFFFFFFUL, 3)
+        PutLE(d, 72 - 4, CULng(refPulses) And &HFFFFFFUL, 3)
         For i As Integer = 0 To 5
             d(77 + i - 4) = CByte(If(Math.Abs(rvTarget(i) - rv(i)) > 0.5, 1, 0) << 5)
         Next
         For k As Integer = 1 To 8
             If perMeter Then
-                put(83 + 6 * (k - 1), CULng(refPulses) And &HFFFFFFUL, 3)
-                put(86 + 6 * (k - 1), CULng(runTime * 5000) And &HFFFFFFUL, 3)
-                put(155 + 2 * (k - 1), CULng(pulses(k)) And &HFFFFUL, 2)
+                PutLE(d, 83 + 6 * (k - 1) - 4, CULng(refPulses) And &HFFFFFFUL, 3)
+                PutLE(d, 86 + 6 * (k - 1) - 4, CULng(runTime * 5000) And &HFFFFFFUL, 3)
+                PutLE(d, 155 + 2 * (k - 1) - 4, CULng(pulses(k)) And &HFFFFUL, 2)
             Else
-                put(83 + 6 * (k - 1), CULng(pulses(k)) And &HFFFFFFUL, 3)
+                PutLE(d, 83 + 6 * (k - 1) - 4, CULng(pulses(k)) And &HFFFFFFUL, 3)
             End If
         Next
         For k As Integer = 9 To 16
-            put(131 + 3 * (k - 9), CULng(refPulses) And &HFFFFFFUL, 3)
-            put(171 + 2 * (k - 9), CULng(pulses(k)) And &HFFFFUL, 2)
+            PutLE(d, 131 + 3 * (k - 9) - 4, CULng(refPulses) And &HFFFFFFUL, 3)
+            PutLE(d, 171 + 2 * (k - 9) - 4, CULng(pulses(k)) And &HFFFFUL, 2)
         Next
-        put(187, CULng(runTime * 5000), 4)
-        put(191, CULng(Math.Round(rv(4) * 550)), 2)   ' RV5
-        put(194, 1000, 2)
-        put(196, If(running, CULng(refRate / 5), 0UL), 2)
+        PutLE(d, 187 - 4, CULng(runTime * 5000), 4)
+        PutLE(d, 191 - 4, CULng(Math.Round(rv(4) * 550)), 2)   ' RV5
+        PutLE(d, 194 - 4, 1000, 2)
+        PutLE(d, 196 - 4, If(running, CULng(refRate / 5), 0UL), 2)
         d(199 - 4) = CByte(90 + 15 * flapMoved)
         Return Frame(&H20, d)
     End Function
@@ -201,10 +188,7 @@ Public Class ControlComponent3Brinetor
             Dim v() As Double = {rateLo(k), rateHi(k), If(k = 0, refPulses, pulses(k)), runTime * 5000}
             If k = 0 Then v(0) = refRate : v(1) = refRate
             For j As Integer = 0 To 3
-                Dim x As Integer = CInt(Math.Min(v(j), &HFFFFFF))
-                For b As Integer = 0 To 2
-                    d(4 + 3 * (4 * k + j) + b) = CByte((x >> (8 * b)) And 255)
-                Next
+                PutLE(d, 4 + 3 * (4 * k + j), CInt(Math.Min(v(j), &HFFFFFF)), 3)
             Next
         Next
         Return Frame(AscW("E"c), d)
@@ -213,12 +197,12 @@ Public Class ControlComponent3Brinetor
     ' 'S': record count, then 319 records (tag: bit 7 polarity, bits 0-3 channel; 3-byte value) of RV1-3 and the flow.
     Private Function Scope(now As Double) As Byte()
         Dim d(1282) As Byte
-        d(0) = CByte(319 And 255) : d(1) = CByte(319 >> 8)
+        PutLE(d, 0, 319, 2)
         For r As Integer = 0 To 318
             Dim ch As Integer = r Mod 4
             Dim v As Integer = CInt(If(ch < 3, rv(ch) * 100, refRate * 10) * (1 + 0.1 * Math.Sin(now + r / 10.0)))
             d(4 + 4 * r) = CByte(ch Or If((r \ 4) Mod 2 = 1, &H80, 0))
-            d(5 + 4 * r) = CByte(v And 255) : d(6 + 4 * r) = CByte((v >> 8) And 255) : d(7 + 4 * r) = CByte((v >> 16) And 255)
+            PutLE(d, 5 + 4 * r, v, 3)
         Next
         Return Frame(AscW("S"c), d)
     End Function

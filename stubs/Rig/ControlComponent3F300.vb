@@ -33,11 +33,11 @@ Public Class ControlComponent3F300
         Dim names() As String = {"idle", "measure", "stop", "3", "analog", "5", "extremes", "scope", "8"}
         Dim c As Integer = req(1) And &HF
         Return If(c < names.Length, names(c), c.ToString()) & " par " & req(3).ToString("X2") &
-            " pulses " & (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16)) &
+            " pulses " & ReadLE(req, 4, 3) &
             " flag " & req(8) & " route " & ReadLE(req, 9, 7).ToString("X") &
             " pumps " & String.Join("/", Enumerable.Range(0, 6).Select(Function(i) Math.Round(((CInt(req(17 + 2 * i)) << 8) Or req(18 + 2 * i)) / 163.84))) &
-            " valve " & req(29).ToString("X2") & " " & (req(30) Or (CInt(req(31)) << 8)) & "/" & (req(32) Or (CInt(req(33)) << 8)) &
-            " reg " & req(37) & " filt " & (req(39) Or (CInt(req(40)) << 8)) & " ad " & req(41)
+            " valve " & req(29).ToString("X2") & " " & ReadLE(req, 30, 2) & "/" & ReadLE(req, 32, 2) &
+            " reg " & req(37) & " filt " & ReadLE(req, 39, 2) & " ad " & req(41)
     End Function
 
 
@@ -59,7 +59,7 @@ Public Class ControlComponent3F300
                 running = True : meter = req(3) And 7 : perMeter = (req(3) And &H10) <> 0
                 runTime = 0 : refPulses = 0
                 Array.Clear(pulses, 0, pulses.Length)
-                If (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16)) = &HFFFFF AndAlso meter < 5 Then
+                If ReadLE(req, 4, 3) = &HFFFFF AndAlso meter < 5 Then
                     flapMoved = Math.Max(0, meter - 1)   ' etalons 1+2 DIV1, 3-5 DIV2-4
                     flapBits = flapBits Or (1UL << (34 + flapMoved)) : flapStart = now
                 End If
@@ -76,7 +76,7 @@ Public Class ControlComponent3F300
 
     ' Regulating valves: mode 1 steps (bit 8, sign bit 128, VRZ1 = 7), mode 2 AD targets (bit 32), mode 3 (bit 16).
     Private Sub Valve(req As Byte())
-        Dim m As Integer = req(29), v As Integer = req(30) Or (CInt(req(31)) << 8)
+        Dim m As Integer = req(29), v As Integer = ReadLE(req, 30, 2)
         Dim n As Integer = (m And 7) - 1
         If m = 0 OrElse n < 0 Then Return
         If n = 6 Then n = 5
@@ -121,53 +121,48 @@ Public Class ControlComponent3F300
 
     Private Function Status(now As Double) As Byte()
         Dim d(222) As Byte   ' frame bytes 4..226
-        Dim put = Sub(at As Integer, v As ULong, n As Integer)
-                      For i As Integer = 0 To n - 1
-                          d(at - 4 + i) = CByte((v >> (8 * i)) And &HFFUL)
-                      Next
-                  End Sub
         Dim putF = Sub(at As Integer, v As Single)   ' reversed byte order (DekodujTlak Par 2)
                        Dim b As Byte() = BitConverter.GetBytes(v)
                        For i As Integer = 0 To 3 : d(at - 4 + i) = b(3 - i) : Next
                    End Sub
         Dim st As ULong = If(running, &H100UL Or CULng(meter), 0UL)
-        put(5, st, 4)
+        PutLE(d, 5 - 4, st, 4)
         d(9 - 4) = CByte(If(addressed, 2, 0))
-        put(10, (route And &HC3FFFFFFFFUL) Or flapBits, 5)
-        put(15, route >> 48 And &H3FUL, 2)
-        put(17, route And &HFFFFFFUL, 3)
+        PutLE(d, 10 - 4, (route And &HC3FFFFFFFFUL) Or flapBits, 5)
+        PutLE(d, 15 - 4, route >> 48 And &H3FUL, 2)
+        PutLE(d, 17 - 4, route And &HFFFFFFUL, 3)
         For i As Integer = 0 To 7
-            put(35 - 2 * i, CULng(AnalogWord(i)), 2)
-            put(37 + 2 * i, CULng(200 + 3 * i + Math.Round(15 * Math.Sin(now / 120 + i))), 2)
+            PutLE(d, 35 - 2 * i - 4, CULng(AnalogWord(i)), 2)
+            PutLE(d, 37 + 2 * i - 4, CULng(200 + 3 * i + Math.Round(15 * Math.Sin(now / 120 + i))), 2)
         Next
         For i As Integer = 0 To 1
             putF(53 + 4 * i, CSng(150 + 40 * i + 20 * Math.Sin(now / 45 + i) + speed.Sum() / 3))
             putF(61 + 4 * i, CSng(weight(i)))
         Next
-        put(69, CULng(refPulses) And &HFFFFFFUL, 3)
+        PutLE(d, 69 - 4, CULng(refPulses) And &HFFFFFFUL, 3)
         For i As Integer = 0 To 4
             d(74 + i - 4) = CByte(If(Math.Abs(rvTarget(i) - rv(i)) > 0.5, 1, 0) << 5)
         Next
         For i As Integer = 8 To 11
-            put(79 + 2 * (i - 8), CULng(AnalogWord(i)), 2)
+            PutLE(d, 79 + 2 * (i - 8) - 4, CULng(AnalogWord(i)), 2)
         Next
         For k As Integer = 1 To 8
             If perMeter Then
-                put(107 + 6 * (k - 1), CULng(refPulses) And &HFFFFFFUL, 3)
-                put(110 + 6 * (k - 1), CULng(runTime * 5000) And &HFFFFFFUL, 3)
-                put(179 + 2 * (k - 1), CULng(pulses(k)) And &HFFFFUL, 2)
+                PutLE(d, 107 + 6 * (k - 1) - 4, CULng(refPulses) And &HFFFFFFUL, 3)
+                PutLE(d, 110 + 6 * (k - 1) - 4, CULng(runTime * 5000) And &HFFFFFFUL, 3)
+                PutLE(d, 179 + 2 * (k - 1) - 4, CULng(pulses(k)) And &HFFFFUL, 2)
             Else
-                put(107 + 6 * (k - 1), CULng(pulses(k)) And &HFFFFFFUL, 3)
+                PutLE(d, 107 + 6 * (k - 1) - 4, CULng(pulses(k)) And &HFFFFFFUL, 3)
             End If
         Next
         For k As Integer = 9 To 16
-            put(155 + 3 * (k - 9), CULng(refPulses) And &HFFFFFFUL, 3)
-            put(195 + 2 * (k - 9), CULng(pulses(k)) And &HFFFFUL, 2)
+            PutLE(d, 155 + 3 * (k - 9) - 4, CULng(refPulses) And &HFFFFFFUL, 3)
+            PutLE(d, 195 + 2 * (k - 9) - 4, CULng(pulses(k)) And &HFFFFUL, 2)
         Next
-        put(211, CULng(runTime * 5000), 4)
-        put(215, If(running, CULng(meter + 1), 0UL), 2)
-        put(218, 1000, 2)
-        put(220, CULng(refRate * 1000 / 5000), 2)
+        PutLE(d, 211 - 4, CULng(runTime * 5000), 4)
+        PutLE(d, 215 - 4, If(running, CULng(meter + 1), 0UL), 2)
+        PutLE(d, 218 - 4, 1000, 2)
+        PutLE(d, 220 - 4, CULng(refRate * 1000 / 5000), 2)
         d(223 - 4) = CByte(Math.Min(255, (now - flapStart) * 1000 / 20))
         Return Frame(&H20, d)
     End Function
@@ -189,8 +184,7 @@ Public Class ControlComponent3F300
     Private Function Extremes() As Byte()
         Dim d(199) As Byte
         For i As Integer = 0 To 11
-            d(4 * i) = CByte(lo(i) And 255) : d(4 * i + 1) = CByte(lo(i) >> 8)
-            d(4 * i + 2) = CByte(hi(i) And 255) : d(4 * i + 3) = CByte(hi(i) >> 8)
+            PutLE(d, 4 * i, lo(i), 2) : PutLE(d, 4 * i + 2, hi(i), 2)
         Next
         Return Frame(AscW("E"c), d)
     End Function
@@ -198,12 +192,12 @@ Public Class ControlComponent3F300
     ' 'S': byte count, then 320 records (tag: bit 7 trace, bits 0-3 channel; 3-byte value) of RV1 and the flow.
     Private Function Scope(now As Double) As Byte()
         Dim d(1283) As Byte
-        d(0) = CByte(1280 And 255) : d(1) = CByte(1280 >> 8)
+        PutLE(d, 0, 1280, 2)
         For r As Integer = 0 To 319
             Dim ch As Integer = r Mod 2
             Dim v As Integer = CInt(If(ch = 0, rv(0) * 100, refRate * 10) * (1 + 0.1 * Math.Sin(now + r / 10.0)))
             d(4 + 4 * r) = CByte(ch Or If((r \ 2) Mod 2 = 1, &H80, 0))
-            d(5 + 4 * r) = CByte(v And 255) : d(6 + 4 * r) = CByte((v >> 8) And 255) : d(7 + 4 * r) = CByte((v >> 16) And 255)
+            PutLE(d, 5 + 4 * r, v, 3)
         Next
         Return Frame(AscW("S"c), d)
     End Function

@@ -47,13 +47,6 @@ Public Class ControlComponent_Bravotia2014
         Return Stav()
     End Function
 
-
-    Private Shared Sub Daj(d As Byte(), at As Integer, v As ULong, n As Integer)
-        For i As Integer = 0 To n - 1
-            d(at + i) = CByte((v >> (8 * i)) And 255)
-        Next
-    End Sub
-
     Private Function Otv(n As Integer) As Boolean
         Return If(n < 40, (Kohuty >> n) And 1UL, (KohutyH >> (n - 40)) And 1UL) <> 0
     End Function
@@ -145,22 +138,22 @@ Public Class ControlComponent_Bravotia2014
     Private Function Stav() As Byte()
         Dim d(243) As Byte, s As Double = (Date.Now - t0).TotalSeconds
         Dim st As ULong = If(Bezi AndAlso Etalon < 7, &H100UL Or CULng(Etalon), 0UL) Or If(Date.Now < StopDo, &H2000UL, 0UL)
-        Daj(d, 1, st, 4)
+        PutLE(d, 1, st, 4)
         d(5) = If(Adresy, 2, 0)
         Dim vyst As ULong = Kohuty And Not &H7C000000UL
         For i As Integer = 0 To 4
             If Klapka(i) > 0.5 Then vyst = vyst Or (1UL << (26 + i))
         Next
-        Daj(d, 6, vyst, 5)
-        Daj(d, 11, KohutyH, 4)
-        Daj(d, 28, CULng(&HF0 Or If(Bezi, 1, 0)), 4)                     ' inputs
+        PutLE(d, 6, vyst, 5)
+        PutLE(d, 11, KohutyH, 4)
+        PutLE(d, 28, CULng(&HF0 Or If(Bezi, 1, 0)), 4)                     ' inputs
         For i As Integer = 0 To 15
             Dim a As Integer = Analog(i)
-            Daj(d, 32 + 2 * i, CULng(a), 2)
+            PutLE(d, 32 + 2 * i, CULng(a), 2)
             Min(i) = Math.Min(Min(i), a) : Max(i) = Math.Max(Max(i), a)
         Next
         For i As Integer = 0 To 7                                           ' temperatures, raw 0.1 degC
-            Daj(d, 64 + 2 * i, CULng(200 + 15 * Math.Sin(s / 120 + i) + 2 * i), 2)
+            PutLE(d, 64 + 2 * i, CULng(200 + 15 * Math.Sin(s / 120 + i) + 2 * i), 2)
         Next
         For i As Integer = 0 To 3                                           ' pressures, float32 big-endian
             Dim p As Single = CSng(50 + 3 * (Pumpy(0) + Pumpy(1) + Pumpy(2) + Pumpy(3)) / (i + 1) + 2 * Math.Sin(s / 30 + i))
@@ -168,28 +161,28 @@ Public Class ControlComponent_Bravotia2014
             Array.Reverse(b)
             b.CopyTo(d, 80 + 4 * i)
         Next
-        Daj(d, 96, CULng(Pulzy) And &HFFFFFFUL, 3)
-        Daj(d, 99, CULng(Pulzy2) And &HFFFFFFUL, 3)
+        PutLE(d, 96, CULng(Pulzy) And &HFFFFFFUL, 3)
+        PutLE(d, 99, CULng(Pulzy2) And &HFFFFFFUL, 3)
         For i As Integer = 0 To 7
             d(104 + i) = CByte(StavRV(i) << 5)
         Next
         For i As Integer = 0 To 7                                           ' channels 1-8: count, time /5000 s
             If (Metoda And &H10) <> 0 Then
-                Daj(d, 112 + 6 * i, CULng(Merace(i)) And &HFFFFFFUL, 3)
-                Daj(d, 115 + 6 * i, CULng(Tiky) And &HFFFFFFUL, 3)
+                PutLE(d, 112 + 6 * i, CULng(Merace(i)) And &HFFFFFFUL, 3)
+                PutLE(d, 115 + 6 * i, CULng(Tiky) And &HFFFFFFUL, 3)
             Else
-                Daj(d, 112 + 6 * i, CULng(Merace(i)) And &HFFFFFFUL, 3)
+                PutLE(d, 112 + 6 * i, CULng(Merace(i)) And &HFFFFFFUL, 3)
             End If
-            Daj(d, 184 + 2 * i, CULng(Merace(i)) And &HFFFFUL, 2)
-            Daj(d, 160 + 3 * i, CULng(Merace(8 + i)) And &HFFFFFFUL, 3)
-            Daj(d, 200 + 2 * i, CULng(Merace(8 + i)) And &HFFFFUL, 2)
+            PutLE(d, 184 + 2 * i, CULng(Merace(i)) And &HFFFFUL, 2)
+            PutLE(d, 160 + 3 * i, CULng(Merace(8 + i)) And &HFFFFFFUL, 3)
+            PutLE(d, 200 + 2 * i, CULng(Merace(8 + i)) And &HFFFFUL, 2)
         Next
-        Daj(d, 216, CULng(Tiky), 4)
-        Daj(d, 220, If(Bezi, CULng(Etalon + 1), 0UL), 2)
-        Daj(d, 223, 5000, 2)
-        Daj(d, 225, CULng(PulzyZaSek * If(Bezi, 1, 0)), 2)
-        Daj(d, 232, CULng(90 + 30 * (1 - Pumpy(0) / 100)), 2)             ' flap time, ms
-        Daj(d, 236, CULng(Tiky / 5), 4)                                     ' reference time, ms
+        PutLE(d, 216, CULng(Tiky), 4)
+        PutLE(d, 220, If(Bezi, CULng(Etalon + 1), 0UL), 2)
+        PutLE(d, 223, 5000, 2)
+        PutLE(d, 225, CULng(PulzyZaSek * If(Bezi, 1, 0)), 2)
+        PutLE(d, 232, CULng(90 + 30 * (1 - Pumpy(0) / 100)), 2)             ' flap time, ms
+        PutLE(d, 236, CULng(Tiky / 5), 4)                                     ' reference time, ms
         Return Frame(&H20, d)
     End Function
 
@@ -208,7 +201,7 @@ Public Class ControlComponent_Bravotia2014
     Private Function Extremy() As Byte()
         Dim d(198) As Byte
         For i As Integer = 0 To 15
-            Daj(d, 4 * i, CULng(Math.Max(0, Min(i))), 2) : Daj(d, 4 * i + 2, CULng(Max(i)), 2)
+            PutLE(d, 4 * i, CULng(Math.Max(0, Min(i))), 2) : PutLE(d, 4 * i + 2, CULng(Max(i)), 2)
             Min(i) = Integer.MaxValue : Max(i) = 0
         Next
         Return Frame(Asc("E"), d)
@@ -217,7 +210,7 @@ Public Class ControlComponent_Bravotia2014
     ' 'S': record count, then 4-byte records (flap, on/off in bit 7) of the flap switchings since the last reset.
     Private Function Scope() As Byte()
         Dim d(1282) As Byte, n As Integer = Math.Min(Udalosti.Count, 300)
-        Daj(d, 0, CULng(n), 2)
+        PutLE(d, 0, CULng(n), 2)
         For i As Integer = 0 To n - 1
             d(4 + 4 * i) = CByte(Udalosti(i)(0) Or (Udalosti(i)(1) << 7))
         Next
@@ -228,7 +221,7 @@ Public Class ControlComponent_Bravotia2014
     Private Function Prepinace() As Byte()
         Dim d(351) As Byte
         For i As Integer = 0 To 71
-            Daj(d, 4 * If(i < 8, 8 + i, 16 + i), Prepnutia(i), 4)
+            PutLE(d, 4 * If(i < 8, 8 + i, 16 + i), Prepnutia(i), 4)
         Next
         Return Frame(Asc("D"), d)
     End Function

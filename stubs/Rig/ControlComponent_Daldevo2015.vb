@@ -28,13 +28,13 @@ Public Class ControlComponent_Daldevo2015
         names.TryGetValue(cmd, name)
         Dim s As String = "cmd " & cmd & " " & If(name, "?") & ", par " & req(3).ToString("X2")
         Select Case req(7)
-            Case 1 : s &= ", valves " & Block(req).ToString("X")
+            Case 1 : s &= ", valves " & ReadLE(req, 8, 7).ToString("X")
             Case 2 : s &= ", meter addresses " & req(8) & "," & req(9) & "," & req(10) & "," & req(11)
             Case 3 : s &= ", filter " & String.Join(",", FilterOf(req))
         End Select
-        If cmd = 1 Then s &= ", pulses " & (req(4) Or (CInt(req(5)) << 8) Or (CInt(req(6)) << 16))
+        If cmd = 1 Then s &= ", pulses " & ReadLE(req, 4, 3)
         s &= ", heslo " & req(15) & ", speed " & ((CInt(req(16)) << 8 Or req(17)) / 163.84).ToString("0.0") & "/" & ((CInt(req(18)) << 8 Or req(19)) / 163.84).ToString("0.0") & " %"
-        If req(20) <> 0 Then s &= ", valve " & req(20) & " code " & req(21).ToString("X2") & " " & Word(req, 22) & "/" & Word(req, 24)
+        If req(20) <> 0 Then s &= ", valve " & req(20) & " code " & req(21).ToString("X2") & " " & ReadLE(req, 22, 2) & "/" & ReadLE(req, 24, 2)
         Return s & ", DIV threshold " & req(32) & ", stab " & req(33) & ", HF " & req(34)
     End Function
 
@@ -44,7 +44,7 @@ Public Class ControlComponent_Daldevo2015
         speed = (CInt(req(16)) << 8 Or req(17)) / 163.84
         Select Case req(7)
             Case 1
-                Dim r As ULong = Block(req)
+                Dim r As ULong = ReadLE(req, 8, 7)
                 For b As Integer = 0 To 55
                     If ((r Xor route) >> b And 1UL) <> 0 Then switches(b) += 1UI
                 Next
@@ -52,7 +52,7 @@ Public Class ControlComponent_Daldevo2015
             Case 2 : addressesKnown = True
             Case 3 : filter = FilterOf(req)
         End Select
-        If req(20) <> 0 Then Regulate(req(20), req(21), Word(req, 22), Word(req, 24))
+        If req(20) <> 0 Then Regulate(req(20), req(21), ReadLE(req, 22, 2), ReadLE(req, 24, 2))
         Select Case cmd
             Case 1
                 measuring = True : etalon = req(3) And 7 : runTime = 0 : pulses = 0
@@ -103,15 +103,15 @@ Public Class ControlComponent_Daldevo2015
     Private Function Status() As Byte()
         Dim d(276 - 1) As Byte
         Dim st As ULong = CULng(etalon) Or If(measuring, &H100UL, 0UL) Or If(addressesKnown, &H200000000UL, 0UL)
-        Put(d, 5, st, 5)
-        Put(d, 10, route, 6)
+        PutLE(d, 5 - 4, st, 5)
+        PutLE(d, 10 - 4, route, 6)
         For i As Integer = 0 To 7
             Dim a As Integer = Analog(i)
-            Put(d, 32 + 2 * i, CULng(a), 2)
+            PutLE(d, 32 + 2 * i - 4, CULng(a), 2)
             If a < low(i) OrElse low(i) = 0 Then low(i) = a
             If a > high(i) Then high(i) = a
             ' temperatures in 1/1000 degC, as the control's default calibration reads them
-            Put(d, 48 + 2 * i, CULng(20000 + 100 * i + 500 * Math.Sin(Seconds() / 20 + i)), 2)
+            PutLE(d, 48 + 2 * i - 4, CULng(20000 + 100 * i + 500 * Math.Sin(Seconds() / 20 + i)), 2)
         Next
         For i As Integer = 0 To 3   ' pressures in kPa as big-endian IEEE singles; each open valve adds 0.5 kPa
             Dim p As Single = CSng(100 + 20 * i + 0.5 * BitCount(route) + 0.3 * Math.Sin(Seconds() / 7 + i))
@@ -119,12 +119,12 @@ Public Class ControlComponent_Daldevo2015
             Array.Reverse(f)
             f.CopyTo(d, 64 + 4 * i - 4)
         Next
-        Put(d, 80, CULng(pulses), 3)
+        PutLE(d, 80 - 4, CULng(pulses), 3)
         For i As Integer = 0 To 4
             d(88 + i - 4) = If(Math.Abs(target(i) - position(i)) > 1, CByte(1 << 5), CByte(0))
         Next
-        Put(d, 256, CULng(runTime * 5000), 4)
-        Put(d, 260, If(measuring, 1UL, 0UL), 3)
+        PutLE(d, 256 - 4, CULng(runTime * 5000), 4)
+        PutLE(d, 260 - 4, If(measuring, 1UL, 0UL), 3)
         Return Frame(&H20, d)
     End Function
 
@@ -146,8 +146,8 @@ Public Class ControlComponent_Daldevo2015
     Private Function Extremes() As Byte()
         Dim d(199 - 1) As Byte
         For i As Integer = 0 To 7
-            Put(d, 4 + 4 * i, CULng(low(i)), 2)
-            Put(d, 6 + 4 * i, CULng(high(i)), 2)
+            PutLE(d, 4 * i, CULng(low(i)), 2)
+            PutLE(d, 2 + 4 * i, CULng(high(i)), 2)
         Next
         Return Frame(AscW("E"), d)
     End Function
@@ -167,11 +167,11 @@ Public Class ControlComponent_Daldevo2015
             Dim c As Integer = Array.IndexOf(nextAt, nextAt.Min())
             level(c) = 1 - level(c)
             d(4 + 4 * n) = CByte(c Or (level(c) << 7))   ' frame index 8 + 4n
-            Put(d, 9 + 4 * n, CULng(nextAt(c)) And &HFFFFFFUL, 3)
+            PutLE(d, 5 + 4 * n, CULng(nextAt(c)) And &HFFFFFFUL, 3)
             nextAt(c) += period(c)
             n += 1
         Loop
-        Put(d, 4, CULng(n), 2)
+        PutLE(d, 0, CULng(n), 2)
         Return Frame(AscW("S"), d)
     End Function
 
@@ -179,32 +179,13 @@ Public Class ControlComponent_Daldevo2015
     Private Function Counters() As Byte()
         Dim d(352 - 1) As Byte
         For k As Integer = 0 To 87
-            Put(d, 4 + 4 * k, switches(k), 4)
+            PutLE(d, 4 * k, switches(k), 4)
         Next
         Return Frame(AscW("C"), d)
     End Function
 
-    ' Writes value little-endian at the frame index at (the data starts at frame index 4).
-    Private Shared Sub Put(d As Byte(), at As Integer, value As ULong, count As Integer)
-        For i As Integer = 0 To count - 1
-            d(at - 4 + i) = CByte((value >> (8 * i)) And &HFFUL)
-        Next
-    End Sub
-
-    Private Shared Function Block(req As Byte()) As ULong
-        Dim r As ULong = 0
-        For i As Integer = 0 To 6
-            r = r Or (CULng(req(8 + i)) << (8 * i))
-        Next
-        Return r
-    End Function
-
     Private Shared Function FilterOf(req As Byte()) As Byte()
         Return {req(4), req(5), req(6), req(8), req(9), req(10), req(11), req(12)}
-    End Function
-
-    Private Shared Function Word(req As Byte(), at As Integer) As Integer
-        Return req(at) Or (CInt(req(at + 1)) << 8)
     End Function
 
     Private Shared Function BitCount(v As ULong) As Integer
