@@ -1,9 +1,10 @@
 ' Stand-in for the test rig as ControlCom2panel (001_ControlCom2VB) talks to it: decodes the control's 32-byte
 ' request (10 cmd len par parametre(3) 0 flag map(5) heslo pump(2,BE) rv(5) priznak offs(2) regk 0 kfilter(2)
 ' mkonc sumLo sumHi) and answers with the 166-byte status frame, or with the K (DIV samples, 255 bytes), E (extremes,
-' 205 bytes) or S (scope edges, 1289 bytes) frame the request asks for. Every value comes from the requests received
-' and the time: valves and pumps follow the commanded map, the regulating valves move toward their command, the
-' meter pulses and the time counter run while a measurement runs, analogs, temperatures and pressures drift smoothly.
+' 205 bytes) or S (scope edges, 1289 bytes) frame the request asks for. From the requests received and the time:
+' valves and pumps follow the commanded map, the regulating valves move toward their command, the meter pulses and
+' the time counter run while a measurement runs, analogs, temperatures and pressures drift smoothly. Fixed: Stat4 2,
+' v2 10000, divTime 10 (also first in K and E), 319 S records; RS485 errors and the other bytes 0.
 Public Class ControlCom2panel
     Implements IRigControl
 

@@ -4,7 +4,8 @@
 ' samples ('K', 255 bytes), the extremes ('E', 214 bytes) or the scope records ('S', 1289 bytes). Valves and pumps
 ' follow the commanded route, the regulating valves move towards their commands, a start opens the flap of its
 ' reference meter and a stop closes it, pulses and the time counter run while a measurement runs and stop on stop,
-' temperatures and pressures drift with the time.
+' temperatures and pressures drift with the time. Fixed: Otacky 1000, 319 'S' records; RS485 errors and the other
+' bytes 0.
 Public Class ControlComponent3Brinetor
     Implements IRigControl
 

@@ -3,7 +3,8 @@
 ' speeds, valve move, AD limit, filter, stabilisation, short pulses, sum) and answers with the status reply (type
 ' &H20, length &HE0, 229 bytes), the flap samples ('K'), the extremes ('E') or the scope records ('S'). Valves and
 ' pumps follow the commanded route, the regulating valves and flaps move towards their commands, pulses, time and
-' weights run while a measurement runs and stop on stop, temperatures and pressures drift with the time.
+' weights run while a measurement runs and stop on stop, temperatures and pressures drift with the time. Fixed: v2
+' 1000 (byte 218), the 'S' byte count 1280; RS485 errors and the other bytes 0.
 Public Class ControlComponent3F300
     Implements IRigControl
 

@@ -1,7 +1,8 @@
 ' Stands in for the test rig of ControlComponent_Bravotia2014 (the device behind its serial port): it keeps the route,
 ' pump speeds, regulating valves, flaps, balances and the measurement that the 41-byte requests command, lets them
 ' move with time, and answers each request: the 250-byte status (type 0x20), the 'K' DIV block (command 4), the
-' switch counters (type 'D', command 9), and short 'E'/'S' frames for commands 6/7.
+' switch counters (type 'D', command 9), and short 'E'/'S' frames for commands 6/7. Fixed: inputs 4-7 on, v2 5000;
+' RS485 errors and the other bytes 0.
 Public Class ControlComponent_Bravotia2014
     Implements IRigControl
 

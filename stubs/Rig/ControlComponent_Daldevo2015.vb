@@ -3,8 +3,8 @@
 ' valve code, 2 set-points, PriznakV, offset, RegKonst, filter, DIV threshold, stab time, HF, sum) and answers with
 ' the 282-byte status reply (type 20h, fields at the control's Module1 positions, outputs 6 bytes), or with 'K' (DIV
 ' samples), 'E' (extremes), 'S' (scope records) or 'C' (switch counters) when asked. Valves follow the commanded route,
-' regulating valves move toward their set-points, pulses and the time tag run only while a measurement runs; every
-' value comes from the requests and the clock.
+' regulating valves move toward their set-points, pulses and the time tag run only while a measurement runs,
+' analogs, temperatures and pressures drift with the clock; RS485 errors and the other bytes stay 0.
 Public Class ControlComponent_Daldevo2015
     Implements IRigControl
 
