@@ -25,12 +25,6 @@ Public Class ControlComponent_Bravotia2014Tests
         Return line.Receive(41)
     End Function
 
-    Private Shared Function Part(b As Byte(), at As Integer, n As Integer) As Byte()
-        Dim p(n - 1) As Byte
-        Array.Copy(b, at, p, 0, n)
-        Return p
-    End Function
-
     Private Shared Function Status(Optional bit8 As Boolean = True) As Byte()
         Dim d(243) As Byte
         d(1) = 3 : d(2) = If(bit8, 1, 0) : d(5) = 2      ' status &H103 (etalon 3 measuring), Stat4 bit 1
@@ -47,7 +41,7 @@ Public Class ControlComponent_Bravotia2014Tests
             Dim c = Panel(line)
             c.SendCommand(0, 0, &H5204UL, &H1801UL, New UInteger() {0, 0}, 0, 0, New Single() {100, 0, 0, 0, 0, 0}, 0, 0, 0)
             Dim req As Byte() = Tick(c, line, Nothing)
-            Assert.Equal(New Byte() {&H10, 0, 36}, Part(req, 0, 3))
+            Assert.Equal(New Byte() {&H10, 0, 36}, req.Take(3).ToArray())
             Assert.True(Rig.Framing.SumOk(req))
             Assert.Equal(1, req(10))                     ' route follows
             Assert.Equal(&H5204UL, Rig.Framing.ReadLE(req, 11, 5))
@@ -75,11 +69,11 @@ Public Class ControlComponent_Bravotia2014Tests
             Assert.Equal(3 Or 8 Or &H10 Or &H20, CInt(req(3)))
             Assert.Equal(100000UL, Rig.Framing.ReadLE(req, 4, 3))
             Assert.Equal(50000UL, Rig.Framing.ReadLE(req, 7, 3))
-            Assert.Equal(New Byte() {2, 32, 205, 0, 51, 1}, Part(req, 25, 6))   ' RV2 band 40..60 % of 0..512
-            Assert.Equal(New Byte() {15, 0, 7, 0, 1}, Part(req, 32, 5))
+            Assert.Equal(New Byte() {2, 32, 205, 0, 51, 1}, req.Skip(25).Take(6).ToArray())   ' RV2 band 40..60 % of 0..512
+            Assert.Equal(New Byte() {15, 0, 7, 0, 1}, req.Skip(32).Take(5).ToArray())
             c.SendCommand(2, 0, 0, 0, New UInteger() {0, 0}, 0, 0, New Single() {0, 0, 0, 0, 0, 0}, 0, 0, &H9F)
             req = Tick(c, line, Status())
-            Assert.Equal(New Byte() {2, 36, &H9F}, Part(req, 1, 3))
+            Assert.Equal(New Byte() {2, 36, &H9F}, req.Skip(1).Take(3).ToArray())
 
             c.SendCommand(9, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0)
             Assert.Equal(9, Tick(c, line, Status())(1))
@@ -121,7 +115,7 @@ Public Class ControlComponent_Bravotia2014Tests
             click(c.Button10)                            ' flap Kl1 closed: start on DIV1
             Assert.False(c.Button10.Enabled)
             req = Tick(c, line, Status())
-            Assert.Equal(New Byte() {1, 36, 1 Or 8}, Part(req, 1, 3))
+            Assert.Equal(New Byte() {1, 36, 1 Or 8}, req.Skip(1).Take(3).ToArray())
             Assert.True(c.Button10.Enabled)
             click(c.picEtal3)
             Assert.Equal(3, Tick(c, line, Status())(3) And 7)

@@ -2,12 +2,6 @@
 ' exchange is one MakeExtCom(True), the call Timer1's Tick makes: it reads the last reply and sends the next request.
 Public Class ControlComponent_Daldevo2015Tests
 
-    Private Shared Function Part(b As Byte(), start As Integer, count As Integer) As Byte()
-        Dim r(count - 1) As Byte
-        Array.Copy(b, start, r, 0, count)
-        Return r
-    End Function
-
     Private Class Rig
         Implements IDisposable
         Public ReadOnly Line As New SerialLine()
@@ -60,7 +54,7 @@ Public Class ControlComponent_Daldevo2015Tests
     Public Sub TimerExchangeSendsTheRequestAndShowsTheStatusReply()
         Using r As New Rig()
             Dim req As Byte() = r.Tick()
-            Assert.Equal(New Byte() {&H10, 0, 32}, Part(req, 0, 3))
+            Assert.Equal(New Byte() {&H10, 0, 32}, req.Take(3).ToArray())
             Dim st As Byte() = Status(&H200000103UL, &H200UL, 21500, 123.4F)
             r.Tick(st)
             Assert.Equal(&H200000103UL, r.Ctl.StatusP)
@@ -79,15 +73,15 @@ Public Class ControlComponent_Daldevo2015Tests
             Dim filt As UInteger() = {1, 2, 3, 4, 5, 6, 7, 8}
             r.Ctl.SendCommand(1, 2, &H5UL, New UInteger() {100000, 50000}, 1 Or 4, filt, New Single() {0, 0, 0, 0}, 15, 0, 0)
             Dim req As Byte() = r.Tick()
-            Assert.Equal(New Byte() {1, 32, &H19, &HA0, &H86, 1, 1, 5}, Part(req, 1, 8))   ' etalon 2-1, methods 8|10h
+            Assert.Equal(New Byte() {1, 32, &H19, &HA0, &H86, 1, 1, 5}, req.Skip(1).Take(8).ToArray())   ' etalon 2-1, methods 8|10h
             Assert.Equal(15, req(29))
             r.Ctl.SendCommand(16, 0, 0, New UInteger() {0, 0}, 0, New UInteger() {0, 100, 0, 200, 100, 0, 100, 100}, New Single() {0, 0, 0, 0}, 0, 0, 0)
             req = r.Tick(Status(0, 5, 0, 0))
-            Assert.Equal(New Byte() {16, 32}, Part(req, 1, 2))
-            Assert.Equal(New Byte() {0, 100, 0, 3, 200, 100, 0, 100, 100}, Part(req, 4, 9))
+            Assert.Equal(New Byte() {16, 32}, req.Skip(1).Take(2).ToArray())
+            Assert.Equal(New Byte() {0, 100, 0, 3, 200, 100, 0, 100, 100}, req.Skip(4).Take(9).ToArray())
             r.Ctl.SendCommand(2, 0, 0, New UInteger() {0, 0}, 0, filt, New Single() {0, 0, 0, 0}, 0, 0, 159)
             req = r.Tick(Status(0, 5, 0, 0))
-            Assert.Equal(New Byte() {2, 32, 159}, Part(req, 1, 3))
+            Assert.Equal(New Byte() {2, 32, 159}, req.Skip(1).Take(3).ToArray())
         End Using
     End Sub
 
@@ -95,12 +89,12 @@ Public Class ControlComponent_Daldevo2015Tests
     Public Sub ValveMoveModesGiveValveCodeAndSetPoints()
         Using r As New Rig()
             r.Ctl.ValveMove(2, 1, New Single() {-0.8, 0}, 0)
-            Assert.Equal(New Byte() {2, 8 Or 128, 16, 0}, Part(r.Tick(), 20, 4))
+            Assert.Equal(New Byte() {2, 8 Or 128, 16, 0}, r.Tick().Skip(20).Take(4).ToArray())
             r.Ctl.ValveMove(1, 2, New Single() {48, 52}, 0)
-            Assert.Equal(New Byte() {1, 32, 246, 0, 10, 1}, Part(r.Tick(Status(0, 0, 0, 0)), 20, 6))
+            Assert.Equal(New Byte() {1, 32, 246, 0, 10, 1}, r.Tick(Status(0, 0, 0, 0)).Skip(20).Take(6).ToArray())
             r.Ctl.ValveMove(3, 3, New Single() {490, 510}, 0)
             Dim req As Byte() = r.Tick(Status(0, 0, 0, 0))
-            Assert.Equal(New Byte() {3, 16}, Part(req, 20, 2))
+            Assert.Equal(New Byte() {3, 16}, req.Skip(20).Take(2).ToArray())
             Assert.Equal(6423UL, Global.Rig.Framing.ReadLE(req, 22, 2))
         End Using
     End Sub
@@ -154,7 +148,7 @@ Public Class ControlComponent_Daldevo2015Tests
             r.Raise("picK1", "OnClick", EventArgs.Empty)
             r.Raise("picK40", "OnClick", EventArgs.Empty)
             Dim req As Byte() = r.Tick(Status(0, 0, 0, 0))
-            Assert.Equal(New Byte() {1, 1, 0, 0, 0, &H80}, Part(req, 7, 6))   ' selector 1, bits 0 and 39
+            Assert.Equal(New Byte() {1, 1, 0, 0, 0, &H80}, req.Skip(7).Take(6).ToArray())   ' selector 1, bits 0 and 39
             Dim left As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0), right As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
             r.Raise("GaugeIndicatorP1", "OnMouseClick", left)
             r.Raise("GaugeIndicatorP1", "OnMouseClick", right)
