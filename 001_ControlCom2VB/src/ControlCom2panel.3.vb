@@ -98,7 +98,7 @@ Partial Public Class ControlCom2panel
 
             ' kontrola kompletnosti sprav
             If (Bufer(3) = &H20) And (Bufer(2) <> &HA1) Then Exit Sub
-            If (Bufer(0) <> &H10) And (Bufer(1) <> &H1) Then Exit Sub
+            If (Bufer(0) <> &H10) Or (Bufer(1) <> &H1) Then Exit Sub
 
             If (DajAn = 2) And (Bufer(3) <> Asc("K")) Then Exit Sub
             If (DajExt = 2) And (Bufer(3) <> Asc("E")) Then Exit Sub
@@ -311,7 +311,7 @@ Partial Public Class ControlCom2panel
         With SerialPort1
             .DiscardInBuffer()
         End With
-        lblIndikCom.BackColor = Color.Red
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() lblIndikCom.BackColor = Color.Red))
 
     End Sub
 
