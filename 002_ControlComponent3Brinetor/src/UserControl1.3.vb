@@ -174,7 +174,7 @@ Partial Public Class UserControl1
             ' indicator marks the line error.
             .DiscardInBuffer()
         End With
-        lblIndikCom.BackColor = Color.Red
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() lblIndikCom.BackColor = Color.Red))
     End Sub
     '-----------------------------------------------------
     Private Function ReadUInt16(ByVal Bufer() As Byte, ByVal zac As UInt32) As UInt32
