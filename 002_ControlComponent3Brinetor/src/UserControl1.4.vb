@@ -49,6 +49,7 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        On Error Resume Next
         With SerialPort1
             ' Clearing first keeps an earlier error from being reported after this port change.
             Err.Clear()
