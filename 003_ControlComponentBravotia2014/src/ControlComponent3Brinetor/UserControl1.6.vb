@@ -373,12 +373,14 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
-        ' A failure to open or close the log is silently ignored, and the checkbox stays checked.
+        ' A failure to close the log is silently ignored. If the log cannot be opened, the
+        ' checkbox is cleared.
         On Error Resume Next
         If CheckBox4.Checked = True Then
             ' File number 2 stays open in append mode while the box is checked. No other FileOpen
             ' may use number 2 during that time.
             FileOpen(2, "c:\skus\commands.txt", OpenMode.Append, OpenAccess.Write)
+            If Err.Number <> 0 Then CheckBox4.Checked = False
         Else
             FileClose(2)
         End If
