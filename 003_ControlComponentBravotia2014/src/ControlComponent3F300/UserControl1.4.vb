@@ -198,7 +198,7 @@ Partial Public Class UserControl1
         With SerialPort1
             .DiscardInBuffer()
         End With
-        lblIndikCom.BackColor = Color.Red
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() lblIndikCom.BackColor = Color.Red))
     End Sub
 
     ''' <summary>
