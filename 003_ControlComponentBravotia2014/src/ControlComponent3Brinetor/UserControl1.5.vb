@@ -35,7 +35,7 @@ Partial Public Class UserControl1
             Label26.Text = Str(MeraciaDlzka)
             lblIndikComR.BackColor = Color.Cyan
             If (Buffer(3) = &H20) And (Buffer(2) <> &HD0) Then Exit Sub ' pekny *
-            If (Buffer(0) <> 16) And (Buffer(1) <> 1) Then Exit Sub ' nerozumiem
+            If (Buffer(0) <> 16) Or (Buffer(1) <> 1) Then Exit Sub ' nerozumiem
             ' While a request is pending (state 2), only the reply of the matching type is
             ' accepted. Other telegrams are dropped until it arrives.
             If (DajAn = 2) And (Buffer(3) <> &H4B) Then Exit Sub

@@ -408,7 +408,7 @@ Partial Public Class UserControl1
             lblIndikComR.BackColor = Color.Cyan
 
             If (Bufer(3) = &H20) And (Bufer(2) <> ((DlzkaVstupSpr - 5) And 255)) Then Exit Sub
-            If (Bufer(0) <> &H10) And (Bufer(1) <> &H1) Then Exit Sub
+            If (Bufer(0) <> &H10) Or (Bufer(1) <> &H1) Then Exit Sub
             If (DajAn = 2) And (Bufer(3) <> Asc("K")) Then Exit Sub
             If (DajExt = 2) And (Bufer(3) <> Asc("E")) Then Exit Sub
             If (DajScope = 2) And (Bufer(3) <> Asc("S")) Then Exit Sub
