@@ -403,7 +403,7 @@ Partial Public Class UserControl1
             ' Received data is dropped after a port error, so the next read starts on new bytes.
             .DiscardInBuffer()
         End With
-        lblIndikCom.BackColor = Color.Red
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() lblIndikCom.BackColor = Color.Red))
     End Sub
 
     ''' <summary>

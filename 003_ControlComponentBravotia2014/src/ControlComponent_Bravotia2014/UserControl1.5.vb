@@ -222,7 +222,7 @@ L0:
         With SerialPort1
             .DiscardInBuffer()
         End With
-        lblIndikCom.BackColor = Color.Red
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() lblIndikCom.BackColor = Color.Red))
     End Sub
 #Region "Konverzne rutiny"
     Private Function CVI(ByVal Bufer() As Byte, ByVal zac As UInt32) As UInt32
