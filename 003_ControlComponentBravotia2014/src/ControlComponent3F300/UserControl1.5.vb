@@ -333,6 +333,7 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        On Error Resume Next
         Dim Port As IO.Ports.SerialPort
         Port = SerialPort1
         ' Val returns 0 for text without a leading number, which gives "COM0". The "#0" format

@@ -316,7 +316,7 @@ Partial Public Class UserControl1
 
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
-
+        On Error Resume Next
         Err.Clear()
         With SerialPort1
             ' Val gives 0 for empty or non-numeric text, which yields the name COM0.

@@ -440,6 +440,7 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        On Error Resume Next
         With SerialPort1
             CisloPortu = CType(Val(TextBox1.Text), UInteger)
             ' SerialPort rejects a PortName change while open, so it is closed first. Example: 3
