@@ -349,12 +349,13 @@ Partial Public Class UserControl1
         Port = Nothing
     End Sub
     Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
-        ' Errors while opening or closing file number 2, such as a missing c:\skus folder, are
-        ' ignored.
+        ' Errors while closing file number 2 are ignored. If it cannot be opened, such as with a
+        ' missing c:\skus folder, the checkbox is cleared.
         On Error Resume Next
         If CheckBox4.Checked Then
             ' Append mode keeps earlier log lines when logging is switched on again.
             FileOpen(2, "c:\skus\commands.txt", OpenMode.Append, OpenAccess.Write)
+            If Err.Number <> 0 Then CheckBox4.Checked = False
         Else
             FileClose(2)
         End If

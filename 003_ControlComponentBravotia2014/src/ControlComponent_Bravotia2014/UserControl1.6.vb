@@ -334,10 +334,10 @@ Partial Public Class UserControl1
     Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         On Error Resume Next
         If CheckBox4.Checked Then
-            ' File number 2 stays open for appending as long as CheckBox4 is checked. On Error
-            ' Resume Next hides a failed open, such as a missing c:\skus folder, and commands.txt
-            ' then receives nothing.
+            ' File number 2 stays open for appending as long as CheckBox4 is checked. A failed open,
+            ' such as with a missing c:\skus folder, clears the checkbox.
             FileOpen(2, "c:\skus\commands.txt", OpenMode.Append, OpenAccess.Write)
+            If Err.Number <> 0 Then CheckBox4.Checked = False
         Else
             FileClose(2)
         End If

@@ -459,6 +459,7 @@ Partial Public Class UserControl1
             ' File 2 stays open for appending while the box is checked and is closed when it is
             ' unchecked.
             FileOpen(2, "c:\skus\commands.txt", OpenMode.Append, OpenAccess.Write, OpenShare.Default)
+            If Err.Number <> 0 Then CheckBox4.Checked = False
         Else
             FileClose(2)
         End If
