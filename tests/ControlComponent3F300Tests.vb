@@ -149,6 +149,8 @@ Public Class ControlComponent3F300Tests
             req = Tick(c, line)
             Assert.Equal(New Byte() {1, 2 Or 8}, New Byte() {req(1), req(3)})
             Assert.True(c.Button11.Enabled)
+            c.TextBox1.Text = "-1"                             ' no port number: the handler's own error box
+            Assert.Equal("Error ", PressForMessage(c, "Button13"))
         End Using
     End Sub
 

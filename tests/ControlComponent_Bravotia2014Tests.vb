@@ -119,6 +119,8 @@ Public Class ControlComponent_Bravotia2014Tests
             Assert.True(c.Button10.Enabled)
             click(c.picEtal3)
             Assert.Equal(3, Tick(c, line, Status())(3) And 7)
+            c.TextBox1.Text = "-1"                       ' no port number: the handler's own error box
+            Assert.Equal("Error ", PressForMessage(c, "Button13"))
         End Using
     End Sub
 

@@ -154,6 +154,8 @@ Public Class ControlComponent_Daldevo2015Tests
             r.Raise("GaugeIndicatorP1", "OnMouseClick", right)
             req = r.Tick(Status(0, &H8000000001UL, 0, 0))
             Assert.Equal(CInt(5 * 163.84), (CInt(req(16)) << 8) Or req(17))   ' kept at 0, then +5 %
+            r.Ctl.TextBox1.Text = "-1"   ' no port number: the handler's own error box
+            Assert.Equal("Error ", PressForMessage(r.Ctl, "Button13"))
         End Using
     End Sub
 

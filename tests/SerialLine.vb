@@ -76,4 +76,19 @@ Public Module Taps
                                                                    Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         m.Invoke(c.Controls.Find(name, True)(0), New Object() {If(button = MouseButtons.None, EventArgs.Empty, New MouseEventArgs(button, 1, 0, 0, 0))})
     End Sub
+
+    ' Press, closing the message box that the handler shows; returns its title (Nothing: none came).
+    Public Function PressForMessage(c As Control, name As String) As String
+        Dim title As String = Nothing
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If f.Modal Then title = f.Text : f.Close() : Exit For
+                                    Next
+                                End Sub
+        closer.Start()
+        Press(c, name)
+        closer.Dispose()
+        Return title
+    End Function
 End Module
