@@ -65,13 +65,18 @@ Public Class ControlCom2panelTests
     End Sub
 
     <Fact>
-    Public Sub Reply_WithABadSum_IsRejected()
+    Public Sub Reply_WithABadSumOrStartByte_IsRejected()
         Using line As New SerialLine()
             Dim c = Panel(line)
             Tick(c, line)
             line.Reply(&H20, Status(), badSum:=True)
             Tick(c, line)
             Assert.Equal(Drawing.Color.Cyan, c.lblIndikComR.BackColor)
+            Assert.Equal(0UL, c.StatusP)
+            Dim f As Byte() = Rig.Framing.Frame(&H20, Status())
+            f(0) = &H11   ' the start byte (outside the sum) wrong, the address right
+            line.Reply(f)
+            Tick(c, line)
             Assert.Equal(0UL, c.StatusP)
         End Using
     End Sub

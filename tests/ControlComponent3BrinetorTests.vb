@@ -56,6 +56,11 @@ Public Class ControlComponent3BrinetorTests
             Assert.True(c.Label20.Visible)
             Assert.Equal("1.5000m3/h", c.Label58.Text)
             Assert.Equal("800000000", c.Label3.Text)
+            Dim f As Byte() = Global.Rig.Framing.Frame(&H20, New Byte(206) {})
+            f(0) = &H11                                     ' the start byte (outside the sum) wrong: dropped
+            line.Reply(f)
+            Tick(c, line)
+            Assert.Equal(&H800200000101UL, c.StatusP)
         End Using
     End Sub
 

@@ -120,11 +120,16 @@ Public Class ControlComponent3F300Tests
     End Sub
 
     <Fact>
-    Public Sub BadSum_ReplyIsNotTaken()
+    Public Sub BadSumOrStartByte_ReplyIsNotTaken()
         Using line As New SerialLine()
             Dim c = Start(line)
             Tick(c, line)
             line.Reply(&H20, StatusData(), badSum:=True)
+            Tick(c, line)
+            Assert.Equal(0UL, c.StatusP)
+            Dim f As Byte() = Global.Rig.Framing.Frame(&H20, StatusData())
+            f(0) = &H11   ' the start byte (outside the sum) wrong, the address right
+            line.Reply(f)
             Tick(c, line)
             Assert.Equal(0UL, c.StatusP)
         End Using

@@ -64,6 +64,10 @@ Public Class ControlComponent_Daldevo2015Tests
             st(100) = CByte(st(100) Xor 1) : st(5) = 7
             r.Tick(st)
             Assert.Equal(&H200000103UL, r.Ctl.StatusP)
+            ' and so is one with a wrong start byte (outside the sum)
+            st = Status(&H200000107UL, 0, 0, 0) : st(0) = &H11
+            r.Tick(st)
+            Assert.Equal(&H200000103UL, r.Ctl.StatusP)
         End Using
     End Sub
 
