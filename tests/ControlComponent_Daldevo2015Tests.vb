@@ -64,6 +64,10 @@ Public Class ControlComponent_Daldevo2015Tests
             st(100) = CByte(st(100) Xor 1) : st(5) = 7
             r.Tick(st)
             Assert.Equal(&H200000103UL, r.Ctl.StatusP)
+            ' and so is one with a wrong start byte (outside the sum)
+            st = Status(&H200000107UL, 0, 0, 0) : st(0) = &H11
+            r.Tick(st)
+            Assert.Equal(&H200000103UL, r.Ctl.StatusP)
         End Using
     End Sub
 
@@ -154,6 +158,8 @@ Public Class ControlComponent_Daldevo2015Tests
             r.Raise("GaugeIndicatorP1", "OnMouseClick", right)
             req = r.Tick(Status(0, &H8000000001UL, 0, 0))
             Assert.Equal(CInt(5 * 163.84), (CInt(req(16)) << 8) Or req(17))   ' kept at 0, then +5 %
+            r.Ctl.TextBox1.Text = "-1"   ' no port number: the handler's own error box
+            Assert.Equal("Error ", PressForMessage(r.Ctl, "Button13"))
         End Using
     End Sub
 

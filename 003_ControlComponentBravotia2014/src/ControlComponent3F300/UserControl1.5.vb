@@ -333,6 +333,7 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        On Error Resume Next
         Dim Port As IO.Ports.SerialPort
         Port = SerialPort1
         ' Val returns 0 for text without a leading number, which gives "COM0". The "#0" format
@@ -348,12 +349,13 @@ Partial Public Class UserControl1
         Port = Nothing
     End Sub
     Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
-        ' Errors while opening or closing file number 2, such as a missing c:\skus folder, are
-        ' ignored.
+        ' Errors while closing file number 2 are ignored. If it cannot be opened, such as with a
+        ' missing c:\skus folder, the checkbox is cleared.
         On Error Resume Next
         If CheckBox4.Checked Then
             ' Append mode keeps earlier log lines when logging is switched on again.
             FileOpen(2, "c:\skus\commands.txt", OpenMode.Append, OpenAccess.Write)
+            If Err.Number <> 0 Then CheckBox4.Checked = False
         Else
             FileClose(2)
         End If

@@ -440,6 +440,7 @@ Partial Public Class UserControl1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        On Error Resume Next
         With SerialPort1
             CisloPortu = CType(Val(TextBox1.Text), UInteger)
             ' SerialPort rejects a PortName change while open, so it is closed first. Example: 3
@@ -458,6 +459,7 @@ Partial Public Class UserControl1
             ' File 2 stays open for appending while the box is checked and is closed when it is
             ' unchecked.
             FileOpen(2, "c:\skus\commands.txt", OpenMode.Append, OpenAccess.Write, OpenShare.Default)
+            If Err.Number <> 0 Then CheckBox4.Checked = False
         Else
             FileClose(2)
         End If
