@@ -513,7 +513,7 @@ Partial Public Class UserControl1
         Dim i As Integer
         Dim DIVv As Integer
         Dim KanalP As UInteger
-        Dim Bla, Bla1 As Boolean
+        Dim VypVyp, ZapZap As Boolean
         DIVv = 0
         i = Bufer(5)
         DelKlX = 1                                  'Dôležitá hodnota Min.prenos.casu pre VentilChip         
@@ -533,8 +533,8 @@ Partial Public Class UserControl1
         End Select
         DivTimeA(DIVv) = divTime(0)                 'DIVTime
         mKl = DIVv                                  'mKlep
-        Bla = False
-        Bla1 = False
+        VypVyp = False
+        ZapZap = False
         For i = 6 To Dlzka
             ' Samples start at byte 6. Each raw byte is multiplied by 4 before calibration, and
             ' the result is clamped to -5..105 percent.
@@ -542,14 +542,14 @@ Partial Public Class UserControl1
             If DIVSamples(i - 6, DIVv) < -5 Then DIVSamples(i - 6, DIVv) = -5
             If DIVSamples(i - 6, DIVv) > 105 Then DIVSamples(i - 6, DIVv) = 105
             If i > 6 Then
-                If (Not Bla) Then
+                If (Not VypVyp) Then
                     ' The first crossing of limit 0 in either direction sets divTime(1), and the
                     ' first crossing of limit 1 sets divTime(2). Both are sample indexes times
                     ' DelKlX.
-                    If (DIVSamples(i - 7, DIVv) < DIVLimit(DIVv, 0) And DIVSamples(i - 6, DIVv) >= DIVLimit(DIVv, 0)) Or (DIVSamples(i - 7, DIVv) > DIVLimit(DIVv, 0) And DIVSamples(i - 6, DIVv) <= DIVLimit(DIVv, 0)) Then Bla = True : divTime(1) = (i - 6) * DelKlX
+                    If (DIVSamples(i - 7, DIVv) < DIVLimit(DIVv, 0) And DIVSamples(i - 6, DIVv) >= DIVLimit(DIVv, 0)) Or (DIVSamples(i - 7, DIVv) > DIVLimit(DIVv, 0) And DIVSamples(i - 6, DIVv) <= DIVLimit(DIVv, 0)) Then VypVyp = True : divTime(1) = (i - 6) * DelKlX
                 End If
-                If (Not Bla1) Then
-                    If (DIVSamples(i - 7, DIVv) < DIVLimit(DIVv, 1) And DIVSamples(i - 6, DIVv) >= DIVLimit(DIVv, 1)) Or (DIVSamples(i - 7, DIVv) > DIVLimit(DIVv, 1) And DIVSamples(i - 6, DIVv) <= DIVLimit(DIVv, 1)) Then Bla1 = True : divTime(2) = (i - 6) * DelKlX
+                If (Not ZapZap) Then
+                    If (DIVSamples(i - 7, DIVv) < DIVLimit(DIVv, 1) And DIVSamples(i - 6, DIVv) >= DIVLimit(DIVv, 1)) Or (DIVSamples(i - 7, DIVv) > DIVLimit(DIVv, 1) And DIVSamples(i - 6, DIVv) <= DIVLimit(DIVv, 1)) Then ZapZap = True : divTime(2) = (i - 6) * DelKlX
                 End If
             End If
         Next
