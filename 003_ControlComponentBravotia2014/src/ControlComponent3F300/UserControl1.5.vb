@@ -334,19 +334,16 @@ Partial Public Class UserControl1
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         On Error Resume Next
-        Dim Port As IO.Ports.SerialPort
-        Port = SerialPort1
         ' Val returns 0 for text without a leading number, which gives "COM0". The "#0" format
         ' turns 3 into "COM3".
         CisloPortu = Val(TextBox1.Text)
         ' PortName cannot be changed while the port is open, so the port is closed first. This
         ' handler leaves it closed.
-        If Port.IsOpen = True Then
-            Port.Close()
+        If SerialPort1.IsOpen = True Then
+            SerialPort1.Close()
         End If
-        Port.PortName = "COM" & Format$(CisloPortu, "#0")
+        SerialPort1.PortName = "COM" & Format$(CisloPortu, "#0")
         If Err.Number <> 0 Then MsgBox("Error " & vbCrLf & Err.Description, MsgBoxStyle.Critical, "Error ")
-        Port = Nothing
     End Sub
     Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
         ' Errors while closing file number 2 are ignored. If it cannot be opened, such as with a
