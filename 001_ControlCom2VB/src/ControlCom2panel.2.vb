@@ -249,7 +249,7 @@ Partial Public Class ControlCom2panel
             Case 7
                 CakamDlzku = 1289
             Case Else
-                CakamDlzku = 166
+                CakamDlzku = DlzkaVstupSpr
         End Select
         If SerialPort1.IsOpen = True Then SerialPort1.Write(Slova, 0, PocSlov)
         lblIndikCom.Visible = Not lblIndikCom.Visible

@@ -97,7 +97,7 @@ Partial Public Class ControlCom2panel
             lblIndikComR.BackColor = Color.Cyan
 
             ' kontrola kompletnosti sprav
-            If (Bufer(3) = &H20) And (Bufer(2) <> &HA1) Then Exit Sub
+            If (Bufer(3) = &H20) And (Bufer(2) <> DlzkaVstupSpr - 5) Then Exit Sub
             If (Bufer(0) <> &H10) Or (Bufer(1) <> &H1) Then Exit Sub
 
             If (DajAn = 2) And (Bufer(3) <> Asc("K")) Then Exit Sub

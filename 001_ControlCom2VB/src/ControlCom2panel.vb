@@ -95,7 +95,7 @@ Partial Public Class ControlCom2panel
     Friend Vystupy As ULong
     Friend StavRegQ As UInteger
     Friend PDlzka As UInteger
-    Friend CakamDlzku As UInteger = 166
+    Friend CakamDlzku As UInteger = DlzkaVstupSpr
     Private RiadV As Integer
     Private Chyby485 As Integer
 

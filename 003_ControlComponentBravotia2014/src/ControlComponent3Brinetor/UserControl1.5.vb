@@ -34,7 +34,7 @@ Partial Public Class UserControl1
             .Read(Buffer, 0, MeraciaDlzka)    ' nacita data do bufera
             Label26.Text = Str(MeraciaDlzka)
             lblIndikComR.BackColor = Color.Cyan
-            If (Buffer(3) = &H20) And (Buffer(2) <> &HD0) Then Exit Sub ' pekny *
+            If (Buffer(3) = &H20) And (Buffer(2) <> DlzkaVstupSpr - 5) Then Exit Sub ' pekny *
             If (Buffer(0) <> 16) Or (Buffer(1) <> 1) Then Exit Sub ' nerozumiem
             ' While a request is pending (state 2), only the reply of the matching type is
             ' accepted. Other telegrams are dropped until it arrives.
