@@ -47,7 +47,7 @@ Public Class ControlCom2panelTests
         Using line As New SerialLine()
             Dim c = Panel(line)
             Dim req = Tick(c, line)
-            Assert.Equal(New Byte() {&H10, 0, 27}, req.Take(3).ToArray())
+            Assert.Equal(New Byte() {Rig.Framing.STX, 0, 27}, req.Take(3).ToArray())
             Assert.True(Rig.Framing.SumOk(req))
             line.Reply(&H20, Status())
             req = Tick(c, line)

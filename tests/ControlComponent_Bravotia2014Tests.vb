@@ -41,7 +41,7 @@ Public Class ControlComponent_Bravotia2014Tests
             Dim c = Panel(line)
             c.SendCommand(0, 0, &H5204UL, &H1801UL, New UInteger() {0, 0}, 0, 0, New Single() {100, 0, 0, 0, 0, 0}, 0, 0, 0)
             Dim req As Byte() = Tick(c, line, Nothing)
-            Assert.Equal(New Byte() {&H10, 0, 36}, req.Take(3).ToArray())
+            Assert.Equal(New Byte() {Rig.Framing.STX, 0, 36}, req.Take(3).ToArray())
             Assert.True(Rig.Framing.SumOk(req))
             Assert.Equal(1, req(10))                     ' route follows
             Assert.Equal(&H5204UL, Rig.Framing.ReadLE(req, 11, 5))

@@ -54,7 +54,7 @@ Public Class ControlComponent_Daldevo2015Tests
     Public Sub TimerExchangeSendsTheRequestAndShowsTheStatusReply()
         Using r As New Rig()
             Dim req As Byte() = r.Tick()
-            Assert.Equal(New Byte() {&H10, 0, 32}, req.Take(3).ToArray())
+            Assert.Equal(New Byte() {Global.Rig.Framing.STX, 0, 32}, req.Take(3).ToArray())
             Dim st As Byte() = Status(&H200000103UL, &H200UL, 21500, 123.4F)
             r.Tick(st)
             Assert.Equal(&H200000103UL, r.Ctl.StatusP)
