@@ -119,6 +119,11 @@ Public Class ControlComponent_Bravotia2014Tests
             Assert.True(c.Button10.Enabled)
             click(c.picEtal3)
             Assert.Equal(3, Tick(c, line, Status())(3) And 7)
+            c.TextBox8.Text = "-5"                       ' a negative filter time goes out as 0
+            click(c.Button18)
+            click(c.Button4)
+            req = Tick(c, line, Status())
+            Assert.Equal(New Byte() {1, 0, 0}, {CByte(req(1) And 1), req(34), req(35)})
             c.TextBox1.Text = "-1"                       ' no port number: the handler's own error box
             Assert.Equal("Error ", PressForMessage(c, "Button13"))
         End Using

@@ -425,7 +425,7 @@ L0:
         aaa = {100000, 50000}
         If CheckBox9.Checked Then LF = 16
         If CheckBox8.Checked Then LF = LF Or 4
-        div = Val(TextBox8.Text)
+        div = Math.Max(0, Val(TextBox8.Text))
         ' ST is 1 whenever HFImp is nonzero.
         If HFImp = 0 Then
             ST = 0

@@ -641,9 +641,8 @@ Partial Public Class UserControl1
         If CheckBox9.Checked Then bztrig = 16
         If CheckBox8.Checked Then bztrig = bztrig Or 4
 
-        ' Val returns 0 for empty or non-numeric text. A negative number makes CUInt throw an
-        ' OverflowException.
-        sekund = CUInt(Val(TextBox8.Text))
+        ' Val returns 0 for empty or non-numeric text, and a negative number counts as 0.
+        sekund = CUInt(Math.Max(0, Val(TextBox8.Text)))
 
         ' Any nonzero HFImp, including the MaxValue set by CheckBox7, maps to 1.
         If HFImp = 0 Then bzperiod = 0 Else bzperiod = 1
