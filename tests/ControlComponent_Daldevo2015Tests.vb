@@ -135,6 +135,13 @@ Public Class ControlComponent_Daldevo2015Tests
             r.Ctl.scopeDraw()   ' the window Button8 opened, drawn from the 'S' data
             Assert.Equal(1, Application.OpenForms.OfType(Of ControlComponent_Daldevo2015.frmScope)().Count())
             Assert.Equal({2, 4000}, {CInt(ControlComponent_Daldevo2015.Module1.PocetScope), ControlComponent_Daldevo2015.Module1.ScopeSamplesG(3, 0, 2)})
+            ControlComponent_Daldevo2015.Module1.FormScope.Close()   ' a new window picks its range on its first draw
+            r.Raise("Button8", "OnClick", EventArgs.Empty)
+            r.Tick()
+            Array.Clear(s, 0, 12)
+            s(0) = 4 : s(8) = &H80 : s(16) = &H80 : s(19) = 3   ' channel 0: four edges over 3 * 65536 ticks (39 s)
+            r.Tick(Global.Rig.Framing.Frame(AscW("S"c), s))
+            Assert.True(ControlComponent_Daldevo2015.Module1.FormScope.RadioButton9.Checked)   ' wider than any range: the widest, 500
             r.Raise("Button14", "OnClick", EventArgs.Empty)  ' Nabrat Counter
             Assert.Equal(9, r.Tick(Status(0, 0, 0, 0))(1))
             Dim c(351) As Byte

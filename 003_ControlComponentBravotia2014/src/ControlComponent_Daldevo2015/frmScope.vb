@@ -204,10 +204,10 @@ Public Class frmScope
             ' button is checked.
             If UzPocital = False Then
                 UzPocital = True
-                ' This takes the smallest range above the scaled span, which relies on RadioButton
-                ' holding the ranges in ascending order.
+                ' This takes the smallest range above the scaled span, else the largest, which relies
+                ' on RadioButton holding the ranges in ascending order.
                 For i = 0 To 8 ' volim rozsah
-                    If (MaxY - MinY) / (10000 * ChN) < Val(RadioButton(i).Text) Then
+                    If (MaxY - MinY) / (10000 * ChN) < Val(RadioButton(i).Text) Or i = 8 Then
                         Nekresli = True
                         RadioButton(i).Checked = True
                         Rozsah = Val(RadioButton(i).Text)
